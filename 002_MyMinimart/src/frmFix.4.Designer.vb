@@ -1,0 +1,62 @@
+Partial Class frmFix
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dtp_give As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_assure As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_receive As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BCdevice2 As System.Windows.Forms.Button
+    Friend WithEvents TCpro_id2 As System.Windows.Forms.TextBox
+    Friend WithEvents BCdevice1 As System.Windows.Forms.Button
+    Friend WithEvents TCpro_id1 As System.Windows.Forms.TextBox
+    Friend WithEvents BCto2 As System.Windows.Forms.Button
+    Friend WithEvents TCadd_id2 As System.Windows.Forms.TextBox
+    Friend WithEvents BCto1 As System.Windows.Forms.Button
+    Friend WithEvents TCadd_id1 As System.Windows.Forms.TextBox
+    Friend WithEvents Bstatus As System.Windows.Forms.Button
+    Friend WithEvents Tstatus As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Badd As System.Windows.Forms.Button
+    Friend WithEvents Bdel As System.Windows.Forms.Button
+    Friend WithEvents Bsave As System.Windows.Forms.Button
+    Friend WithEvents Bedit As System.Windows.Forms.Button
+    Friend WithEvents Bprn_fix As System.Windows.Forms.Button
+    Friend WithEvents Bcancel As System.Windows.Forms.Button
+    Friend WithEvents Bprn_give As System.Windows.Forms.Button
+    Friend WithEvents Bprn_Pbill As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents dgvfix As System.Windows.Forms.DataGridView
+    Friend WithEvents dtpsearch_by_date2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpsearch_by_date1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Rsearch_by_date As System.Windows.Forms.RadioButton
+    Friend WithEvents Rsearch_by_pro As System.Windows.Forms.RadioButton
+    Friend WithEvents Rsearch_by_no As System.Windows.Forms.RadioButton
+    Friend WithEvents Tsearch_by_no As System.Windows.Forms.TextBox
+    Friend WithEvents Bsearch_by_pro As System.Windows.Forms.Button
+    Friend WithEvents Tsearch_by_pro_name As System.Windows.Forms.TextBox
+    Friend WithEvents Bsearch_cus As System.Windows.Forms.Button
+    Friend WithEvents Pstatus As System.Windows.Forms.Panel
+    Friend WithEvents dgvstatus As System.Windows.Forms.DataGridView
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents BclosePstatus As System.Windows.Forms.Button
+    Friend WithEvents Pshowgroup As System.Windows.Forms.Panel
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents bttnexit_grp As System.Windows.Forms.Button
+    Friend WithEvents Tsearchgrp As System.Windows.Forms.TextBox
+    Friend WithEvents dgvgrppro As System.Windows.Forms.DataGridView
+    Friend WithEvents Tpro_id As System.Windows.Forms.TextBox
+    Friend WithEvents Pdataman As System.Windows.Forms.Panel
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents BclosePdataman As System.Windows.Forms.Button
+    Friend WithEvents Tdataman As System.Windows.Forms.TextBox
+    Friend WithEvents dgvdataman As System.Windows.Forms.DataGridView
+    Friend WithEvents Tmanage_id As System.Windows.Forms.TextBox
+    Friend WithEvents Pcus As System.Windows.Forms.Panel
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Bclose_cus As System.Windows.Forms.Button
+    Friend WithEvents Tcus_src As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bpay As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TS_main As System.Windows.Forms.ToolStrip
+    Friend WithEvents ssmyminimart As System.Windows.Forms.StatusStrip
+    Friend WithEvents sslbluser As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbluser1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbldate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbldate1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbltime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbltime1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents Rproname As System.Windows.Forms.RadioButton
+    Friend WithEvents Rprogroup As System.Windows.Forms.RadioButton
+    Friend WithEvents Tproname As System.Windows.Forms.TextBox
+    Friend WithEvents dgvsearchproduct As System.Windows.Forms.DataGridView
+    Friend WithEvents Bsearchpro As System.Windows.Forms.Button
+    Friend WithEvents Tcusid As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents dgvsale As System.Windows.Forms.DataGridView
+    Friend WithEvents CMS_del As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMS_delproduct As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TThaiBaht As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Lsaledate As System.Windows.Forms.Label
+    Friend WithEvents Pcusmember As System.Windows.Forms.Panel
+    Friend WithEvents Bcusmember As System.Windows.Forms.Button
+    Friend WithEvents dgvcusmember As System.Windows.Forms.DataGridView
+    Friend WithEvents Tkeywordcus As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents BclosePcusmember As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Bshowgrp As System.Windows.Forms.Button
+    Friend WithEvents Tgrp_id_pro As System.Windows.Forms.TextBox
+    Friend WithEvents Pshowgroup As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents bttnexit_grp As System.Windows.Forms.Button
+    Friend WithEvents Tsearchgrp As System.Windows.Forms.TextBox
+    Friend WithEvents dgvgrppro As System.Windows.Forms.DataGridView
+    Friend WithEvents Tcusname As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_pro_find As System.Windows.Forms.Label
+    Friend WithEvents TS_report As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents TS_pro_out As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TS_pro_nocash As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tgrp_name_pro As System.Windows.Forms.TextBox
+    Friend WithEvents Rpay_cash As System.Windows.Forms.RadioButton
+    Friend WithEvents Rpay_credit As System.Windows.Forms.RadioButton
+    Friend WithEvents txt_sum_cost As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents TS_datamain As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents TS_dataproduct As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TS_return As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Tdiscount As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+
+End Class
