@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As OleDbConnection : Dim Cmd As OleDbCommand : Dim Dr As OleDbDataReader
+    Dim Dr As OleDbDataReader
 
 #Region "Private sub and Functions"
 

@@ -148,14 +148,6 @@ Partial Public Class frmMain
 
     End Sub
 
-    Function CheckDigitOnly(ByVal index As Integer) As Boolean
-        ' True means the key is rejected. Only codes 47 to 58 and 8, 13 and 46 pass through.
-        If (index < 47 OrElse index > 58) AndAlso index <> 8 AndAlso index <> 13 AndAlso index <> 46 Then
-            Return True
-        End If
-        Return False
-    End Function
-
     Private Sub Tqty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Setting Handled to True drops the typed character from the box.
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))

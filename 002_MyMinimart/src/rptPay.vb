@@ -1,0 +1,5 @@
+' The report's layout lives in a Crystal .rpt file, which is not in the sources; the class
+' is the report the viewer shows (see stubs/CrystalDecisions).
+Public Class rptPay
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

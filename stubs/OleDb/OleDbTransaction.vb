@@ -1,0 +1,35 @@
+' Stand-in for System.Data.OleDb over SQLite (Mono.Data.Sqlite): Mono's System.Data.OleDb throws
+' NotImplementedException, and the Jet/ACE provider exists only on Windows. See OleDbConnection.vb.
+' SQLite transactions belong to the connection, so every command on the connection runs inside
+' the pending transaction, whether or not its Transaction property is set.
+Imports Mono.Data.Sqlite
+
+Namespace Global.System.Data.OleDb
+
+    Public Class OleDbTransaction
+        Private _tr As SqliteTransaction
+
+        Friend Sub New(ByVal tr As SqliteTransaction)
+            _tr = tr
+        End Sub
+
+        Public Sub Commit()
+            If _tr Is Nothing Then Throw New InvalidOperationException("This OleDbTransaction has completed; it is no longer usable.")
+            ' A failed commit leaves the transaction pending, so the caller's Rollback still works.
+            _tr.Commit()
+            _tr = Nothing
+        End Sub
+
+        ' Rollback of a finished transaction does nothing (OLE DB would throw), because the
+        ' program's Catch blocks call Rollback whatever state the transaction is in.
+        Public Sub Rollback()
+            If _tr Is Nothing Then Exit Sub
+            Try
+                If _tr.Connection IsNot Nothing Then _tr.Rollback()
+            Finally
+                _tr = Nothing
+            End Try
+        End Sub
+    End Class
+
+End Namespace

@@ -1,0 +1,110 @@
+Imports System.Collections.Concurrent
+Imports Mono.Data.Sqlite
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers: every test runs its body on one STA thread, where the program's default form
+''' instances live; message boxes are read and answered from a timer; a fresh database is made
+''' from the shipped schema.
+''' </summary>
+Public Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Thread
+
+    ''' <summary>Texts of the message boxes shown since the last Fresh.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Answers given to the next message boxes, in turn; OK when empty.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    Private WithEvents closer As System.Windows.Forms.Timer
+
+    ''' <summary>The program's default form instances (My.Forms of MyMinimart).</summary>
+    Friend Function App() As Global.MyMinimart.My.MyProject.MyForms
+        Return Global.MyMinimart.My.MyProject.Forms
+    End Function
+
+    Public Sub Run(ByVal body As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(Sub()
+                                      For Each a In work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.IsBackground = True
+            uiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim
+        work.Add(Sub()
+                     Try
+                         If closer Is Nothing Then
+                             closer = New System.Windows.Forms.Timer With {.Interval = 50}
+                             closer.Start()
+                         End If
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.Wait()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the message loop run until the condition holds (or a few seconds pass).</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until = DateTime.Now.AddSeconds(5)
+        Do Until condition() OrElse DateTime.Now > until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Points the program at a new database in a temporary folder, made from the shipped schema,
+    ''' and clears the recorded messages; Setting.txt beside the test assembly names it.
+    ''' </summary>
+    Public Function Fresh(Optional ByVal copy As Integer = 0) As String
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Hide()
+        Next
+        Messages.Clear()
+        Answers.Clear()
+        Dim folder = Path.Combine(Path.GetTempPath(), "mm" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim db = Path.Combine(folder, "MyMinimart.db")
+        File.WriteAllText(Path.Combine(Application.StartupPath, "Setting.txt"), db & "," & copy)
+        Global.MyMinimart.My.MyApplication.load_setting()
+        login_name = "ผู้ดูแลระบบ" : login_id = "admin"
+        permit_product = "1" : permit_member = "1" : permit_return = "1" : permit_cost = "1" : permit_nouse = "0"
+        Return db
+    End Function
+
+    ''' <summary>Runs SQL on the current database file: a scalar for a query, Nothing otherwise.</summary>
+    Public Function Sql(ByVal text As String, ParamArray values() As Object) As Object
+        Using conn As New SqliteConnection("Data Source=" & db_path)
+            conn.Open()
+            Using cmd As New SqliteCommand(text, conn)
+                For Each v In values
+                    cmd.Parameters.Add(New SqliteParameter With {.Value = v})
+                Next
+                If text.TrimStart().StartsWith("select", StringComparison.OrdinalIgnoreCase) Then Return cmd.ExecuteScalar()
+                cmd.ExecuteNonQuery()
+                Return Nothing
+            End Using
+        End Using
+    End Function
+End Module
