@@ -19,6 +19,10 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>Answers given to the next message boxes, in turn; OK when empty.</summary>
     Public ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>Work done on the next modal forms that are not message boxes, in turn.</summary>
+    Public ReadOnly Dialogs As New Queue(Of Action(Of Form))
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private dialogFailure As Exception
     Private WithEvents closer As System.Windows.Forms.Timer
 
     ''' <summary>The program's default form instances (My.Forms of MyMinimart).</summary>
@@ -45,7 +49,9 @@ Public Module Ui
                              closer = New System.Windows.Forms.Timer With {.Interval = 50}
                              closer.Start()
                          End If
+                         dialogFailure = Nothing
                          body()
+                         failure = dialogFailure
                      Catch ex As Exception
                          failure = ex
                      End Try
@@ -60,8 +66,25 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            ElseIf f.Modal AndAlso f.Visible AndAlso Dialogs.Count > 0 AndAlso seen.Add(f) Then
+                ' Run from the dialog's own message loop, not inside this tick, so that the timer
+                ' goes on closing the message boxes the work shows.
+                Dim work = Dialogs.Dequeue()
+                f.BeginInvoke(Sub()
+                                  Try
+                                      work(f)
+                                  Catch ex As Exception
+                                      If dialogFailure Is Nothing Then dialogFailure = ex
+                                      f.Close()
+                                  End Try
+                              End Sub)
             End If
         Next
+    End Sub
+
+    ''' <summary>Raises a control's Click as a mouse click does.</summary>
+    Public Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Lets the message loop run until the condition holds (or a few seconds pass).</summary>
@@ -79,10 +102,11 @@ Public Module Ui
     ''' </summary>
     Public Function Fresh(Optional ByVal copy As Integer = 0) As String
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            f.Hide()
+            f.Dispose()
         Next
         Messages.Clear()
         Answers.Clear()
+        Dialogs.Clear()
         Dim folder = Path.Combine(Path.GetTempPath(), "mm" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim db = Path.Combine(folder, "MyMinimart.db")

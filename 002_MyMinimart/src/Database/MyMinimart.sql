@@ -34,7 +34,7 @@ CREATE TABLE Quotation (Qid TEXT, Qdate DATETIME, Qadd1 TEXT, Qadd2 TEXT, Qadd3 
   Qtotal TEXT, Qthaibaht TEXT, Qlife TEXT, Qsubmit TEXT, Qremark TEXT, Qsign TEXT, Qpos TEXT,
   Q1 TEXT, Q2 TEXT, Q3 TEXT, Q4 TEXT, Q5 TEXT, Q6 TEXT);
 
-INSERT INTO datashop VALUES ('ร้านของฉัน', '', '', '', '', '', '', '', '', 7);
+INSERT INTO datashop VALUES ('ร้านของฉัน', '', '', '', '99 ถนนสุขุมวิท กรุงเทพฯ', '02-000-0000', '', '', '', 7);
 INSERT INTO setting VALUES ('255', '250', '215', '225', '255', '215', '215', '245', '255', '245', '225', '210', '255', '233', '233');
 INSERT INTO login VALUES ('admin', '123', 'ผู้ดูแลระบบ', '1', '1', '1', '1', '0');
 INSERT INTO member VALUES ('00000', '', 'เงินสด', '', '', '', '', '');
