@@ -79,7 +79,7 @@ Public Class frmmember
         ' and drops out of add or edit mode.
         form_normal()
         With dgvmember
-            If .RowCount > 0 Then
+            If .RowCount > 0 AndAlso .CurrentRow IsNot Nothing Then
                 ' Cell positions 0 to 7 must follow the member column order used by the insert:
                 ' id, idcode, name, shop, address, tel, fax, email.
                 Tid.Text = .CurrentRow.Cells(0).Value.ToString
@@ -153,6 +153,7 @@ Public Class frmmember
         Bedit.Enabled = False
         Bsave.Enabled = True
         Bcancel.Enabled = True
+        Flag = False
         txt_enable()
         ' txt_clear also empties Tid, so the new code must be written after this call.
         txt_clear()
@@ -283,7 +284,7 @@ Public Class frmmember
                     Tr = Conn.BeginTransaction
                     .CommandType = CommandType.Text
                     ' Flag picks the statement: False inserts a new member, True updates the row
-                    ' keyed by Tid. Only Bedit sets it True, and form_normal resets it.
+                    ' keyed by Tid. Only Bedit sets it True; Badd and form_normal reset it.
                     If Flag = False Then .CommandText = sql1 Else .CommandText = sql2
                     .Connection = Conn
                     .Parameters.Clear()
