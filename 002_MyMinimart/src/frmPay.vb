@@ -462,7 +462,7 @@ Public Class frmPay
                 ' The row is dropped from the grid instead of re-running the query, so the total
                 ' below comes from the remaining rows. With none left the loop does not run and
                 ' Lsum is reset to "0.00".
-                dgvreportsale.Rows.RemoveAt(row)
+                CType(dgvreportsale.DataSource, DataTable).DefaultView.Delete(row)
 
                 For i = 0 To dgvreportsale.RowCount - 1
                     total = total + Val(dgvreportsale.Rows(i).Cells(3).Value)
