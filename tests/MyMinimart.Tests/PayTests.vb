@@ -1,0 +1,154 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+
+''' <summary>Unpaid bills (frmPay), opened as frmMain opens it (New frmPay).</summary>
+Public Class PayTests
+
+    ''' <summary>Two lines of one sale, as frmMain's save writes them; VAT included, dates as stored.</summary>
+    Friend Shared Sub Sale(ByVal run_id As String, ByVal member As String, ByVal payDate As String, ByVal total As Double, ByVal pay As String)
+        For i = 1 To 2
+            Ui.Sql("insert into sale values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
+                   run_id, member, "2024-03-01 00:00:00", "P00000" & i, "001", "สินค้า " & i, 1, "ชิ้น", total / 2, 0, total / 2,
+                   0, 7, Math.Round(total * 100 / 107, 2), Math.Round(total * 7 / 107, 2), total, 10, 10, 20,
+                   "ผู้ดูแลระบบ", "10:00", pay, payDate & " 00:00:00")
+        Next
+    End Sub
+
+    Private Shared Function Opened() As frmPay
+        MemberTests.Members()
+        Sale("000001", "00001", "2024-03-10", 535, "ยังไม่ชำระเงิน")
+        Sale("000002", "00002", "2024-03-20", 214, "ยังไม่ชำระเงิน")
+        Sale("000003", "00001", "2024-03-15", 100, "ชำระเงินแล้ว")
+        Sale("000004", "00000", "2024-03-01", 50, "ชำระเงินแล้ว")
+        Dim f As New frmPay
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Function Listed(ByVal f As frmPay) As String()
+        Return f.dgvreportsale.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToArray()
+    End Function
+
+    Private Shared Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
+    <Fact>
+    Public Sub Finds_the_unpaid_bills_of_a_picked_customer()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.Bcusmember.PerformClick()
+                   f.Tkeywordcus.Text = "สมชาย"
+                   MemberTests.KeyUp(f.Tkeywordcus)
+                   Raise(f.dgvcusmember, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                   Assert.Equal("00001", f.Tcusid.Text)
+                   f.Bprocess_report.PerformClick()
+                   Assert.Equal({"000001"}, Listed(f))
+                   Assert.Equal("535.00", f.Lsum.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Finds_an_unpaid_bill_by_sale_number()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.Rrun_id.Checked = True
+                   f.Trun_id.Text = "000002"
+                   Raise(f.Trun_id, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
+                   Assert.Equal({"000002"}, Listed(f))
+                   Assert.Equal("214.00", f.Lsum.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Due_date_range_takes_both_edge_days_and_nothing_outside()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   Sale("000005", "00001", "2024-03-09", 10, "ยังไม่ชำระเงิน")
+                   Sale("000006", "00002", "2024-03-21", 20, "ยังไม่ชำระเงิน")
+                   f.Rdate.Checked = True
+                   f.dtp_begin.Value = New Date(2024, 3, 10, 15, 30, 0)
+                   f.dtp_end.Value = New Date(2024, 3, 20, 8, 0, 0)
+                   f.Bprocess_report.PerformClick()
+                   Assert.Equal({"000001", "000002"}, Listed(f))
+                   Assert.Equal("749.00", f.Lsum.Text)
+                   f.dtp_begin.Value = New Date(2024, 3, 11)
+                   f.dtp_end.Value = New Date(2024, 3, 19)
+                   f.Bprocess_report.PerformClick()
+                   Assert.Empty(Listed(f))
+                   Assert.Equal("0.00", f.Lsum.Text)
+                   Assert.Equal({"ไม่มีข้อมูลค้างชำระเงิน"}, Ui.Messages)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub All_lists_every_unpaid_credit_bill()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.Bprocess_report_all.PerformClick()
+                   Assert.Equal({"000001", "000002"}, Listed(f))
+                   Assert.Equal("749.00", f.Lsum.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Marking_a_bill_paid_updates_its_rows_and_drops_it_from_the_list()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.Bprocess_report_all.PerformClick()
+                   Ui.Answers.Enqueue(DialogResult.Yes)
+                   f.CMS_cashnow.PerformClick()
+                   Assert.Equal(2L, Ui.Sql("select count(*) from sale where run_id='000001' and sale_pay='ชำระเงินแล้ว'"))
+                   Assert.Equal({"000002"}, Listed(f))
+                   Assert.Equal("214.00", f.Lsum.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    Private Class ToBitmap
+        Inherits PrintController
+        Public ReadOnly Page As New Bitmap(850, 1100)
+        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
+            Return Graphics.FromImage(Page)
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub Invoice_prints_the_picked_bill_with_the_customer_address_and_shop()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.Bprocess_report_all.PerformClick()
+                   f.dgvreportsale.CurrentCell = f.dgvreportsale.Rows(1).Cells(0)
+                   member_address = "" : Bsh_name = ""
+                   Dim paper As New ToBitmap
+                   f.PrnDocINV.PrintController = paper
+                   f.PrnDocINV.Print()
+                   Assert.Equal("2 ถนนพหลโยธิน", member_address)
+                   Assert.Equal("ร้านของฉัน", Bsh_name)
+                   ' The signature row is the last thing drawn, below the total.
+                   Assert.True(Enumerable.Range(650, 30).Any(Function(y) Enumerable.Range(0, 800).Any(Function(x) paper.Page.GetPixel(x, y).A > 0)))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Report_shows_the_listed_bills()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.Bprocess_report_all.PerformClick()
+                   f.Bprint.PerformClick()
+                   Dim viewer = Application.OpenForms.OfType(Of frmrptPay).Single()
+                   Dim rows = CType(viewer.crvPay.ReportSource, rptPay).DataSource.Tables("dtPay").Rows
+                   Assert.Equal({"000001", "000002"}, rows.Cast(Of DataRow).Select(Function(r) r("run_id").ToString))
+                   Assert.Equal(535.0, rows(0)("pro_sum"))
+                   Assert.Equal("10/03/2567", rows(0)("pay_date"))
+                   viewer.Close()
+                   f.Close()
+               End Sub)
+    End Sub
+
+End Class
