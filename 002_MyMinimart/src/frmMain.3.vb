@@ -275,11 +275,6 @@ Partial Public Class frmMain
         Pshowgroup.Visible = False
     End Sub
 
-    Private Sub TS_register_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim frm As New frmRegister
-        frm.Show()
-    End Sub
-
     Private Sub TS_pro_in_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -547,23 +542,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub TS_pro_out2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TS_pro_out2.Click
-        Dim frm As New frmReportSale
+        Dim frm As New frmReportSale2
         Me.Hide()
-        frm.Show()
-    End Sub
-
-    Private Sub TS_employee_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim frm As New frmemployee
         frm.Show()
     End Sub
 
     Private Sub TS_shop_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim frm As New frmDatashop
-        frm.Show()
-    End Sub
-
-    Private Sub TS_using_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim frm As New frmUsing
         frm.Show()
     End Sub
 

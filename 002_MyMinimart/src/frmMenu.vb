@@ -45,6 +45,11 @@ Public Class frmMenu
         End Try
     End Sub
 
+    Private Sub Bsale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bsale.Click
+        frmMain.Show()
+        Me.Hide()
+    End Sub
+
     Private Sub Bdatashop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bdatashop.Click
         Dim frm As New frmDatashop
         frm.ShowDialog()

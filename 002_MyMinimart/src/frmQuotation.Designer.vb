@@ -1,5 +1,22 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmQuotation
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1366,4 +1383,44 @@ Partial Class frmQuotation
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents CMS_del As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMS_delproduct As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Lnodata As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents dgvsearchproduct As System.Windows.Forms.DataGridView
+    Friend WithEvents Pproduct As System.Windows.Forms.Panel
+    Friend WithEvents BclosePproduct As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ssmyminimart As System.Windows.Forms.StatusStrip
+    Friend WithEvents sslbluser As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbluser1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbldate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbldate1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sslbltime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Bclose_quot As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Rq2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Bsearchquot As System.Windows.Forms.Button
+    Friend WithEvents no As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents des As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents type As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

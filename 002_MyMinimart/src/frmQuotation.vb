@@ -97,6 +97,29 @@ Partial Public Class frmQuotation
         End With
     End Sub
 
+    Sub showdatashop()
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select sh_owner,sh_name,sh_regis,sh_vat_no,sh_address,sh_tel From datashop"
+                Dr = .ExecuteReader
+                If Dr.Read Then
+                    Tname.Text = Dr("sh_owner").ToString
+                    Tshopname.Text = Dr("sh_name").ToString
+                    Tregis.Text = Dr("sh_regis").ToString
+                    Tvatno.Text = Dr("sh_vat_no").ToString
+                    Taddress.Text = Dr("sh_address").ToString
+                    Ttel.Text = Dr("sh_tel").ToString
+                End If
+                Dr.Close()
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Cancel only disables fields and buttons. The values shown stay on screen.
     ''' </summary>
@@ -414,7 +437,7 @@ Partial Public Class frmQuotation
                     TsumVat.Text = vat.ToString("#,##0.00")
                     total = sum
                     TsumTotal.Text = total.ToString("#,##0.00")
-                    LThaiBaht.Text = "(" & ThaiBaht(TsumTotal.Text) & ")"
+                    LThaiBaht.Text = "(" & frmMain.ThaiBaht(TsumTotal.Text) & ")"
 
                 ElseIf RVat_out.Checked = True Then
 
@@ -426,7 +449,7 @@ Partial Public Class frmQuotation
 
                     total = sum + vat
                     TsumTotal.Text = total.ToString("#,##0.00")
-                    LThaiBaht.Text = "(" & ThaiBaht(TsumTotal.Text) & ")"
+                    LThaiBaht.Text = "(" & frmMain.ThaiBaht(TsumTotal.Text) & ")"
                 End If
 
 

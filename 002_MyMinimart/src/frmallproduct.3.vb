@@ -321,5 +321,121 @@ Partial Public Class frmallproduct
         End Try
     End Sub
 
+    Sub allproduct()
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select " & _
+                "p.pro_date,p.pro_code,g.grp_name,p.pro_name,p.pro_qty,p.pro_type,p.pro_price_sale,p.pro_price_cost " & _
+                "From product p,groupproduct g " & _
+                "where p.grp_id=g.grp_id " & _
+                "order by p.grp_id,p.pro_code"
+                Dr = .ExecuteReader
+                If Dr.HasRows Then
+                    Dim Dt As New DataTable
+                    Dt.Clear()
+                    Dt.Load(Dr)
+                    Dr.Close()
+                    With dgvallproduct
+                        .DataSource = Dt
+                        .Columns(0).HeaderText = "วันที่เพิ่มสินค้า"
+                        .Columns(0).DefaultCellStyle.Format = "dd/MM/yyyy"
+                        .Columns(1).HeaderText = "รหัสสินค้า"
+                        .Columns(2).HeaderText = "กลุ่มสินค้า"
+                        .Columns(3).HeaderText = "รายการสินค้า"
+                        .Columns(4).HeaderText = "จำนวน"
+                        .Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                        .Columns(5).HeaderText = "หน่วยนับ"
+                        .Columns(6).HeaderText = "ราคาขาย"
+                        .Columns(6).DefaultCellStyle.Format = "#,##0.00"
+                        .Columns(6).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                        .Columns(7).HeaderText = "ราคาซื้อ"
+                        .Columns(7).DefaultCellStyle.Format = "#,##0.00"
+                        .Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                        .Columns(7).Visible = (permit_cost = "1")
+                    End With
+                    lbl_pro_find.Text = "[" & dgvallproduct.RowCount & "]"
+                Else
+                    Dr.Close()
+                    dgvallproduct.DataSource = Nothing
+                    lbl_pro_find.Text = "[0]"
+                End If
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
+        End Try
+    End Sub
+
+    Sub searchgroup()
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select grp_id,grp_name From groupproduct order by grp_id"
+                Dr = .ExecuteReader
+                Dim Dt As New DataTable
+                Dt.Load(Dr)
+                Dr.Close()
+                With dgvgrp
+                    .DataSource = Dt
+                    .Columns(0).Width = 80
+                    .Columns(0).HeaderText = "รหัสกลุ่ม"
+                    .Columns(1).HeaderText = "ชื่อกลุ่ม"
+                End With
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
+        End Try
+    End Sub
+
+    Sub Check_Product_inStock_Inuse()
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT grp_id FROM product where grp_id=?"
+                .Parameters.AddWithValue("@grp_id", Tgrp_id.Text.Trim)
+                Dr = .ExecuteReader()
+                Product_inStock_Inuse = Dr.HasRows
+                Dr.Close()
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
+        End Try
+    End Sub
+
+    Sub Auto_pro_code()
+        Dim no_pro As Long
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = Conn
+            .CommandText = "select max(pro_code) from product where len(pro_code) = 7 and pro_code between '0000000' and '9999999'"
+            If IsDBNull(.ExecuteScalar) Then
+                no_pro = 1
+            Else
+                no_pro = CLng(Val(.ExecuteScalar)) + 1
+            End If
+            Auto_code = no_pro.ToString("0000000")
+        End With
+    End Sub
+
+    Function CheckNumberChar(ByVal index As Integer) As Boolean
+        If (index >= 48 AndAlso index <= 57) OrElse (index >= 65 AndAlso index <= 90) OrElse (index >= 97 AndAlso index <= 122) OrElse index = 8 Then
+            Return False
+        End If
+        Return True
+    End Function
+
+    Function CheckDigitOnly2(ByVal index As Integer) As Boolean
+        If (index >= 48 AndAlso index <= 57) OrElse index = 8 OrElse index = 13 Then
+            Return False
+        End If
+        Return True
+    End Function
 
 End Class
