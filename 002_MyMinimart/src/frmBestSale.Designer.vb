@@ -113,9 +113,9 @@ Partial Class frmBestSale
         '
         Me.Bprocess_report.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Bprocess_report.ForeColor = System.Drawing.Color.Black
-        Me.Bprocess_report.Location = New System.Drawing.Point(325, 63)
+        Me.Bprocess_report.Location = New System.Drawing.Point(325, 60)
         Me.Bprocess_report.Name = "Bprocess_report"
-        Me.Bprocess_report.Size = New System.Drawing.Size(65, 25)
+        Me.Bprocess_report.Size = New System.Drawing.Size(70, 30)
         Me.Bprocess_report.TabIndex = 5
         Me.Bprocess_report.Text = "ค้นหา"
         Me.Bprocess_report.UseVisualStyleBackColor = True
@@ -160,6 +160,7 @@ Partial Class frmBestSale
         Me.dgvbestsale.Name = "dgvbestsale"
         Me.dgvbestsale.ReadOnly = True
         Me.dgvbestsale.RowHeadersVisible = False
+        Me.dgvbestsale.RowTemplate.Height = 28
         Me.dgvbestsale.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvbestsale.Size = New System.Drawing.Size(760, 410)
         Me.dgvbestsale.TabIndex = 6

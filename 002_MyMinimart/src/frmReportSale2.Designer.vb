@@ -195,9 +195,9 @@ Partial Class frmReportSale2
         Me.Bcusmember.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Bcusmember.ForeColor = System.Drawing.Color.Black
         Me.Bcusmember.Image = My.Resources.Resources.search
-        Me.Bcusmember.Location = New System.Drawing.Point(804, 63)
+        Me.Bcusmember.Location = New System.Drawing.Point(804, 60)
         Me.Bcusmember.Name = "Bcusmember"
-        Me.Bcusmember.Size = New System.Drawing.Size(74, 25)
+        Me.Bcusmember.Size = New System.Drawing.Size(74, 30)
         Me.Bcusmember.TabIndex = 9
         Me.Bcusmember.Text = "รายชื่อ"
         Me.Bcusmember.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
@@ -207,9 +207,9 @@ Partial Class frmReportSale2
         '
         Me.Bprocess_report.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Bprocess_report.ForeColor = System.Drawing.Color.Black
-        Me.Bprocess_report.Location = New System.Drawing.Point(955, 63)
+        Me.Bprocess_report.Location = New System.Drawing.Point(950, 60)
         Me.Bprocess_report.Name = "Bprocess_report"
-        Me.Bprocess_report.Size = New System.Drawing.Size(65, 25)
+        Me.Bprocess_report.Size = New System.Drawing.Size(70, 30)
         Me.Bprocess_report.TabIndex = 10
         Me.Bprocess_report.Text = "ค้นหา"
         Me.Bprocess_report.UseVisualStyleBackColor = True
@@ -298,6 +298,7 @@ Partial Class frmReportSale2
         Me.dgvcusmember.Name = "dgvcusmember"
         Me.dgvcusmember.ReadOnly = True
         Me.dgvcusmember.RowHeadersVisible = False
+        Me.dgvcusmember.RowTemplate.Height = 28
         Me.dgvcusmember.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvcusmember.Size = New System.Drawing.Size(508, 234)
         Me.dgvcusmember.TabIndex = 15
@@ -357,6 +358,7 @@ Partial Class frmReportSale2
         Me.dgvreportsale.Name = "dgvreportsale"
         Me.dgvreportsale.ReadOnly = True
         Me.dgvreportsale.RowHeadersVisible = False
+        Me.dgvreportsale.RowTemplate.Height = 28
         Me.dgvreportsale.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvreportsale.Size = New System.Drawing.Size(1026, 368)
         Me.dgvreportsale.TabIndex = 17
@@ -601,9 +603,9 @@ Partial Class frmReportSale2
         Me.Bprint.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Bprint.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Bprint.ForeColor = System.Drawing.Color.Black
-        Me.Bprint.Location = New System.Drawing.Point(0, 552)
+        Me.Bprint.Location = New System.Drawing.Point(0, 548)
         Me.Bprint.Name = "Bprint"
-        Me.Bprint.Size = New System.Drawing.Size(175, 25)
+        Me.Bprint.Size = New System.Drawing.Size(175, 30)
         Me.Bprint.TabIndex = 37
         Me.Bprint.Text = "พิมพ์รายงานการขาย"
         Me.Bprint.UseVisualStyleBackColor = True

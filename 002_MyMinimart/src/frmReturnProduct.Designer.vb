@@ -94,9 +94,9 @@ Partial Class frmReturnProduct
         Me.Bsearch.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Bsearch.ForeColor = System.Drawing.Color.Black
         Me.Bsearch.Image = My.Resources.Resources.search
-        Me.Bsearch.Location = New System.Drawing.Point(215, 63)
+        Me.Bsearch.Location = New System.Drawing.Point(215, 60)
         Me.Bsearch.Name = "Bsearch"
-        Me.Bsearch.Size = New System.Drawing.Size(65, 25)
+        Me.Bsearch.Size = New System.Drawing.Size(75, 30)
         Me.Bsearch.TabIndex = 3
         Me.Bsearch.Text = "ค้นหา"
         Me.Bsearch.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
@@ -153,6 +153,7 @@ Partial Class frmReturnProduct
         Me.dgvsale.Name = "dgvsale"
         Me.dgvsale.ReadOnly = True
         Me.dgvsale.RowHeadersVisible = False
+        Me.dgvsale.RowTemplate.Height = 28
         Me.dgvsale.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvsale.Size = New System.Drawing.Size(900, 340)
         Me.dgvsale.TabIndex = 5
@@ -206,9 +207,9 @@ Partial Class frmReturnProduct
         Me.Breturn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Breturn.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Breturn.ForeColor = System.Drawing.Color.Black
-        Me.Breturn.Location = New System.Drawing.Point(735, 443)
+        Me.Breturn.Location = New System.Drawing.Point(735, 440)
         Me.Breturn.Name = "Breturn"
-        Me.Breturn.Size = New System.Drawing.Size(150, 25)
+        Me.Breturn.Size = New System.Drawing.Size(150, 30)
         Me.Breturn.TabIndex = 10
         Me.Breturn.Text = "รับคืนสินค้า"
         Me.Breturn.UseVisualStyleBackColor = True
