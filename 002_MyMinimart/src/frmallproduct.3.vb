@@ -354,7 +354,6 @@ Partial Public Class frmallproduct
                         .Columns(7).HeaderText = "ราคาซื้อ"
                         .Columns(7).DefaultCellStyle.Format = "#,##0.00"
                         .Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                        .Columns(7).Visible = (permit_cost = "1")
                     End With
                     lbl_pro_find.Text = "[" & dgvallproduct.RowCount & "]"
                 Else
