@@ -35,8 +35,8 @@ Public Class frmBill
             End
         End Try
         ' Starts with one row: number 1, quantity 1, and the unit price taken from
-        ' frmFix.Tcostcus.
-        dgvBill.Rows.Add("1", "", "1", frmFix.Tcostcus.Text.ToString, "")
+        ' frmFix.Tcost_cus.
+        dgvBill.Rows.Add("1", "", "1", frmFix.Tcost_cus.Text.ToString, "")
         Call cal_price()
         Me.Text = program_name & MTname
 
@@ -353,9 +353,9 @@ Public Class frmBill
                     End If
                     .DrawString("เลขที่", m_font10B, Brushes.Black, beginHigh + 580, beginLeft + 46)
                     .DrawString("วันที่", m_font10B, Brushes.Black, beginHigh + 586, beginLeft + 66)
-                    Dim comidWide As Single = .MeasureString(frmFix.Tcus_id.Text, m_font10).Width
+                    Dim comidWide As Single = .MeasureString(frmFix.Trun_id.Text, m_font10).Width
                     Dim comdateWide As Single = .MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth), m_font10).Width
-                    .DrawString(frmFix.Tcus_id.Text, m_font10, Brushes.Black, paperWidth - comidWide - beginRight, beginLeft + 46)
+                    .DrawString(frmFix.Trun_id.Text, m_font10, Brushes.Black, paperWidth - comidWide - beginRight, beginLeft + 46)
                     ' The th-TH culture formats the year in the Thai Buddhist era.
                     If Cnodate.Checked Then .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth), m_font10, Brushes.Black, paperWidth - comdateWide - beginRight, beginLeft + 66)
                     ' Centres the title between the two margins. Here m_top is used as the x
@@ -368,7 +368,7 @@ Public Class frmBill
                     wide7 = 240
                     wide8 = 280
                     high = 25
-                    .DrawString(" ชื่อลูกค้า : " & frmFix.Tname.Text, m_font10, Brushes.Black, beginRight, beginLeft + beginWide)
+                    .DrawString(" ชื่อลูกค้า : " & frmFix.Tcus.Text, m_font10, Brushes.Black, beginRight, beginLeft + beginWide)
                     .DrawString(" เบอร์ติดต่อ : " & frmFix.Ttel.Text, m_font10, Brushes.Black, beginRight + wide6 + wide7 + 20, beginLeft + beginWide)
                     beginLeft = beginLeft + high + beginWide
 

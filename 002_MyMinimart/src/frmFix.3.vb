@@ -31,7 +31,7 @@ Partial Public Class frmFix
                     ' show_id and the other helpers reuse the same Cmd and Dr on Conn.
                     Dr.Close()
                     Trun_id.Text = dt.Rows(0).Item("Trun_id").ToString
-                    dtp_receive.Text = dt.Rows(0).Item("dtp_receive").ToString
+                    dtp_receive.Value = CDate(dt.Rows(0).Item("dtp_receive"))
                     Tuser.Text = dt.Rows(0).Item("Tuser").ToString
                     Tcus.Text = dt.Rows(0).Item("Tcus").ToString
                     Taddress.Text = dt.Rows(0).Item("Taddress").ToString
@@ -108,10 +108,10 @@ Partial Public Class frmFix
                     Tlost.Text = dt.Rows(0).Item("Tlost").ToString
                     Tarai.Text = dt.Rows(0).Item("Tarai").ToString
                     Tmoney_rate.Text = dt.Rows(0).Item("Tmoney_rate").ToString
-                    dtp_give.Text = dt.Rows(0).Item("dtp_give").ToString
+                    dtp_give.Value = CDate(dt.Rows(0).Item("dtp_give"))
                     Tstatus.Text = dt.Rows(0).Item("Tstatus").ToString
                     Tassure.Text = dt.Rows(0).Item("Tassure").ToString
-                    dtp_assure.Text = dt.Rows(0).Item("dtp_assure").ToString
+                    dtp_assure.Value = CDate(dt.Rows(0).Item("dtp_assure"))
                     Tcost.Text = dt.Rows(0).Item("Tcost").ToString
                     Tcost_cus.Text = dt.Rows(0).Item("Tcost_cus").ToString
                     Tmoney.Text = dt.Rows(0).Item("Tmoney").ToString
@@ -165,6 +165,7 @@ Partial Public Class frmFix
                         Gclaim.Enabled = False
                     End If
                     show_pic()
+                    even_bttn(False)
                     TabControl1.SelectTab(0)
                 Else
                     ' The grid is unbound here as well as the message shown, so the list is empty
@@ -375,7 +376,7 @@ Partial Public Class frmFix
     End Sub
 
 
-    Private Sub Bpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bpro.Click
         ' Same one-panel-at-a-time rule as Bstatus_Click, applied to the product group panel.
         If (Pcus.Visible = True) Or (Pbrand.Visible = True) Or (Pdataman.Visible = True) Or (Pstatus.Visible = True) Then
             Pcus.Visible = False
@@ -468,7 +469,7 @@ Partial Public Class frmFix
 
     End Sub
 
-    Private Sub Bmanage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bmanage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bmanage.Click
 
         ' Same one-panel-at-a-time rule as Bstatus_Click, applied to the data manager panel.
         If (Pcus.Visible = True) Or (Pshowgroup.Visible = True) Or (Pbrand.Visible = True) Or (Pstatus.Visible = True) Then
@@ -549,7 +550,7 @@ Partial Public Class frmFix
         End If
     End Sub
 
-    Private Sub Bcus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bcus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bcus.Click
         ' Same one-panel-at-a-time rule as Bstatus_Click, applied to the customer panel.
         If (Pshowgroup.Visible = True) Or (Pbrand.Visible = True) Or (Pdataman.Visible = True) Or (Pstatus.Visible = True) Then
             Pshowgroup.Visible = False

@@ -257,12 +257,12 @@ Partial Public Class frmFix
         End With
     End Sub
 
-    Private Sub Tassure_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tassure_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tassure.KeyPress
         ' Handled takes the result of CheckDigitOnly, so the keystroke is dropped whenever that
         ' returns True.
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))
     End Sub
-    Private Sub Tassure_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tassure_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tassure.LostFocus
         Try
             ' An empty box is filled with 0, so the warranty ends on the pickup date.
             ' Convert.ToInt16 throws above 32767 or on non-numeric text. The empty Catch then
@@ -276,7 +276,7 @@ Partial Public Class frmFix
         End Try
 
     End Sub
-    Private Sub Tassure_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tassure_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tassure.TextChanged
         Try
             If Tassure.Text = "" Then
                 dtp_assure.Value = dtp_give.Value.AddDays(0)
@@ -300,42 +300,42 @@ Partial Public Class frmFix
         End Try
     End Sub
 
-    Private Sub Tcost_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tcost_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tcost.KeyPress
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))
     End Sub
 
-    Private Sub Tcost_cus_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tcost_cus_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tcost_cus.KeyPress
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))
     End Sub
 
-    Private Sub Tcost_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tcost_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcost.GotFocus
         ' The "0.00" placeholder is cleared on entry so typing replaces it, and the LostFocus
         ' handler restores it when the box is left empty.
         If Tcost.Text = "0.00" Then : Tcost.Text = ""
         End If
     End Sub
-    Private Sub Tcost_cus_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tcost_cus_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcost_cus.GotFocus
         If Tcost_cus.Text = "0.00" Then : Tcost_cus.Text = ""
         End If
     End Sub
-    Private Sub Tcost_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tcost_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcost.LostFocus
 
         If Tcost.Text = "" Then
             Tcost.Text = "0.00"
         End If
     End Sub
-    Private Sub Tcost_cus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tcost_cus_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcost_cus.LostFocus
 
         If Tcost_cus.Text = "" Then
             Tcost_cus.Text = "0.00"
         End If
     End Sub
 
-    Private Sub Tcost_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tcost_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcost.TextChanged
         cal_money()
     End Sub
 
-    Private Sub Tcost_cus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tcost_cus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcost_cus.TextChanged
         cal_money()
     End Sub
 

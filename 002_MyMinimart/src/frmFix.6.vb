@@ -38,7 +38,7 @@ Partial Public Class frmFix
     End Sub
 
     ' del claim product data
-    Private Sub BdelCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BdelCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BdelCpro.Click
         Call Check_ClaimPro_Inuse()
         ' The delete is offered only when no ticket uses this product in either device slot.
         If ClaimPro_Inuse = False Then
@@ -77,7 +77,7 @@ Partial Public Class frmFix
 
 
     ' edit claim product data
-    Private Sub BeditCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BeditCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BeditCpro.Click
         Flag_claim_pro = True
         BaddCpro.Enabled = False
         BdelCpro.Enabled = False
@@ -88,7 +88,7 @@ Partial Public Class frmFix
     End Sub
 
     ' cancle add,edit claim product
-    Private Sub BcancelCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BcancelCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BcancelCpro.Click
         Flag_claim_pro = False
         BaddCpro.Enabled = True
         BdelCpro.Enabled = True
@@ -98,6 +98,70 @@ Partial Public Class frmFix
         TaddCpro_id.Clear()
         TaddCpro_name.Clear()
 
+    End Sub
+
+    ' add claim product
+    Private Sub BaddCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BaddCpro.Click
+        Dim no_id As Integer
+        BaddCpro.Enabled = False
+        BdelCpro.Enabled = False
+        BeditCpro.Enabled = False
+        BsaveCpro.Enabled = True
+        TaddCpro_name.Enabled = True
+        TaddCpro_id.Clear()
+        TaddCpro_name.Clear()
+        TaddCpro_name.Focus()
+        With cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = conn
+            .CommandText = "SELECT MAX(claim_pro_id) FROM claimpro"
+            If IsDBNull(.ExecuteScalar) Then
+                no_id = 1
+                TaddCpro_id.Text = no_id.ToString("000")
+            Else
+                no_id = CInt(.ExecuteScalar) + 1
+                TaddCpro_id.Text = no_id.ToString("000")
+            End If
+        End With
+    End Sub
+
+    'save claim product
+    Private Sub BsaveCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BsaveCpro.Click
+        If TaddCpro_id.Text.Trim.Length > 0 And TaddCpro_name.Text.Trim.Length > 0 Then
+            Try
+                With cmd
+                    Tr = conn.BeginTransaction
+                    .CommandType = CommandType.Text
+                    If Flag_claim_pro = False Then
+                        .CommandText = "insert into claimpro(claim_pro_name,claim_pro_id)values(?,?)"
+                    Else
+                        .CommandText = "update claimpro set claim_pro_name=? where claim_pro_id=?"
+                    End If
+                    .Connection = conn
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@claim_pro_name", TaddCpro_name.Text.Trim)
+                    .Parameters.AddWithValue("@claim_pro_id", TaddCpro_id.Text.Trim)
+                    .Transaction = Tr
+                    .ExecuteNonQuery()
+                    Tr.Commit()
+                    Call show_claim_pro(TsearchCpro.Text.ToString)
+
+                    MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
+                End With
+            Catch ex As Exception
+                Tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
+            End Try
+        Else
+            MsgBox("คุณป้อนข้อมูลหลักไม่ครบ", MsgBoxStyle.Exclamation, "แจ้งข้อผิดพลาด")
+        End If
+        Flag_claim_pro = False
+        BaddCpro.Enabled = True
+        BdelCpro.Enabled = True
+        BeditCpro.Enabled = True
+        BsaveCpro.Enabled = False
+        TaddCpro_name.Enabled = False
     End Sub
 
     'show claim product
@@ -112,7 +176,7 @@ Partial Public Class frmFix
     End Sub
 
     ' print claim product
-    Private Sub dgvCpro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvCpro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCpro.CellDoubleClick
         If dgvCpro.RowCount > 0 Then
             ' BCdevice1_Click disables its own button, so a disabled BCdevice1 means the picker
             ' was opened for slot 1. Otherwise the row goes to slot 2.
@@ -131,7 +195,7 @@ Partial Public Class frmFix
     End Sub
 
     ' show claim product in textbox 
-    Private Sub dgvCpro_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvCpro_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvCpro.SelectionChanged
         ' When the grid has rows but no current row, CurrentRow is Nothing. The exception is
         ' ignored and the text boxes keep their old values.
         Try
@@ -149,14 +213,14 @@ Partial Public Class frmFix
     End Sub
 
     'cancle print claim product
-    Private Sub TexitCpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TexitCpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TexitCpro.Click
         Pclaim_pro.Visible = False
         BCdevice1.Enabled = True
         BCdevice2.Enabled = True
     End Sub
 
     'search name claim product 
-    Private Sub TsearchCpro_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TsearchCpro_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TsearchCpro.TextChanged
         Call show_claim_pro(TsearchCpro.Text.ToString)
 
     End Sub
@@ -167,6 +231,39 @@ Partial Public Class frmFix
         BCdevice1.Enabled = True
         BCdevice2.Enabled = False
         Call show_claim_pro(TsearchCpro.Text.ToString)
+    End Sub
+
+    ' show claim product
+    Sub show_claim_pro(ByVal keywordgroup As String)
+        Dim dt As DataTable
+        Try
+            With cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = conn
+                .CommandText = "Select * From claimpro where claim_pro_name Like ?"
+                .Parameters.AddWithValue("@keyword", "%" & keywordgroup & "%")
+                dr = .ExecuteReader
+                If dr.HasRows Then
+                    dt = New DataTable
+                    dt.Clear()
+                    dt.Load(dr)
+                    dr.Close()
+                    With dgvCpro
+                        .ColumnHeadersDefaultCellStyle.Font = New Font("Tahoma", 9.75, FontStyle.Regular)
+                        .DefaultCellStyle.Font = New Font("Tahoma", 9.75, FontStyle.Regular)
+                        .DataSource = dt
+                        .Columns(0).Width = 80
+                        .Columns(0).HeaderText = "รหัส"
+                        .Columns(1).HeaderText = "ชื่ออุปกรณ์ส่งเคลม"
+                    End With
+                Else
+                    dr.Close()
+                    dgvCpro.DataSource = Nothing
+                End If
+            End With
+        Catch ex As Exception
+        End Try
     End Sub
 
     ' show claim address
@@ -214,7 +311,7 @@ Partial Public Class frmFix
     End Sub
 
     ' add claim address
-    Private Sub BaddCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BaddCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BaddCadd.Click
         Dim no_id As Integer
         BaddCadd.Enabled = False
         BdelCadd.Enabled = False
@@ -275,7 +372,7 @@ Partial Public Class frmFix
     End Sub
 
     'del claim address
-    Private Sub BdelCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BdelCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BdelCadd.Click
         Call Check_ClaimAdd_Inuse()
         ' The delete is offered only when no ticket refers to this service centre.
         If ClaimAdd_Inuse = False Then
@@ -307,7 +404,7 @@ Partial Public Class frmFix
     End Sub
 
     ' edit claim address data
-    Private Sub BeditCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BeditCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BeditCadd.Click
         Flag_claim_address = True
         BaddCadd.Enabled = False
         BdelCadd.Enabled = False
@@ -317,7 +414,7 @@ Partial Public Class frmFix
     End Sub
 
     'save claim address
-    Private Sub BsaveCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BsaveCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BsaveCadd.Click
         ' Both the id and the name must be non-blank after trimming. Otherwise nothing is written.
         If TaddCadd_id.Text.Trim.Length > 0 And TaddCadd_name.Text.Trim.Length > 0 Then
             Try
@@ -372,7 +469,7 @@ Partial Public Class frmFix
     End Sub
 
     ' cancle add,edit claim address
-    Private Sub BcancelCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BcancelCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BcancelCadd.Click
         Flag_claim_address = False
         BaddCadd.Enabled = True
         BdelCadd.Enabled = True
@@ -385,19 +482,19 @@ Partial Public Class frmFix
     End Sub
 
     ' cancle print claim address form
-    Private Sub TexitCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TexitCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TexitCadd.Click
         Pclaim_add.Visible = False
         BCto1.Enabled = True
         BCto2.Enabled = True
     End Sub
 
     'Search name claim address
-    Private Sub TsearchCadd_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TsearchCadd_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TsearchCadd.TextChanged
         Call show_claim_add(TsearchCadd.Text.ToString)
     End Sub
 
     ' print claim address from datagrid
-    Private Sub dgvCadd_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvCadd_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCadd.CellDoubleClick
         If dgvCadd.RowCount > 0 Then
             ' Same rule for service centres: a disabled BCto1 means destination slot 1 opened the
             ' picker.
@@ -415,7 +512,7 @@ Partial Public Class frmFix
     End Sub
 
     ' show claim address in textbox
-    Private Sub dgvCadd_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvCadd_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvCadd.SelectionChanged
         Try
             With dgvCadd
                 If .RowCount > 0 Then
@@ -445,7 +542,7 @@ Partial Public Class frmFix
     End Sub
 
     'clear print claim product 1
-    Private Sub BclearCadd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BclearCadd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclearCadd1.Click
         TCpro_id1.Clear()
         TCpro_name1.Clear()
         TCadd_id1.Clear()
@@ -456,7 +553,7 @@ Partial Public Class frmFix
     End Sub
 
     ' clear from print claim product
-    Private Sub BclearCadd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BclearCadd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclearCadd2.Click
         TCpro_id2.Clear()
         TCpro_name2.Clear()
         TCadd_id2.Clear()
@@ -600,7 +697,7 @@ Partial Public Class frmFix
 
 
     'select billform id
-    Private Sub Cfix_manual_NO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cfix_manual_NO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cfix_manual_NO.CheckedChanged
         If Cfix_manual_NO.CheckState = CheckState.Checked Then
             Trun_id.Enabled = True
             Trun_id.ReadOnly = False
@@ -666,7 +763,7 @@ Partial Public Class frmFix
     End Sub
 
     ' search receive id
-    Private Sub Trun_id_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Trun_id_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Trun_id.LostFocus
         If Cfix_manual_NO.CheckState = CheckState.Checked Then
             ' A manual number must have at least 6 characters so it can never collide with the
             ' 5-digit automatic numbers that Auto_runID counts.

@@ -238,8 +238,8 @@ Partial Public Class frmFix
     ''' that leaves Conn open, or leaves Cmd pointing at a different query, changes what the next
     ''' handler starts from.
     ''' </summary>
-    Dim Conn As OleDbConnection
-    Dim Cmd As OleDbCommand
+    Dim Conn As New OleDbConnection
+    Dim Cmd As New OleDbCommand
     Dim da As OleDbDataAdapter
     Dim ds As DataSet
     Dim dt As DataTable
@@ -268,11 +268,6 @@ Partial Public Class frmFix
     Dim Flag_claim_pro As Boolean
     Dim Flag_claim_address As Boolean
 
-    ''' <summary>
-    ''' Both cultures start as Nothing. Passing a null IFormatProvider to date formatting or parsing
-    ''' falls back to the current thread culture, so the two only give different results once they
-    ''' have been assigned.
-    ''' </summary>
-    Dim dten As System.Globalization.CultureInfo
-    Dim dtth As System.Globalization.CultureInfo
+    Dim dten As New System.Globalization.CultureInfo("en-US")
+    Dim dtth As New System.Globalization.CultureInfo("th-TH")
 End Class

@@ -45,6 +45,10 @@ Public Class frmMenu
         End Try
     End Sub
 
+    Private Sub Bfix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bfix.Click
+        frmFix.Show()
+    End Sub
+
     Private Sub Bdatashop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bdatashop.Click
         Dim frm As New frmDatashop
         frm.ShowDialog()
