@@ -482,6 +482,8 @@ Public Class frmBill
     Private Sub CMSbill_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMSbill_del.Click
         Try
             If dgvBill.RowCount > 0 Then dgvBill.Rows.RemoveAt(dgvBill.CurrentRow.Index)
+            Ttotal.Text = "0.00" : Baht = ThaiBaht(0)
+            Call cal_price()
         Catch ex As Exception
 
         End Try

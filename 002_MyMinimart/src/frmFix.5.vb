@@ -5,7 +5,7 @@ Imports System.Globalization
 Partial Public Class frmFix
     Inherits System.Windows.Forms.Form
 
-    Private Sub PrnDoc2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrnDoc2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc2.PrintPage
         Dim x, xsum, xsum0, xleft, Y, stpage As Single
         Dim FtDefault, FtDefaultU, FtDefaultT, Ftb, Ftuh, Ftu, Fth, Ftub, Ftt, Ftotal As Font
         Dim weightFont As SizeF
@@ -350,7 +350,7 @@ Partial Public Class frmFix
             Tmoney.Text = sss.ToString("#,##0.00")
     End Sub
 
-    Private Sub PrnPreviewBill_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PrnPreviewBill_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrnPreviewBill.Load
         ' prb is pointed at the form's PrnPreviewBill, so the window state and the 100% zoom apply
         ' to that dialog rather than to the new instance.
         Dim prb As New System.Windows.Forms.PrintPreviewDialog : prb = PrnPreviewBill

@@ -779,28 +779,32 @@ Partial Public Class frmFix
     End Sub
 
     'show file Pic
-    Private Sub PicCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicCapture.Click
         ' The current ticket number is copied to Tcus_id_pic before the path is built from it.
         Tcus_id_pic = Trun_id.Text.ToString
 
         ' pro_client False means pictures live under the program's own folder. True means they
         ' live under PicPath. The file name is always the ticket number plus .jpg.
-        If pro_client = False Then
-            ' If the file is missing, the click does nothing. An existing file opens in whatever
-            ' program Windows associates with .jpg.
-            If IO.File.Exists(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
-                Process.Start(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg")
+        Try
+            If pro_client = False Then
+                ' If the file is missing, the click does nothing. An existing file opens in whatever
+                ' program Windows associates with .jpg.
+                If IO.File.Exists(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
+                    Process.Start(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg")
+                End If
+            Else
+                If IO.File.Exists(PicPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
+                    Process.Start(PicPath & "\Picture\" & Tcus_id_pic & ".jpg")
+                End If
             End If
-        Else
-            If IO.File.Exists(PicPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
-                Process.Start(PicPath & "\Picture\" & Tcus_id_pic & ".jpg")
-            End If
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
+        End Try
 
     End Sub
 
     'save pic capture
-    Private Sub Btakepicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Btakepicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btakepicture.Click
         ' Tcus_id_pic is set before frmSavePic opens.
         Tcus_id_pic = Trun_id.Text.ToString
         frmSavePic.Show()
@@ -808,12 +812,12 @@ Partial Public Class frmFix
 
     'Show pic
     Sub show_pic()
-        ' PicCapture.Load throws on a file it cannot read as an image. This is reported instead of
+        ' Image.FromStream throws on a file it cannot read as an image. This is reported instead of
         ' crashing the form.
         Try
             If pro_client = False Then
                 If IO.File.Exists(Application.StartupPath & "\Picture\" & Trun_id.Text.ToString & ".jpg") = True Then
-                    PicCapture.Load(Application.StartupPath & "\Picture\" & Trun_id.Text.ToString & ".jpg")
+                    PicCapture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\Picture\" & Trun_id.Text.ToString & ".jpg")))
                 Else
                     ' Tickets without a photo show the placeholder image from the resources.
                     PicCapture.Image = My.Resources.pic
@@ -821,7 +825,7 @@ Partial Public Class frmFix
             Else
 
                 If IO.File.Exists(PicPath & "\Picture\" & Trun_id.Text.ToString & ".jpg") = True Then
-                    PicCapture.Load(PicPath & "\Picture\" & Trun_id.Text.ToString & ".jpg")
+                    PicCapture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(PicPath & "\Picture\" & Trun_id.Text.ToString & ".jpg")))
                 Else
                     PicCapture.Image = My.Resources.pic
                 End If
@@ -839,7 +843,7 @@ Partial Public Class frmFix
     End Sub
 
     ' print bill
-    Private Sub Bfix_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bfix_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bfix_print.Click
         Try
             Dim dt As New dsquasato
             ' An empty grid prints nothing.

@@ -18,6 +18,7 @@ Partial Public Class frmFix
         Me.Text = program_name & MTname
         frmNoEdit()
         even_bttn(False)
+        lock_remark(True)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -38,7 +38,9 @@ Public Class frmSavePic
         End If
         Try
             IO.Directory.CreateDirectory(folder)
-            PicShow.Image.Save(folder & "\" & Tcus_id_pic & ".jpg", ImageFormat.Jpeg)
+            Using fs As New IO.FileStream(folder & "\" & Tcus_id_pic & ".jpg", IO.FileMode.Create)
+                PicShow.Image.Save(fs, ImageFormat.Jpeg)
+            End Using
             frmFix.show_pic()
             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
             Me.Close()
