@@ -22,7 +22,7 @@ Partial Public Class frmMain
         Dim line_movex As Single = 0 : Dim count_page As Single = 0 : Dim count_row As Integer
         ' PaperSize.Width is in hundredths of an inch, the same unit the page is drawn in by
         ' default.
-        Dim row_h As Integer = 23 : Dim row_scroll As Integer = 29 : Dim line_w As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
+        Dim row_h As Integer = 23 : Dim row_scroll As Integer = 29 : Dim line_w As Integer = PrnDoc_Vat_And_Bill.DefaultPageSettings.PaperSize.Width
 
         font9 = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
         font8 = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
@@ -97,7 +97,7 @@ Partial Public Class frmMain
             ' With a logo, the shop details shift right by logo_wide, and the image is drawn at
             ' its own size.
             If System.IO.File.Exists(Application.StartupPath + "\logo.JPG") Then
-                graphic.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath + "\logo.JPG"), New Point(CInt(line_x), CInt(line_y + 45))) 'ใส่รูป
+                graphic.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(CInt(line_x), CInt(line_y + 45))) 'ใส่รูป
                 graphic.DrawString(Bsh_name, font_c, Brushes.Black, line_x + logo_wide, line_y + 35)
                 graphic.DrawString(Bsh_address, font10, Brushes.Black, line_x + logo_wide, line_y + 60)
                 graphic.DrawString("โทรศัพท์", font10, Brushes.Black, line_x + logo_wide, line_y + 85)

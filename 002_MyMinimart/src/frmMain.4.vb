@@ -21,10 +21,6 @@ Partial Public Class frmMain
             Exit Sub
         End If
         Try
-            ' Rvatin is forced on every time a receipt is printed, before any printer dialog is
-            ' shown.
-            Rvatin.Checked = True
-
             ' Flagdgvsale picks which grid supplies the item lines. The same flag decides which
             ' grid PrnDoc_PrintPage reads, so the row count checked here matches the rows that get
             ' drawn.
@@ -287,7 +283,7 @@ Partial Public Class frmMain
                     ' The logo is drawn at its own pixel size. The shop text is moved right by
                     ' logo_wide, so logo_wide has to cover the image width or the text overlaps
                     ' it.
-                    .DrawImage(Image.FromFile(Application.StartupPath & "\logo.JPG"), New Point(x_current, y_current + 25))
+                    .DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(x_current, y_current + 25))
                     .DrawString(Bsh_name, pFont10b, Brushes.Black, x_current + logo_wide, y_current + 15)
                     .DrawString(Bsh_address, pFont10, Brushes.Black, x_current + logo_wide, y_current + 40)
                     .DrawString("โทรศัพท์", pFont10, Brushes.Black, x_current + logo_wide, y_current + 65)

@@ -21,7 +21,7 @@ Partial Public Class frmMain
         ' starts at 235 + 667 = 902.
         Dim line_count As Integer = 23
         Dim line_space As Integer = 29
-        Dim W_Page As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
+        Dim W_Page As Integer = PrnDoc2.DefaultPageSettings.PaperSize.Width
         Dim W_Column1 As Integer
         Dim W_Column2 As Integer
         Dim W_Column3 As Integer
@@ -113,7 +113,7 @@ Partial Public Class frmMain
                 ' logo_wide. The text only clears the image if logo_wide is at least the image
                 ' width.
                 If System.IO.File.Exists(Application.StartupPath & "\" & "logo.JPG") Then
-                    .DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\" & "logo.JPG"), New Point(Left_X, Pos_Y + 45))
+                    .DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(Left_X, Pos_Y + 45))
                     .DrawString(Bsh_name, Font_12B, Brushes.Black, Left_X + logo_wide, Pos_Y + 35)
                     .DrawString(Bsh_address, Font_12, Brushes.Black, Left_X + logo_wide, Pos_Y + 60)
                     .DrawString("โทรศัพท์", Font_12, Brushes.Black, Left_X + logo_wide, Pos_Y + 85)

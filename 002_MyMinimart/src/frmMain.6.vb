@@ -202,10 +202,10 @@ Partial Public Class frmMain
                     ' A non-numeric VAT rate makes CDbl throw. The empty Catch then leaves the VAT
                     ' boxes, the total and the Thai words as they were.
                     vat_pro = CDbl(Tvat.Text)
-                    ' With VAT included, the VAT is taken out of the gross, always dividing by
-                    ' 107. At rate 7, a 107.00 sale gives 107 * 7 / 107 = 7.00 VAT and 100.00
+                    ' With VAT included, the VAT is taken out of the gross, dividing by 100 plus
+                    ' the rate. At rate 7, a 107.00 sale gives 107 * 7 / 107 = 7.00 VAT and 100.00
                     ' before VAT.
-                    vat_value = sum_total * vat_pro / 107
+                    vat_value = sum_total * vat_pro / (100 + vat_pro)
                     total_nova = sum_total - vat_value
                     Tsum_Novat.Text = total_nova.ToString("#,##0.00")
                     Tvat_value.Text = vat_value.ToString("#,##0.00")
@@ -247,7 +247,7 @@ Partial Public Class frmMain
         If Rvatin.Checked = True Then
             ' Same rule as listsaletransaction, but the figures come from the textbox strings and
             ' are converted implicitly. Ttotal keeps the stored sum text as it stands.
-            vat_value = Tsum_sale.Text * Tvat.Text / 107
+            vat_value = Tsum_sale.Text * Tvat.Text / (100 + Tvat.Text)
             total_nova = Tsum_sale.Text - vat_value
             Tsum_Novat.Text = total_nova.ToString("#,##0.00")
             Tvat_value.Text = vat_value.ToString("#,##0.00")

@@ -41,7 +41,7 @@ Partial Public Class frmMain
         chardead = 29 'ความสูงต่อบรรทัด
         ' Page coordinates are in hundredths of an inch, the unit of PaperSize.Width. The table's
         ' 40 + 740 = 780 fits within an A4 width of 827.
-        Dim width As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
+        Dim width As Integer = PrnDoc3.DefaultPageSettings.PaperSize.Width
         pfta1 = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
         PFt = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
         PFt2 = New Font("AngsanaUPC", 13, FontStyle.Regular, GraphicsUnit.Point)
@@ -152,7 +152,7 @@ Partial Public Class frmMain
                 ' The logo is drawn at its own size. The shop text beside it is shifted right by
                 ' logo_wide, so logo_wide must be at least the image's drawn width for the two to
                 ' clear.
-                g.DrawImage(Image.FromFile(Application.StartupPath & "\" & "logo.JPG"), New Point(nowx, nowy + 45))
+                g.DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(nowx, nowy + 45))
                 g.DrawString(Bsh_name, PFt5, Brushes.Black, nowx + logo_wide, nowy + 35)
                 g.DrawString(Bsh_address, PFt4, Brushes.Black, nowx + logo_wide, nowy + 60)
                 g.DrawString("โทรศัพท์", PFt4, Brushes.Black, nowx + logo_wide, nowy + 85)
@@ -330,8 +330,6 @@ Partial Public Class frmMain
             Exit Sub
         End If
         Dim result3 As MsgBoxResult
-        ' Rvatin is switched on before every delivery-note print.
-        Rvatin.Checked = True
 
         Try
             If Flagdgvsale = True Then

@@ -151,7 +151,7 @@ Partial Public Class frmMain
         ' With a logo present, the shop text shifts right by logo_wide. The logo is drawn at its
         ' own size from y 75.
         If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
-            PrintWriter.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logo.JPG"), New Point(PBoldx, Poy + 45))
+            PrintWriter.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(PBoldx, Poy + 45))
             PrintWriter.DrawString(Bsh_name, Pfont16b, Brushes.Black, PBoldx + logo_wide, (Poy + 35)) 'ชื่อร้าน
             PrintWriter.DrawString(Bsh_address, Pfont18b, Brushes.Black, PBoldx + logo_wide, (Poy + 60)) 'ที่ตั้ง
             PrintWriter.DrawString("โทรศัพท์", Pfont18b, Brushes.Black, PBoldx + logo_wide, (Poy + 85)) 'เบอร์โทร

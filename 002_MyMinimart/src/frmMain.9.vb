@@ -26,9 +26,8 @@ Partial Public Class frmMain
             fetch_col = 25
             row_height = 29
 
-            ' The width comes from PrnDoc's page settings, not from the document being printed. In
-            ' printer units of 1/100 inch, A4 gives 827.
-            Dim page_width As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
+            ' In printer units of 1/100 inch, A4 gives 827.
+            Dim page_width As Integer = PrnDoc_full.DefaultPageSettings.PaperSize.Width
             Dim f12 As System.Drawing.Font = New System.Drawing.Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
             Dim f13 As System.Drawing.Font = New System.Drawing.Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
             Dim f13b As System.Drawing.Font = New System.Drawing.Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
@@ -113,7 +112,7 @@ Partial Public Class frmMain
                 ' When the logo file exists, every shop header line is shifted right by logo_wide
                 ' so it clears the image.
                 If (System.IO.File.Exists(Application.StartupPath & "\logo.JPG") = True) Then
-                    .DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logo.JPG"), New System.Drawing.Point(x1, y1 + 25))
+                    .DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New System.Drawing.Point(x1, y1 + 25))
                     .DrawString(Bsh_name, f14b, Brushes.Black, x1 + logo_wide, y1 + 15)
                     .DrawString(Bsh_address, f14, Brushes.Black, x1 + logo_wide, y1 + 40)
                     .DrawString("โทรศัพท์", f14, Brushes.Black, x1 + logo_wide, y1 + 65)

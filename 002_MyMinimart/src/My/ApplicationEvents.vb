@@ -25,8 +25,8 @@ Namespace My
             PicPath = Path.GetDirectoryName(db_path)
             pro_client = False
             If File.Exists(startup & "\logo.JPG") Then
-                Using logo As Image = Image.FromFile(startup & "\logo.JPG")
-                    logo_wide = CInt(logo.Width / logo.HorizontalResolution * 100) + 10
+                Using logo As Image = Image.FromFile(Path.Combine(startup, "logo.JPG"))
+                    logo_wide = CInt(logo.Width / If(logo.HorizontalResolution > 0, logo.HorizontalResolution, 96) * 100) + 10
                 End Using
             End If
             Dim Conn As New OleDbConnection
