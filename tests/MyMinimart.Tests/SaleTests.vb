@@ -4,7 +4,7 @@ Imports System.Reflection
 Public Class SaleTests
 
     ' Two groups, three products, two customers besides the walk-in 00000; the sales screen open.
-    Private Shared Function OpenSales() As frmMain
+    Friend Shared Function OpenSales() As frmMain
         Ui.Fresh()
         Ui.Sql("INSERT INTO groupproduct VALUES ('001','เครื่องดื่ม'),('002','ขนม')")
         Ui.Sql("INSERT INTO product VALUES ('2024-01-05 00:00:00','8850001','001','น้ำดื่ม',20,'ขวด',10,6)," &
@@ -40,12 +40,12 @@ Public Class SaleTests
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ch)})
     End Sub
 
-    Private Shared Sub DoubleClick(ByVal g As DataGridView, ByVal row As Integer)
+    Friend Shared Sub DoubleClick(ByVal g As DataGridView, ByVal row As Integer)
         g.CurrentCell = g.Rows(row).Cells(0)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
     End Sub
 
-    Private Shared Sub Scan(ByVal m As frmMain, ByVal code As String)
+    Friend Shared Sub Scan(ByVal m As frmMain, ByVal code As String)
         m.Tbarcode.Text = code
         Key(m.Tbarcode, ChrW(13))
     End Sub
