@@ -62,6 +62,7 @@ Public Module Ui
     End Sub
 
     Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
+        seen.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
