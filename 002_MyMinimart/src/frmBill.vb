@@ -330,7 +330,7 @@ Public Class frmBill
                     End If
                     If pro_client = False Then
                         If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
-                            .DrawImage(Image.FromFile(Application.StartupPath & "\logo.JPG"), New Point(beginRight, beginLeft + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
+                            .DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(beginRight, beginLeft + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
                             .DrawString(MTname, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 30)
                             .DrawString(MTaddress, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 48)
                             .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 66)
@@ -341,7 +341,7 @@ Public Class frmBill
                         End If
                     Else
                         If System.IO.File.Exists(PicPath & "\logo.JPG") Then
-                            .DrawImage(Image.FromFile(PicPath & "\logo.JPG"), New Point(beginRight, beginLeft + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
+                            .DrawImage(Image.FromFile(IO.Path.Combine(PicPath, "logo.JPG")), New Point(beginRight, beginLeft + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
                             .DrawString(MTname, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 30)
                             .DrawString(MTaddress, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 48)
                             .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 66)

@@ -81,7 +81,7 @@ Partial Public Class frmFix
                 ' When logo.JPG exists beside the program, it is drawn 45 below Y and every header
                 ' line moves right by logo_wide. Otherwise the header starts at xleft.
                 If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
-                    .DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logo.JPG"), New System.Drawing.Point(CInt(x), CInt(Y + 45)))
+                    .DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New System.Drawing.Point(CInt(x), CInt(Y + 45)))
                     .DrawString(Bsh_name, Ftb, Brushes.Black, x + logo_wide, Y + 35)
                     .DrawString(Bsh_address, FtDefaultT, Brushes.Black, x + logo_wide, Y + 35 + 25)
                     .DrawString("โทรศัพท์", FtDefaultT, Brushes.Black, x + logo_wide, Y + 35 + 25 + 25)

@@ -90,7 +90,7 @@ Partial Public Class frmFix
                 .DrawString("ใบรับซ่อม", Ftt, Brushes.Black, xleft + (Wpage - (xleft * 2)) / 2 - .MeasureString("ใบรับซ่อม", Ftt).Width / 2, Y + 30)
                 x = xleft
                 If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
-                    .DrawImage(System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\logo.JPG"))), New System.Drawing.Point(CInt(x), CInt(Y + 75)))
+                    .DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New System.Drawing.Point(CInt(x), CInt(Y + 75)))
                     x = xleft + logo_wide
                 End If
                 .DrawString(Bsh_name, Ftb, Brushes.Black, x, Y + 65)

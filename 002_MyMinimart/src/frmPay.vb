@@ -616,7 +616,7 @@ Public Class frmPay
                 ' With logo.JPG beside the executable, the shop text shifts right by logo_wide.
                 ' Otherwise it starts at the margin.
                 If IO.File.Exists(Application.StartupPath + "\logo.JPG") = True Then
-                    .DrawImage(Image.FromFile(Application.StartupPath + "\logo.JPG"), New Point(logo_left, logo_top + 25))
+                    .DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(logo_left, logo_top + 25))
 
                     .DrawString(Bsh_name, strFontBoldTitle, Brushes.Black, logo_left + logo_wide, logo_top + 15)
                     .DrawString(Bsh_address, strFontNomallTitle, Brushes.Black, logo_left + logo_wide, logo_top + 40)
