@@ -334,7 +334,7 @@ Partial Public Class frmallproduct
     ''' inserts a copy under a new code, and the 7-character rule applies because CautoNO is
     ''' unchecked.
     ''' </summary>
-    Private Sub Bpro_copy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Bpro_copy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bpro_copy.Click
         Flagpro = False
         Bpro_copy.Enabled = True
         bttn_add_pro.Enabled = True
@@ -464,7 +464,7 @@ Partial Public Class frmallproduct
     End Sub
 
 
-    Private Sub dgvgrppro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvgrppro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvgrppro.CellDoubleClick
         Dim strgrop_id As String
         Dim strgrop_name As String
         If dgvgrppro.RowCount > 0 Then
@@ -527,11 +527,11 @@ Partial Public Class frmallproduct
         End Try
     End Sub
 
-    Private Sub Tsearchgrp_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Tsearchgrp_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tsearchgrp.KeyUp
         Call showgroupproduct(Tsearchgrp.Text.ToString())
     End Sub
 
-    Private Sub bttnexit_grp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bttnexit_grp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bttnexit_grp.Click
         Pshowgroup.Visible = False
     End Sub
 

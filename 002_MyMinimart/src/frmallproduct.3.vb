@@ -133,11 +133,11 @@ Partial Public Class frmallproduct
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         sslbltime1.Text = Now.ToLongTimeString
     End Sub
 
-    Private Sub CautoNO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CautoNO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CautoNO.CheckedChanged
         If CautoNO.CheckState = CheckState.Checked Then
             Auto_pro_code()
             ' Auto_code is read only after Auto_pro_code() has run.
@@ -262,7 +262,7 @@ Partial Public Class frmallproduct
 
     End Sub
 
-    Private Sub Bprint_Product_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Bprint_Product_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bprint_Product.Click
         Try
 
             Dim rptProd As rptProduct
@@ -321,16 +321,30 @@ Partial Public Class frmallproduct
         End Try
     End Sub
 
-    Sub allproduct()
+    Sub allproduct(Optional ByVal search As Boolean = False)
         Try
             With Cmd
                 .CommandType = CommandType.Text
                 .Parameters.Clear()
                 .Connection = Conn
+                Dim strWhere As String = ""
+                If search Then
+                    If Rcode.Checked = True Then
+                        strWhere = "AND (p.pro_code Like ? OR p.pro_name Like ?) "
+                        .Parameters.AddWithValue("@pro_code", "%" & Tcode1.Text.Trim & "%")
+                        .Parameters.AddWithValue("@pro_name", "%" & Tcode1.Text.Trim & "%")
+                    ElseIf Rgrp.Checked = True Then
+                        strWhere = "AND p.grp_id=? "
+                        .Parameters.AddWithValue("@grp_id", Tgrp_id_pro_search.Text)
+                    ElseIf Rqty_src.Checked = True Then
+                        strWhere = "AND p.pro_qty " & Ccomp.Text & " ? "
+                        .Parameters.AddWithValue("@pro_qty", Tqty_src.Text.Trim)
+                    End If
+                End If
                 .CommandText = "Select " & _
                 "p.pro_date,p.pro_code,g.grp_name,p.pro_name,p.pro_qty,p.pro_type,p.pro_price_sale,p.pro_price_cost " & _
                 "From product p,groupproduct g " & _
-                "where p.grp_id=g.grp_id " & _
+                "where p.grp_id=g.grp_id " & strWhere & _
                 "order by p.grp_id,p.pro_code"
                 Dr = .ExecuteReader
                 If Dr.HasRows Then
@@ -420,6 +434,77 @@ Partial Public Class frmallproduct
                 no_pro = CLng(Val(.ExecuteScalar)) + 1
             End If
             Auto_code = no_pro.ToString("0000000")
+        End With
+    End Sub
+
+    Private Sub frmallproduct_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        With Conn
+            If .State = ConnectionState.Open Then .Close()
+            .ConnectionString = strconn
+            .Open()
+        End With
+        sslbldate1.Text = Now.Date.ToString("d MMMM yyyy", dtth)
+        sslbluser1.Text = login_name
+        Me.Text = program_name
+        Ccomp.SelectedIndex = 0
+        allproduct()
+    End Sub
+
+    Private Sub frmallproduct_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' frmMain sets add_from_sale for a barcode it does not know, then shows this form, which it
+        ' may have hidden before.
+        If Me.Visible And add_from_sale Then
+            add_from_sale = False
+            TS_main_pro_Click(TS_main_pro, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub frmallproduct_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conn.Close()
+        frmMain.Show()
+    End Sub
+
+    Private Sub Bprocess_report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bprocess_report.Click
+        allproduct(True)
+    End Sub
+
+    Private Sub Tcode1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tcode1.KeyPress
+        If e.KeyChar = Chr(13) Then
+            allproduct(True)
+        End If
+    End Sub
+
+    Private Sub Rgrp_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rgrp.CheckedChanged
+        Bselect_grp.Enabled = Rgrp.Checked
+    End Sub
+
+    Private Sub bttnexitgrp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnexitgrp.Click
+        pproductgroup.Visible = False
+    End Sub
+
+    Private Sub grp_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grp_add.Click
+        Flaggroup = False
+        grp_add.Enabled = False
+        grp_del.Enabled = False
+        grp_edit.Enabled = False
+        grp_save.Enabled = True
+        Tgrp_name.Enabled = True
+        Tgrp_name.Clear()
+        Tgrp_id.Clear()
+        Tgrp_name.Focus()
+
+        Dim obj As Object
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = Conn
+            .CommandText = "SELECT MAX(grp_id) FROM groupproduct"
+            obj = .ExecuteScalar()
+            If IsDBNull(obj) Then
+                Tgrp_id.Text = "001"
+            Else
+                Tgrp_id.Text = (CInt(obj) + 1).ToString("000")
+            End If
         End With
     End Sub
 
