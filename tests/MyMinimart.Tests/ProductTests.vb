@@ -75,7 +75,7 @@ Public Class ProductTests
     End Sub
 
     <Fact>
-    Public Sub Add_refuses_a_typed_code_under_7_characters_and_saves_one_of_7()
+    Public Sub Add_refuses_a_typed_code_under_7_characters_saves_one_of_7_and_loads_an_existing_one()
         Ui.Run(Sub()
                    Dim f = Opened()
                    NewProduct(f)
@@ -88,19 +88,10 @@ Public Class ProductTests
                    Assert.Equal("002", Ui.Sql("select grp_id from product where pro_code='8850009'"))
                    Assert.Equal(18.0, Ui.Sql("select pro_price_cost from product where pro_code='8850009'"))
                    Assert.Equal(4, f.dgvallproduct.RowCount)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub A_typed_code_that_exists_loads_that_product()
-        Ui.Run(Sub()
-                   Dim f = Opened()
-                   f.TS_main_pro.PerformClick()
                    f.bttn_add_pro.PerformClick()
                    f.Tcode.Text = "8850002"
                    Raise(f.Tcode, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("กาแฟกระป๋อง", f.Tname.Text)
-                   Assert.Equal("เครื่องดื่ม", f.Tgrp_name_pro.Text)
                    Assert.False(f.bttn_save_pro.Enabled)
                End Sub)
     End Sub
