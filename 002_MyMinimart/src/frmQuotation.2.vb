@@ -3,7 +3,8 @@ Imports System.Globalization
 Partial Public Class frmQuotation
     Inherits System.Windows.Forms.Form
 
-    Dim dten As CultureInfo
+    Dim dten As New CultureInfo("en-US")
+    Dim dtth As New CultureInfo("th-TH")
 
     Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
@@ -21,7 +22,7 @@ Partial Public Class frmQuotation
     ''' Draws the whole quotation on one page from the current form fields and grid rows. Positions
     ''' are in the page's hundredths-of-an-inch units.
     ''' </summary>
-    Private Sub PrnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
         'ขนาดเพจ
         Dim pagesize As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
 
@@ -167,7 +168,7 @@ Partial Public Class frmQuotation
         Dim rectTotal_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
 
         Dim rectText_vat As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 1)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
-        Dim rectvat_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectvat_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 1)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
 
         Dim rectText_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
         Dim rectGrand_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
@@ -304,7 +305,7 @@ Partial Public Class frmQuotation
         Pquot_src.Visible = False
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' ToLongTimeString follows the current culture's time format.
         sslbltime1.Text = Now.ToLongTimeString
     End Sub
@@ -312,7 +313,7 @@ Partial Public Class frmQuotation
     ''' PrintPreViewFrm ends up pointing at PrnPreview itself, so the maximised window and 100% zoom
     ''' apply to that dialog.
     ''' </summary>
-    Private Sub PrnPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrnPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreview.Load
         Dim PrintPreViewFrm As New PrintPreviewDialog
         PrintPreViewFrm = PrnPreview
         PrintPreViewFrm.WindowState = FormWindowState.Maximized
@@ -320,7 +321,7 @@ Partial Public Class frmQuotation
     End Sub
 #End Region
 
-    Private Sub Bsearchquot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bsearchquot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bsearchquot.Click
         showquot()
     End Sub
     Sub showquot()
@@ -376,30 +377,30 @@ Partial Public Class frmQuotation
             End If
         End With
     End Sub
-    Private Sub dgvquot_src_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvquot_src_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvquot_src.CellContentClick
 
     End Sub
-    Private Sub dgvquot_src_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvquot_src_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvquot_src.CellDoubleClick
         showdata()
         showdatalist()
         even_bttn_search()
         Pquot_src.Visible = False
     End Sub
-    Private Sub Bclose_quot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bclose_quot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bclose_quot.Click
         Pquot_src.Visible = False
     End Sub
 
-    Private Sub Tquot_src_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tquot_src_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tquot_src.KeyPress
         ' Chr(13) is the Enter key, so pressing Enter in the box runs the same search as the
         ' button.
         If e.KeyChar = Chr(13) Then showquot()
     End Sub
 
-    Private Sub RVat_in_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RVat_in_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RVat_in.CheckedChanged
         quotation_price()
     End Sub
 
-    Private Sub RVat_out_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RVat_out_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RVat_out.CheckedChanged
         quotation_price()
     End Sub
 End Class

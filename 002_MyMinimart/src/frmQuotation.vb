@@ -4,8 +4,8 @@ Imports System.Drawing
 Partial Public Class frmQuotation
     Inherits System.Windows.Forms.Form
 
-    Private Conn As OleDbConnection
-    Private Cmd As OleDbCommand
+    Private Conn As New OleDbConnection
+    Private Cmd As New OleDbCommand
     Private Tr As OleDbTransaction
     Private Dr As OleDbDataReader
     Dim Flag As Boolean
@@ -55,9 +55,21 @@ Partial Public Class frmQuotation
     Friend WithEvents priceunit As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents pricesum As System.Windows.Forms.DataGridViewTextBoxColumn
 
+    Private Sub frmQuotation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        With Conn
+            If .State = ConnectionState.Open Then .Close()
+            .ConnectionString = strconn
+            .Open()
+        End With
+        sslbldate1.Text = Now.Date.ToString("d MMMM yyyy", dtth)
+        sslbluser1.Text = login_name
+        Me.Text = program_name
+        Bcancel_Click(sender, e)
+    End Sub
+
 #Region "ปุ่มว่าง"
 
-    Private Sub Badd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Badd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Badd.Click
 
 
         ' Bedit_Click sets Flag to True. A new quotation leaves it False.
@@ -123,7 +135,7 @@ Partial Public Class frmQuotation
     ''' <summary>
     ''' Cancel only disables fields and buttons. The values shown stay on screen.
     ''' </summary>
-    Private Sub Bcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bcancel.Click
         Flag = False
 
         disable_txt()
@@ -142,7 +154,7 @@ Partial Public Class frmQuotation
 
 #Region "ลบการขาย"
 
-    Private Sub Bdel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bdel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bdel.Click
         del_quotation()
     End Sub
 
@@ -235,7 +247,7 @@ Partial Public Class frmQuotation
 
 #Region "ค้นหารายการ"
 
-    Private Sub PBcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PBcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBcancel.Click
         Psearch.Visible = False
         Bsearch.Enabled = True
     End Sub
@@ -273,7 +285,7 @@ Partial Public Class frmQuotation
 
 #Region "เปิดฟอร์มสำหรับค้นหา"
 
-    Private Sub Bsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bsearch.Click
         Pquot_src.Visible = True
         Tquot_src.Focus()
     End Sub
@@ -300,7 +312,7 @@ Partial Public Class frmQuotation
                 dt.Load(Dr)
                 Dr.Close()
                 Tno.Text = dt.Rows(0)("Qid").ToString
-                Tdate.Text = dt.Rows(0)("Qdate").ToString
+                Tdate.Value = dt.Rows(0)("Qdate")
                 Tadd1.Text = dt.Rows(0)("Qadd1").ToString
                 Tadd2.Text = dt.Rows(0)("Qadd2").ToString
                 Tadd3.Text = dt.Rows(0)("Qadd3").ToString
@@ -380,7 +392,7 @@ Partial Public Class frmQuotation
 
 #Region "แก้ไขรายละเอียดร้าน"
 
-    Private Sub Bedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bedit.Click
         Flag = True
         enable_txt()
 
@@ -391,6 +403,114 @@ Partial Public Class frmQuotation
         Bprn.Enabled = False
         Bcancel.Enabled = True
         Baddrow.Enabled = True
+    End Sub
+#End Region
+
+#Region "บันทึก"
+
+    Private Sub Bsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bsave.Click
+        If Flag = True Then del_update()
+        Try
+            For i As Integer = 0 To dgvquotation.RowCount - 1
+                With Cmd
+                    Tr = Conn.BeginTransaction
+                    .CommandType = CommandType.Text
+                    .CommandText = "Insert Into Quotation (Qid,Qdate,Qadd1,Qadd2,Qadd3,Qto,Qname,Qshopname,Qregis,Qvatno,Qaddress,Qtel,Qsum_sale,Qvat,Qsumvat,Qtotal,Qthaibaht,Qlife,Qsubmit,Qremark,Qsign,Qpos,Q1,Q2,Q3,Q4,Q5,Q6) " & _
+                    "Values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                    .Connection = Conn
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@Qid", Tno.Text)
+                    .Parameters.AddWithValue("@Qdate", Tdate.Value.Date)
+                    .Parameters.AddWithValue("@Qadd1", Tadd1.Text)
+                    .Parameters.AddWithValue("@Qadd2", Tadd2.Text)
+                    .Parameters.AddWithValue("@Qadd3", Tadd3.Text)
+                    .Parameters.AddWithValue("@Qto", Tto.Text)
+                    .Parameters.AddWithValue("@Qname", Tname.Text)
+                    .Parameters.AddWithValue("@Qshopname", Tshopname.Text)
+                    .Parameters.AddWithValue("@Qregis", Tregis.Text)
+                    .Parameters.AddWithValue("@Qvatno", Tvatno.Text)
+                    .Parameters.AddWithValue("@Qaddress", Taddress.Text)
+                    .Parameters.AddWithValue("@Qtel", Ttel.Text)
+                    .Parameters.AddWithValue("@Qsum_sale", Tsum_sale.Text)
+                    .Parameters.AddWithValue("@Qvat", Tvat_Value.Text)
+                    .Parameters.AddWithValue("@Qsumvat", TsumVat.Text)
+                    .Parameters.AddWithValue("@Qtotal", TsumTotal.Text)
+                    .Parameters.AddWithValue("@Qthaibaht", LThaiBaht.Text)
+                    .Parameters.AddWithValue("@Qlife", Tlife.Text)
+                    .Parameters.AddWithValue("@Qsubmit", Tsubmit.Text)
+                    .Parameters.AddWithValue("@Qremark", Tremark.Text)
+                    .Parameters.AddWithValue("@Qsign", Tsign.Text)
+                    .Parameters.AddWithValue("@Qpos", Tpos.Text)
+                    For c As Integer = 0 To 5
+                        .Parameters.AddWithValue("@Q" & c + 1, dgvquotation.Rows(i).Cells(c).Value.ToString)
+                    Next
+                    .Transaction = Tr
+                    .ExecuteNonQuery()
+                    Tr.Commit()
+                End With
+            Next
+            disable_txt()
+            even_bttn_search()
+            MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
+        Catch ex As Exception
+            Tr.Rollback()
+            del_save_error()
+            MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การบันทึกข้อมูลผิดพลาด", _
+            MsgBoxStyle.Information, _
+            "แจ้งข้อผิดพลาด")
+        End Try
+    End Sub
+#End Region
+
+#Region "เลือกสินค้า"
+
+    Private Sub Baddrow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Baddrow.Click
+        Try
+            Pproduct.Visible = True
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select pro_code,pro_name,pro_type,pro_price_sale From product order by pro_code"
+                Dr = .ExecuteReader
+                Dim dt As New DataTable
+                dt.Load(Dr)
+                Dr.Close()
+                With dgvsearchproduct
+                    .DataSource = dt
+                    .Columns(0).HeaderText = "รหัสสินค้า"
+                    .Columns(1).HeaderText = "รายการสินค้า"
+                    .Columns(2).HeaderText = "หน่วยนับ"
+                    .Columns(3).HeaderText = "ราคาขาย"
+                    .Columns(3).DefaultCellStyle.Format = "#,##0.00"
+                    .Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                End With
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
+        End Try
+    End Sub
+
+    Private Sub dgvsearchproduct_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvsearchproduct.CellDoubleClick
+        With dgvquotation
+            .Rows.Add()
+            Dim d As Integer = .RowCount - 1
+            .Item(0, d).Value = d + 1
+            .Item(1, d).Value = dgvsearchproduct.CurrentRow.Cells("pro_name").Value.ToString
+            .Item(2, d).Value = "1"
+            .Item(3, d).Value = dgvsearchproduct.CurrentRow.Cells("pro_type").Value.ToString
+            .Item(4, d).Value = dgvsearchproduct.CurrentRow.Cells("pro_price_sale").Value.ToString
+            .CurrentCell = .Rows(d).Cells(0)
+        End With
+        quotation_price()
+    End Sub
+
+    Private Sub BclosePproduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclosePproduct.Click
+        Pproduct.Visible = False
+    End Sub
+
+    Private Sub dgvquotation_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvquotation.CellEndEdit
+        If e.ColumnIndex = 2 Or e.ColumnIndex = 4 Then quotation_price()
     End Sub
 #End Region
 
@@ -463,7 +583,7 @@ Partial Public Class frmQuotation
 #End Region
 
 #Region "ลบรายการ"
-    Private Sub CMS_delproduct_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CMS_delproduct_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_delproduct.Click
         Try
             ' The row index is read before the count check, so with no current row the Catch ends
             ' the handler silently.
@@ -563,7 +683,7 @@ Partial Public Class frmQuotation
 
 #Region "การพิมพ์"
 
-    Private Sub Bprn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bprn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bprn.Click
 
         Try
             If PrnDlg.ShowDialog = DialogResult.OK Then
