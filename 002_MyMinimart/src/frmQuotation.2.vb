@@ -78,7 +78,7 @@ Partial Public Class frmQuotation
         '----------------- logo , address  mart--------------
         If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
             ' The logo is drawn at its own pixel size, 65 units below the title.
-            G.DrawImage(Image.FromFile(Application.StartupPath & "\logo.JPG"), New System.Drawing.Point(X, y + 65))
+            G.DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New System.Drawing.Point(X, y + 65))
 
             G.DrawString(Tadd1.Text, Head_16_B, Brushes.Black, X + logo_wide, y + 55) 'ที่อยู่ 1
             G.DrawString(Tadd2.Text, Font_14_N, Brushes.Black, X + logo_wide, y + 80) 'ที่อยู่ 2
