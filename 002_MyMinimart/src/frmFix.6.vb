@@ -785,21 +785,17 @@ Partial Public Class frmFix
 
         ' pro_client False means pictures live under the program's own folder. True means they
         ' live under PicPath. The file name is always the ticket number plus .jpg.
-        Try
-            If pro_client = False Then
-                ' If the file is missing, the click does nothing. An existing file opens in whatever
-                ' program Windows associates with .jpg.
-                If IO.File.Exists(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
-                    Process.Start(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg")
-                End If
-            Else
-                If IO.File.Exists(PicPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
-                    Process.Start(PicPath & "\Picture\" & Tcus_id_pic & ".jpg")
-                End If
+        If pro_client = False Then
+            ' If the file is missing, the click does nothing. An existing file opens in whatever
+            ' program Windows associates with .jpg.
+            If IO.File.Exists(Application.StartupPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
+                Process.Start(IO.Path.Combine(Application.StartupPath, "Picture", Tcus_id_pic & ".jpg"))
             End If
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
-        End Try
+        Else
+            If IO.File.Exists(PicPath & "\Picture\" & Tcus_id_pic & ".jpg") = True Then
+                Process.Start(IO.Path.Combine(PicPath, "Picture", Tcus_id_pic & ".jpg"))
+            End If
+        End If
 
     End Sub
 
