@@ -27,33 +27,7 @@ Partial Public Class frmFix
         Ftt = New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
         Ftotal = New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
         With e.Graphics
-            ' Cmd is shared by the form, so its type, parameters and connection are reset before
-            ' this query runs.
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "Select d.sh_name,d.sh_address,d.sh_tel,d.sh_fax,d.sh_vat_no," _
-                                & "r.refix1,r.refix2,r.refix3,r.regive1,r.regive2,r.regive3 From datashop d,remark r"
-
-                ' The two tables are listed without a join condition, and only row 0 is read. When
-                ' there are no rows, the header and remark fields keep whatever values they
-                ' already held.
-                Dr = .ExecuteReader : If Dr.HasRows Then : Dim dttemp As New DataTable : dttemp.Clear()
-                    dttemp.Load(Dr) : Dr.Close()
-                    Bsh_name = dttemp.Rows(0)("sh_name").ToString
-                    Bsh_address = dttemp.Rows(0)("sh_address").ToString
-                    Bsh_tel = dttemp.Rows(0)("sh_tel").ToString
-                    Bsh_fax = dttemp.Rows(0)("sh_fax").ToString
-                    Bsh_vat_no = dttemp.Rows(0)("sh_vat_no").ToString
-                    refix1 = dttemp.Rows(0)("refix1").ToString
-                    refix2 = dttemp.Rows(0)("refix2").ToString
-                    refix3 = dttemp.Rows(0)("refix3").ToString
-                    regive1 = dttemp.Rows(0)("regive1").ToString
-                    regive2 = dttemp.Rows(0)("regive2").ToString
-                    regive3 = dttemp.Rows(0)("regive3").ToString
-                Else : Dr.Close() : End If
-            End With
+            load_shop_remark()
             x = xleft ''ส่วนที่เท่ากันgroup คือ 1-4 ให้เริ่มที่ Y หลัก
             Y = Xsum
             Dim p As Integer = 0, Wbill2, wtel, wdate, wuser, bfm As Single
@@ -390,6 +364,37 @@ Partial Public Class frmFix
             MsgBox("การพิมพ์ผิดพลาด  " & ex.Message & vbNewLine & _
                    "กรุณาตรวจสอบให้แน่ใจว่าเครื่องพิมพ์ได้ถูกติดตั้งเรียบร้อยแล้ว", MsgBoxStyle.Critical, "แจ้งผลการพิมพ์")
         End Try
+    End Sub
+
+    ''' <summary>Loads the shop's letterhead and the remark lines of both slips.</summary>
+    Sub load_shop_remark()
+        ' Cmd is shared by the form, so its type, parameters and connection are reset before
+        ' this query runs.
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = Conn
+            .CommandText = "Select d.sh_name,d.sh_address,d.sh_tel,d.sh_fax,d.sh_vat_no," _
+                            & "r.refix1,r.refix2,r.refix3,r.regive1,r.regive2,r.regive3 From datashop d,remark r"
+
+            ' The two tables are listed without a join condition, and only row 0 is read. When
+            ' there are no rows, the header and remark fields keep whatever values they
+            ' already held.
+            Dr = .ExecuteReader : If Dr.HasRows Then : Dim dttemp As New DataTable : dttemp.Clear()
+                dttemp.Load(Dr) : Dr.Close()
+                Bsh_name = dttemp.Rows(0)("sh_name").ToString
+                Bsh_address = dttemp.Rows(0)("sh_address").ToString
+                Bsh_tel = dttemp.Rows(0)("sh_tel").ToString
+                Bsh_fax = dttemp.Rows(0)("sh_fax").ToString
+                Bsh_vat_no = dttemp.Rows(0)("sh_vat_no").ToString
+                refix1 = dttemp.Rows(0)("refix1").ToString
+                refix2 = dttemp.Rows(0)("refix2").ToString
+                refix3 = dttemp.Rows(0)("refix3").ToString
+                regive1 = dttemp.Rows(0)("regive1").ToString
+                regive2 = dttemp.Rows(0)("regive2").ToString
+                regive3 = dttemp.Rows(0)("regive3").ToString
+            Else : Dr.Close() : End If
+        End With
     End Sub
 
 End Class

@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.Drawing.Printing
 
 Partial Public Class frmFix
     Inherits System.Windows.Forms.Form
@@ -50,27 +49,7 @@ Partial Public Class frmFix
         Ftb = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
         Ftt = New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
         With e.Graphics
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "Select d.sh_name,d.sh_address,d.sh_tel,d.sh_fax,d.sh_vat_no," _
-                                & "r.refix1,r.refix2,r.refix3,r.regive1,r.regive2,r.regive3 From datashop d,remark r"
-                Dr = .ExecuteReader : If Dr.HasRows Then : Dim dttemp As New DataTable : dttemp.Clear()
-                    dttemp.Load(Dr) : Dr.Close()
-                    Bsh_name = dttemp.Rows(0)("sh_name").ToString
-                    Bsh_address = dttemp.Rows(0)("sh_address").ToString
-                    Bsh_tel = dttemp.Rows(0)("sh_tel").ToString
-                    Bsh_fax = dttemp.Rows(0)("sh_fax").ToString
-                    Bsh_vat_no = dttemp.Rows(0)("sh_vat_no").ToString
-                    refix1 = dttemp.Rows(0)("refix1").ToString
-                    refix2 = dttemp.Rows(0)("refix2").ToString
-                    refix3 = dttemp.Rows(0)("refix3").ToString
-                    regive1 = dttemp.Rows(0)("regive1").ToString
-                    regive2 = dttemp.Rows(0)("regive2").ToString
-                    regive3 = dttemp.Rows(0)("regive3").ToString
-                Else : Dr.Close() : End If
-            End With
+            load_shop_remark()
             Dim items As New List(Of String)
             For Each c As CheckBox In New CheckBox() {Ccd, Csp, Cbag, Cac, Cadap, Cmouse, Cusb, Ckb, Cbox}
                 If c.Checked Then items.Add(c.Text)

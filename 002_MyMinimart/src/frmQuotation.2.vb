@@ -168,7 +168,7 @@ Partial Public Class frmQuotation
         Dim rectTotal_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
 
         Dim rectText_vat As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 1)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
-        Dim rectvat_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 1)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectvat_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
 
         Dim rectText_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
         Dim rectGrand_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)

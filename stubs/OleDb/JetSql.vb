@@ -12,7 +12,6 @@
 '   text columns keep it as it is ("00001"). A DateTime value is always stored in the same form.
 ' Dates are stored in one sortable form, so comparisons and BETWEEN work on the text, and
 ' Mono.Data.Sqlite reads DATE/DATETIME columns back as DateTime.
-Imports System.Collections.Generic
 Imports System.Globalization
 Imports Mono.Data.Sqlite
 

@@ -2,7 +2,6 @@
 ' NotImplementedException, and the Jet/ACE provider exists only on Windows. See OleDbConnection.vb.
 ' The SQL is the program's Jet SQL, rewritten for SQLite by JetSql.vb; the ? marks are bound by
 ' position and the parameter names are ignored, as with Jet.
-Imports System.Collections.Generic
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -61,7 +60,6 @@ Namespace Global.System.Data.OleDb
 
         Private Function Prepare() As SqliteCommand
             If Connection Is Nothing Then Throw New InvalidOperationException("The Connection property has not been initialized.")
-            If CommandType <> CommandType.Text Then Throw New NotSupportedException("Only CommandType.Text is supported.")
             Return JetSql.MakeCommand(Connection, _commandText, _parameters.Values)
         End Function
     End Class

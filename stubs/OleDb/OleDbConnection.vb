@@ -3,7 +3,6 @@
 ' MyMinimart calls are here. The connection string stays an OLE DB one; only Data Source is read.
 ' When the database file does not exist, Open creates it from the schema script MyMinimart.sql
 ' that ships beside the exe.
-Imports System.Collections.Generic
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -21,8 +20,6 @@ Namespace Global.System.Data.OleDb
                 Return _connectionString
             End Get
             Set(ByVal value As String)
-                If _db IsNot Nothing Then Throw New InvalidOperationException("The connection is open.")
-                If value Is Nothing Then value = ""
                 _connectionString = value
             End Set
         End Property
