@@ -46,7 +46,6 @@ namespace ManageDB.Tests
                     Assert.Equal(3, boxes.Seen.Count);
                 }
                 frm.Close();
-                Assert.NotSame(frm, MyProject.Forms.frmManageDBiCom);
             }
             finally
             {

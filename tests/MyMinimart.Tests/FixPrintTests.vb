@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.IO
 
 ''' <summary>Repair-job prints, receipt, report, income, remarks and photo (frmFix).</summary>
@@ -9,28 +8,8 @@ Public Class FixPrintTests
         Dim f = FixTests.OpenFix()
         f.TabControl1.SelectTab(1)
         f.Bsearch_cus.PerformClick()
-        FixTests.DoubleClickRow(f.dgvfix, 0)
+        Ui.DoubleClick(f.dgvfix, 0)
         Return f
-    End Function
-
-    ''' <summary>Draws a document's page through its PrintPage handler onto a bitmap.</summary>
-    Private Shared Function DrawPage(ByVal doc As PrintDocument) As Bitmap
-        Dim bmp As New Bitmap(850, 1170)
-        Using g = Graphics.FromImage(bmp)
-            g.Clear(Color.White)
-            FixTests.Raise(doc, "OnPrintPage", New PrintPageEventArgs(g, New Rectangle(40, 40, 770, 1090), New Rectangle(0, 0, 850, 1170), doc.DefaultPageSettings))
-        End Using
-        Return bmp
-    End Function
-
-    ''' <summary>Whether anything is drawn between two heights of the page.</summary>
-    Private Shared Function Inked(ByVal bmp As Bitmap, ByVal y0 As Integer, ByVal y1 As Integer) As Boolean
-        For y = y0 To y1 - 1 Step 2
-            For x = 0 To bmp.Width - 1 Step 2
-                If bmp.GetPixel(x, y).R < 128 Then Return True
-            Next
-        Next
-        Return False
     End Function
 
     <Fact>
@@ -42,11 +21,11 @@ Public Class FixPrintTests
                    Dim f = OpenJob()
                    For Each doc In {f.PrnDoc, f.PrnDoc2}
                        qqto1 = 0
-                       Dim one = DrawPage(doc)
-                       Assert.True(Inked(one, 30, 540))
-                       Assert.False(Inked(one, 560, 1170))
+                       Dim one = Ui.Drawn(doc)
+                       Assert.True(Ui.Ink(one, 0, 30, 850, 540))
+                       Assert.False(Ui.Ink(one, 0, 560, 850, 1170))
                        qqto1 = 1
-                       Assert.True(Inked(DrawPage(doc), 600, 1100))
+                       Assert.True(Ui.Ink(Ui.Drawn(doc), 0, 600, 850, 1100))
                    Next
                    Assert.Equal({"Keep this receipt", "Warranty 30 days", "ร้านของฉัน"}, {refix1, regive1, Bsh_name})
                End Sub)
@@ -65,12 +44,12 @@ Public Class FixPrintTests
 
                    b.dgvbill_data.CurrentCell = b.dgvbill_data.Rows(0).Cells(1)
                    b.dgvbill_data.Rows(0).Cells(1).Value = "Cleaning"
-                   FixTests.Raise(b.dgvbill_data, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 0))
+                   Ui.Raise(b.dgvbill_data, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 0))
                    Assert.Equal("Cleaning", Ui.Sql("select Bdata from billdata where Bid='01'"))
 
                    b.Badd_row.PerformClick()
                    b.dgvBill.CurrentCell = b.dgvBill.Rows(1).Cells(1)
-                   FixTests.DoubleClickRow(b.dgvbill_data, 0)
+                   Ui.DoubleClick(b.dgvbill_data, 0)
                    Assert.Equal("Cleaning", b.dgvBill.Rows(1).Cells(1).Value)
                    b.dgvBill.Rows(1).Cells(2).Value = "2"
                    b.dgvBill.Rows(1).Cells(3).Value = "150"
@@ -79,7 +58,7 @@ Public Class FixPrintTests
                    b.CMSbill_del.PerformClick()
                    Assert.Equal(1, b.dgvBill.RowCount)
                    Assert.Equal("300.00", b.Ttotal.Text)
-                   DrawPage(b.PrnDocBill)
+                   Ui.Drawn(b.PrnDocBill)
                    Assert.DoesNotContain("การทำรายการผิดพลาด โปรดตรวจสอบข้อมูล !!!", Ui.Messages)
                    b.Close()
                End Sub)
@@ -160,7 +139,7 @@ Public Class FixPrintTests
                    Assert.Equal("give line", Ui.Sql("select regive3 from remark"))
                    Assert.Equal("new line", f.Tshow_fix1.Text)
                    Assert.True(f.Trefix1.ReadOnly)
-                   DrawPage(f.PrnDoc)
+                   Ui.Drawn(f.PrnDoc)
                    Assert.Equal("new line", refix1)
                End Sub)
     End Sub
@@ -184,7 +163,7 @@ Public Class FixPrintTests
                    Assert.Equal(320, f.PicCapture.Image.Width)
                    f.PicCapture.Image = Nothing
                    f.TabControl1.SelectTab(1)
-                   FixTests.DoubleClickRow(f.dgvfix, 0)
+                   Ui.DoubleClick(f.dgvfix, 0)
                    Assert.Equal(320, f.PicCapture.Image.Width)
                    pro_client = False
                End Sub)

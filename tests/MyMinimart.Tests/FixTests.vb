@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Repair-job screen (frmFix), opened from the menu's repair button.</summary>
 Public Class FixTests
 
@@ -11,18 +9,6 @@ Public Class FixTests
         App.frmFix.TabControl1.SelectTab(0)
         Return App.frmFix
     End Function
-
-    ''' <summary>Raises a control's protected On... event method, as the user's action would.</summary>
-    Friend Shared Sub Raise(ByVal ctl As Object, ByVal method As String, ByVal e As EventArgs)
-        Dim m = ctl.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance)
-        m.Invoke(ctl, {e})
-    End Sub
-
-    ''' <summary>Selects a grid row and double-clicks it.</summary>
-    Friend Shared Sub DoubleClickRow(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, row))
-    End Sub
 
     ''' <summary>A saved job, written straight to the database.</summary>
     Friend Shared Sub SeedJob(ByVal id As String, ByVal cus As String, ByVal tel As String, ByVal status As String,
@@ -46,15 +32,15 @@ Public Class FixTests
                    f.Tcus.Text = "Somchai"
                    f.Ttel.Text = "0812345678"
                    f.Bpro.PerformClick()
-                   DoubleClickRow(f.dgvgrppro, 0)
+                   Ui.DoubleClick(f.dgvgrppro, 0)
                    f.Bbrand.PerformClick()
-                   DoubleClickRow(f.dgvbrand, 0)
+                   Ui.DoubleClick(f.dgvbrand, 0)
                    f.Bmanage.PerformClick()
-                   DoubleClickRow(f.dgvdataman, 0)
+                   Ui.DoubleClick(f.dgvdataman, 0)
                    f.Ccd.Checked = True
                    f.Cmouse.Checked = True
                    f.Bstatus.PerformClick()
-                   DoubleClickRow(f.dgvstatus, 0)
+                   Ui.DoubleClick(f.dgvstatus, 0)
                    f.Tassure.Text = "30"
                    f.Tcost.Text = "500"
                    f.Tcost_cus.Text = "1200"
@@ -71,7 +57,7 @@ Public Class FixTests
                    f.TabControl1.SelectTab(1)
                    f.Bsearch_cus.PerformClick()
                    Assert.Equal(1, f.dgvfix.RowCount)
-                   DoubleClickRow(f.dgvfix, 0)
+                   Ui.DoubleClick(f.dgvfix, 0)
                    Assert.Equal(0, f.TabControl1.SelectedIndex)
                    Assert.Equal({"00001", "Somchai", "0812345678", "Notebook", "Acer", "Backup", "กำลังซ่อม", "700"},
                                 {f.Trun_id.Text, f.Tcus.Text, f.Ttel.Text, f.Tpro_name.Text, f.Tbrand_name.Text, f.Tmanage_name.Text, f.Tstatus.Text, f.Tmoney.Text})
@@ -89,7 +75,7 @@ Public Class FixTests
                    Dim f = OpenFix()
                    f.TabControl1.SelectTab(1)
                    f.Bsearch_cus.PerformClick()
-                   DoubleClickRow(f.dgvfix, 0)
+                   Ui.DoubleClick(f.dgvfix, 0)
                    f.Bedit.PerformClick()
                    f.Tcus.Text = "Somsak"
                    f.Bsave.PerformClick()
@@ -119,7 +105,7 @@ Public Class FixTests
                    Dim found = Function() String.Join(",", f.dgvfix.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
 
                    f.Tsearch_by_no.Text = "0822"
-                   Raise(f.Tsearch_by_no, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
+                   Ui.Press(f.Tsearch_by_no, Chr(13))
                    Assert.Equal("00002", found())
                    f.Tsearch_by_no.Text = "SN-00003"
                    f.Bsearch_cus.PerformClick()
@@ -150,7 +136,7 @@ Public Class FixTests
 
                    f.Bfix_status.PerformClick()
                    Assert.True(f.Pfix_status.Visible)
-                   DoubleClickRow(f.dgvfix_status, 6)
+                   Ui.DoubleClick(f.dgvfix_status, 6)
                    Assert.Equal("PO", f.Tfix_status.Text)
                    Assert.False(f.Pfix_status.Visible)
                    f.Bfix_search_status.PerformClick()
@@ -205,7 +191,7 @@ Public Class FixTests
                    f.Tassure.Text = ""
                    Assert.Equal(New Date(2024, 2, 1), f.dtp_assure.Value.Date)
                    Dim key As New KeyPressEventArgs("a"c)
-                   Raise(f.Tassure, "OnKeyPress", key)
+                   Ui.Raise(f.Tassure, "OnKeyPress", key)
                    Assert.True(key.Handled)
 
                    f.Tcost.Text = "1500"
@@ -244,7 +230,7 @@ Public Class FixTests
                    f.Badd.PerformClick()
                    Assert.False(f.Gclaim.Enabled)
                    f.Bstatus.PerformClick()
-                   DoubleClickRow(f.dgvstatus, 5)
+                   Ui.DoubleClick(f.dgvstatus, 5)
                    Assert.Equal("รอเคลมอุปกรณ์", f.Tstatus.Text)
                    Assert.True(f.Gclaim.Enabled)
 
@@ -254,7 +240,7 @@ Public Class FixTests
                    f.TaddCpro_name.Text = "Adapter"
                    f.BsaveCpro.PerformClick()
                    Assert.Equal("Adapter", Ui.Sql("select claim_pro_name from claimpro where claim_pro_id='001'"))
-                   DoubleClickRow(f.dgvCpro, 0)
+                   Ui.DoubleClick(f.dgvCpro, 0)
                    Assert.Equal({"001", "Adapter"}, {f.TCpro_id1.Text, f.TCpro_name1.Text})
                    Assert.False(f.Pclaim_pro.Visible)
 
@@ -262,7 +248,7 @@ Public Class FixTests
                    f.BaddCadd.PerformClick()
                    f.TaddCadd_name.Text = "Service centre"
                    f.BsaveCadd.PerformClick()
-                   DoubleClickRow(f.dgvCadd, 0)
+                   Ui.DoubleClick(f.dgvCadd, 0)
                    Assert.Equal({"001", "Service centre"}, {f.TCadd_id2.Text, f.TCadd_name2.Text})
 
                    f.BclearCadd1.PerformClick()
@@ -270,7 +256,7 @@ Public Class FixTests
                    Assert.Equal("Service centre", f.TCadd_name2.Text)
 
                    f.Bstatus.PerformClick()
-                   DoubleClickRow(f.dgvstatus, 0)
+                   Ui.DoubleClick(f.dgvstatus, 0)
                    Assert.False(f.Gclaim.Enabled)
                End Sub)
     End Sub
@@ -287,7 +273,7 @@ Public Class FixTests
                    Dim f = OpenFix()
                    f.Badd.PerformClick()
                    f.Bstatus.PerformClick()
-                   DoubleClickRow(f.dgvstatus, 6)
+                   Ui.DoubleClick(f.dgvstatus, 6)
                    Dim pickers = {f.Bpro, f.Bbrand, f.Bmanage, f.BCdevice1, f.BCto1}
                    Dim grids = {f.dgvgrppro, f.dgvbrand, f.dgvdataman, f.dgvCpro, f.dgvCadd}
                    Dim dels = {f.Bdel_pro, f.Bdel_brand, f.Bdel_data, f.BdelCpro, f.BdelCadd}

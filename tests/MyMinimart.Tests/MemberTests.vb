@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Customers (frmmember) and their report, opened as frmMain opens them (New frmmember).</summary>
 Public Class MemberTests
 
@@ -24,7 +22,7 @@ Public Class MemberTests
     End Sub
 
     Friend Shared Sub KeyUp(ByVal box As Control)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.A)})
+        Ui.Raise(box, "OnKeyUp", New KeyEventArgs(Keys.A))
     End Sub
 
     <Fact>
@@ -116,7 +114,7 @@ Public Class MemberTests
     Public Sub Delete_is_refused_for_00000_and_for_a_customer_with_sales()
         Ui.Run(Sub()
                    Dim f = Opened()
-                   PayTests.Sale("000001", "00001", "2024-03-10", 535, "ยังไม่ชำระเงิน")
+                   PayTests.Sale("000001", "00001", "2024-03-10", 535, False)
                    Pick(f, "00000")
                    f.Bdel.PerformClick()
                    Pick(f, "00001")

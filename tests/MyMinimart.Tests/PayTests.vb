@@ -1,25 +1,19 @@
-Imports System.Drawing.Printing
-Imports System.Reflection
-
 ''' <summary>Unpaid bills (frmPay), opened as frmMain opens it (New frmPay).</summary>
 Public Class PayTests
 
-    ''' <summary>Two lines of one sale, as frmMain's save writes them; VAT included, dates as stored.</summary>
-    Friend Shared Sub Sale(ByVal run_id As String, ByVal member As String, ByVal payDate As String, ByVal total As Double, ByVal pay As String)
+    ''' <summary>Two lines of one sale on 1 March, VAT included, due on the pay date.</summary>
+    Friend Shared Sub Sale(ByVal run_id As String, ByVal member As String, ByVal payDate As String, ByVal total As Double, ByVal paid As Boolean)
         For i = 1 To 2
-            Ui.Sql("insert into sale values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
-                   run_id, member, "2024-03-01 00:00:00", "P00000" & i, "001", "สินค้า " & i, 1, "ชิ้น", total / 2, 0, total / 2,
-                   0, 7, Math.Round(total * 100 / 107, 2), Math.Round(total * 7 / 107, 2), total, 10, 10, 20,
-                   "ผู้ดูแลระบบ", "10:00", pay, payDate & " 00:00:00")
+            SaleTests.SaleLine(run_id, member, "2024-03-01", paid, "P00000" & i, 1, total / 2, 10, total, 0, Math.Round(total * 7 / 107, 2), 20, payDate)
         Next
     End Sub
 
     Private Shared Function Opened() As frmPay
         MemberTests.Members()
-        Sale("000001", "00001", "2024-03-10", 535, "ยังไม่ชำระเงิน")
-        Sale("000002", "00002", "2024-03-20", 214, "ยังไม่ชำระเงิน")
-        Sale("000003", "00001", "2024-03-15", 100, "ชำระเงินแล้ว")
-        Sale("000004", "00000", "2024-03-01", 50, "ชำระเงินแล้ว")
+        Sale("000001", "00001", "2024-03-10", 535, False)
+        Sale("000002", "00002", "2024-03-20", 214, False)
+        Sale("000003", "00001", "2024-03-15", 100, True)
+        Sale("000004", "00000", "2024-03-01", 50, True)
         Dim f As New frmPay
         f.Show()
         Return f
@@ -29,10 +23,6 @@ Public Class PayTests
         Return f.dgvreportsale.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToArray()
     End Function
 
-    Private Shared Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
-
     <Fact>
     Public Sub Finds_the_unpaid_bills_of_a_picked_customer()
         Ui.Run(Sub()
@@ -40,7 +30,7 @@ Public Class PayTests
                    f.Bcusmember.PerformClick()
                    f.Tkeywordcus.Text = "สมชาย"
                    MemberTests.KeyUp(f.Tkeywordcus)
-                   Raise(f.dgvcusmember, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                   Ui.DoubleClick(f.dgvcusmember, 0)
                    Assert.Equal("00001", f.Tcusid.Text)
                    f.Bprocess_report.PerformClick()
                    Assert.Equal({"000001"}, Listed(f))
@@ -55,7 +45,7 @@ Public Class PayTests
                    Dim f = Opened()
                    f.Rrun_id.Checked = True
                    f.Trun_id.Text = "000002"
-                   Raise(f.Trun_id, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
+                   Ui.Press(f.Trun_id, Chr(13))
                    Assert.Equal({"000002"}, Listed(f))
                    Assert.Equal("214.00", f.Lsum.Text)
                    f.Close()
@@ -66,8 +56,8 @@ Public Class PayTests
     Public Sub Due_date_range_takes_both_edge_days_and_nothing_outside()
         Ui.Run(Sub()
                    Dim f = Opened()
-                   Sale("000005", "00001", "2024-03-09", 10, "ยังไม่ชำระเงิน")
-                   Sale("000006", "00002", "2024-03-21", 20, "ยังไม่ชำระเงิน")
+                   Sale("000005", "00001", "2024-03-09", 10, False)
+                   Sale("000006", "00002", "2024-03-21", 20, False)
                    f.Rdate.Checked = True
                    f.dtp_begin.Value = New Date(2024, 3, 10, 15, 30, 0)
                    f.dtp_end.Value = New Date(2024, 3, 20, 8, 0, 0)
@@ -109,14 +99,6 @@ Public Class PayTests
                End Sub)
     End Sub
 
-    Private Class ToBitmap
-        Inherits PrintController
-        Public ReadOnly Page As New Bitmap(850, 1100)
-        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
-            Return Graphics.FromImage(Page)
-        End Function
-    End Class
-
     <Fact>
     Public Sub Invoice_prints_the_picked_bill_with_the_customer_address_and_shop()
         Ui.Run(Sub()
@@ -124,13 +106,11 @@ Public Class PayTests
                    f.Bprocess_report_all.PerformClick()
                    f.dgvreportsale.CurrentCell = f.dgvreportsale.Rows(1).Cells(0)
                    member_address = "" : Bsh_name = ""
-                   Dim paper As New ToBitmap
-                   f.PrnDocINV.PrintController = paper
-                   f.PrnDocINV.Print()
+                   Dim page = Ui.Drawn(f.PrnDocINV)
                    Assert.Equal("2 ถนนพหลโยธิน", member_address)
                    Assert.Equal("ร้านของฉัน", Bsh_name)
                    ' The signature row is the last thing drawn, below the total.
-                   Assert.True(Enumerable.Range(650, 30).Any(Function(y) Enumerable.Range(0, 800).Any(Function(x) paper.Page.GetPixel(x, y).A > 0)))
+                   Assert.True(Ui.Ink(page, 0, 650, 800, 680))
                    f.Close()
                End Sub)
     End Sub

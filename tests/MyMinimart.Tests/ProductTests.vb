@@ -1,38 +1,15 @@
-Imports System.Reflection
-
 ''' <summary>The products screen (frmallproduct), opened from the sales screen as the program opens it.</summary>
 Public Class ProductTests
 
-    ' Two groups and three products; the sales screen open from the menu.
-    Private Shared Function Sales() As frmMain
-        Ui.Fresh()
-        Ui.Sql("INSERT INTO groupproduct VALUES ('001','เครื่องดื่ม'),('002','ขนม')")
-        Ui.Sql("INSERT INTO product VALUES ('2024-01-05 00:00:00','8850001','001','น้ำดื่ม',20,'ขวด',10,6)," &
-               "('2024-01-05 00:00:00','8850002','001','กาแฟกระป๋อง',5,'กระป๋อง',15,10)," &
-               "('2024-01-05 00:00:00','8850003','002','ขนมปังกรอบ',12,'ห่อ',20,12)")
-        App.frmMenu.Show()
-        App.frmMenu.Bsale.PerformClick()
-        Return App.frmMain
-    End Function
-
     ' The sales screen's toolbar item "รายการสินค้า".
     Private Shared Function Opened() As frmallproduct
-        Sales().TS_dataproduct.PerformClick()
+        SaleTests.OpenSales().TS_dataproduct.PerformClick()
         Return Application.OpenForms.OfType(Of frmallproduct)().Last()
     End Function
 
     Private Shared Function Codes(ByVal g As DataGridView) As String()
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
     End Function
-
-    Private Shared Sub Raise(ByVal c As Object, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    Private Shared Sub DoubleClick(ByVal g As DataGridView, ByVal row As Integer)
-        g.CurrentCell = g.Rows(row).Cells(0)
-        Raise(g, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, row))
-    End Sub
 
     Private Shared Sub Pick(ByVal g As DataGridView, ByVal code As String)
         g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = code Or CStr(r.Cells(0).Value) = code).Cells(0)
@@ -43,7 +20,7 @@ Public Class ProductTests
         f.TS_main_pro.PerformClick()
         f.bttn_add_pro.PerformClick()
         f.Bshowgrp.PerformClick()
-        DoubleClick(f.dgvgrppro, 1)
+        Ui.DoubleClick(f.dgvgrppro, 1)
         f.Tname.Text = "คุกกี้" : f.Tqty.Text = "30" : f.Ttype.Text = "กล่อง"
         f.Tprice_sale.Text = "25" : f.Tprice_cost.Text = "18"
     End Sub
@@ -55,12 +32,12 @@ Public Class ProductTests
                    Assert.False(App.frmMain.Visible)
                    Assert.Equal("[3]", f.lbl_pro_find.Text)
                    f.Tcode1.Text = "กาแฟ"
-                   Raise(f.Tcode1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                   Ui.Press(f.Tcode1, ChrW(13))
                    Assert.Equal({"8850002"}, Codes(f.dgvallproduct))
                    f.Rgrp.Checked = True
                    Assert.True(f.Bselect_grp.Enabled)
                    f.Bselect_grp.PerformClick()
-                   DoubleClick(f.dgvgrp_search, 1)
+                   Ui.DoubleClick(f.dgvgrp_search, 1)
                    f.Bprocess_report.PerformClick()
                    Assert.Equal({"8850003"}, Codes(f.dgvallproduct))
                    f.Rqty_src.Checked = True
@@ -90,7 +67,7 @@ Public Class ProductTests
                    Assert.Equal(4, f.dgvallproduct.RowCount)
                    f.bttn_add_pro.PerformClick()
                    f.Tcode.Text = "8850002"
-                   Raise(f.Tcode, "OnLostFocus", EventArgs.Empty)
+                   Ui.Raise(f.Tcode, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("กาแฟกระป๋อง", f.Tname.Text)
                    Assert.False(f.bttn_save_pro.Enabled)
                End Sub)
@@ -242,12 +219,12 @@ Public Class ProductTests
     <Fact>
     Public Sub An_unknown_barcode_answered_Yes_opens_the_add_panel_and_closing_returns_to_sales()
         Ui.Run(Sub()
-                   Dim m = Sales()
+                   Dim m = SaleTests.OpenSales()
                    m.Bopen.PerformClick()
                    For i = 1 To 2
                        Ui.Answers.Enqueue(DialogResult.Yes)
                        m.Tbarcode.Text = "9999999"
-                       Raise(m.Tbarcode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                       Ui.Press(m.Tbarcode, ChrW(13))
                        Dim f = App.frmallproduct
                        Assert.True(f.Visible)
                        Assert.True(f.pproduct.Visible)

@@ -1,27 +1,19 @@
-Imports System.Drawing.Printing
 Imports System.Globalization
-Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>Quotations (frmQuotation), opened from the sales screen's "ใบเสนอราคา".</summary>
 Public Class QuotationTests
 
-    ' Three products; with seed, 00001 (1 March, สมชาย: 3 x น้ำดื่ม 10 + 1 x ขนมปังกรอบ 20, VAT added)
+    ' The sales screen's products; with seed, 00001 (1 March, สมชาย: 3 x น้ำดื่ม 10 + 1 x ขนมปังกรอบ 20, VAT added)
     ' and 00002 (5 March, สมหญิง: 2 x กาแฟกระป๋อง 15); then the sales screen opens the quotation form.
     Private Shared Function Open(Optional ByVal seed As Boolean = True) As frmQuotation
-        Ui.Fresh()
-        Ui.Sql("INSERT INTO product VALUES ('2024-01-05 00:00:00','8850001','001','น้ำดื่ม',20,'ขวด',10,6)," &
-               "('2024-01-05 00:00:00','8850002','001','กาแฟกระป๋อง',5,'กระป๋อง',15,10)," &
-               "('2024-01-05 00:00:00','8850003','002','ขนมปังกรอบ',12,'ห่อ',20,12)")
+        Dim m = SaleTests.OpenSales()
         If seed Then
             Line("00001", "2024-03-01", "สมชาย", "53.50", 1, "น้ำดื่ม", 3, 10)
             Line("00001", "2024-03-01", "สมชาย", "53.50", 2, "ขนมปังกรอบ", 1, 20)
             Line("00002", "2024-03-05", "สมหญิง", "32.10", 1, "กาแฟกระป๋อง", 2, 15)
         End If
-        App.frmMain = Nothing
-        App.frmMenu.Show()
-        App.frmMenu.Bsale.PerformClick()
-        App.frmMain.TS_Quotation.PerformClick()
+        m.TS_Quotation.PerformClick()
         Return Application.OpenForms.OfType(Of frmQuotation)().Single()
     End Function
 
@@ -29,11 +21,6 @@ Public Class QuotationTests
                             ByVal no As Integer, ByVal des As String, ByVal qty As Integer, ByVal unit As Double)
         Ui.Sql("INSERT INTO Quotation VALUES (?,?,'','','',?,'','ร้านของฉัน','','','','','','7.00','',?,'','30','7','','','',?,?,?,'',?,?)",
                id, day & " 00:00:00", who, total, no.ToString, des, qty.ToString, unit.ToString, (qty * unit).ToString)
-    End Sub
-
-    Private Shared Sub DoubleClick(ByVal g As DataGridView, ByVal row As Integer)
-        g.CurrentCell = g.Rows(row).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
     End Sub
 
     ' Types into a grid cell and leaves it, as a user does.
@@ -47,7 +34,7 @@ Public Class QuotationTests
     Private Shared Sub Find(ByVal q As frmQuotation, ByVal text As String)
         q.Bsearch.PerformClick()
         q.Tquot_src.Text = text
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(q.Tquot_src, {New KeyPressEventArgs(ChrW(13))})
+        Ui.Press(q.Tquot_src, ChrW(13))
     End Sub
 
     Private Shared Function Listed(ByVal q As frmQuotation) As String()
@@ -70,8 +57,8 @@ Public Class QuotationTests
                    q.Tto.Text = "สมชาย"
                    q.Baddrow.PerformClick()
                    Assert.True(q.Pproduct.Visible)
-                   DoubleClick(q.dgvsearchproduct, 0)
-                   DoubleClick(q.dgvsearchproduct, 2)
+                   Ui.DoubleClick(q.dgvsearchproduct, 0)
+                   Ui.DoubleClick(q.dgvsearchproduct, 2)
                    q.BclosePproduct.PerformClick()
                    Assert.False(q.Pproduct.Visible)
                    Edit(q.dgvquotation, 0, 2, "3")
@@ -100,7 +87,7 @@ Public Class QuotationTests
                    Assert.Equal({"00002"}, Listed(q))
                    Find(q, "00001")
                    Assert.Equal({"00001"}, Listed(q))
-                   DoubleClick(q.dgvquot_src, 0)
+                   Ui.DoubleClick(q.dgvquot_src, 0)
                    Assert.False(q.Pquot_src.Visible)
                    Assert.Equal({"สมชาย", "53.50"}, {q.Tto.Text, q.TsumTotal.Text})
                    Assert.Equal(#3/1/2024#, q.Tdate.Value.Date)
@@ -139,7 +126,7 @@ Public Class QuotationTests
         Ui.Run(Sub()
                    Dim q = Open()
                    Find(q, "00001")
-                   DoubleClick(q.dgvquot_src, 0)
+                   Ui.DoubleClick(q.dgvquot_src, 0)
                    q.Bedit.PerformClick()
                    Edit(q.dgvquotation, 1, 2, "2")
                    Assert.Equal("74.90", q.TsumTotal.Text)
@@ -156,7 +143,7 @@ Public Class QuotationTests
         Ui.Run(Sub()
                    Dim q = Open()
                    Find(q, "00001")
-                   DoubleClick(q.dgvquot_src, 0)
+                   Ui.DoubleClick(q.dgvquot_src, 0)
                    q.Bedit.PerformClick()
                    q.dgvquotation.Rows(1).Cells(3).Value = Nothing
                    q.Bsave.PerformClick()
@@ -170,7 +157,7 @@ Public Class QuotationTests
         Ui.Run(Sub()
                    Dim q = Open()
                    Find(q, "00001")
-                   DoubleClick(q.dgvquot_src, 0)
+                   Ui.DoubleClick(q.dgvquot_src, 0)
                    q.Bedit.PerformClick()
                    q.dgvquotation.CurrentCell = q.dgvquotation.Rows(0).Cells(1)
                    Ui.Answers.Enqueue(DialogResult.Yes)
@@ -187,19 +174,11 @@ Public Class QuotationTests
                End Sub)
     End Sub
 
-    Private Class ToBitmap
-        Inherits PrintController
-        Public ReadOnly Page As New Bitmap(850, 1100)
-        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
-            Return Graphics.FromImage(Page)
-        End Function
-    End Class
-
     ' Line numbers drawn in the first column below the header: runs of inked pixel rows.
     Private Shared Function Numbered(ByVal page As Bitmap) As Integer
         Dim runs = 0, before = False
         For y = 360 To 800
-            Dim ink = Enumerable.Range(45, 35).Any(Function(x) page.GetPixel(x, y).A > 0)
+            Dim ink = Ui.Ink(page, 45, y, 80, y + 1)
             If ink AndAlso Not before Then runs += 1
             before = ink
         Next
@@ -211,7 +190,7 @@ Public Class QuotationTests
         Ui.Run(Sub()
                    Dim q = Open()
                    Find(q, "00001")
-                   DoubleClick(q.dgvquot_src, 0)
+                   Ui.DoubleClick(q.dgvquot_src, 0)
                    Dim previewed As Boolean
                    Ui.Dialogs.Enqueue(Sub(f) f.DialogResult = DialogResult.OK)
                    Ui.Dialogs.Enqueue(Sub(f)
@@ -220,10 +199,7 @@ Public Class QuotationTests
                                       End Sub)
                    q.Bprn.PerformClick()
                    Assert.True(previewed)
-                   Dim paper As New ToBitmap
-                   q.PrnDoc.PrintController = paper
-                   q.PrnDoc.Print()
-                   Assert.Equal(2, Numbered(paper.Page))
+                   Assert.Equal(2, Numbered(Ui.Drawn(q.PrnDoc)))
                End Sub)
     End Sub
 

@@ -8,14 +8,6 @@ Imports System.IO
 ''' </summary>
 Public Class SaleDocumentTests
 
-    Private Class Paper
-        Inherits PrintController
-        Public ReadOnly Page As New Bitmap(850, 1100)
-        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
-            Return Graphics.FromImage(Page)
-        End Function
-    End Class
-
     ' Sale 000001 of 00001: 2 x 8850001, 8850002, 8850003 (55.00), then one line a product 88500nn
     ' up to the number of lines; saved.
     Private Shared Function SavedSale(Optional ByVal lines As Integer = 3, Optional ByVal vatAdded As Boolean = False, Optional ByVal rate As Integer = 7) As frmMain
@@ -29,7 +21,7 @@ Public Class SaleDocumentTests
         Next
         m.Bopen.PerformClick()
         m.Bcusmember.PerformClick()
-        SaleTests.DoubleClick(m.dgvcusmember, 1)
+        Ui.DoubleClick(m.dgvcusmember, 1)
         codes.ForEach(Sub(c) SaleTests.Scan(m, c))
         m.Rvatout.Checked = vatAdded
         Ui.Answers.Enqueue(DialogResult.Yes)
@@ -47,18 +39,6 @@ Public Class SaleDocumentTests
                            End Sub)
         start()
         Return shown
-    End Function
-
-    Private Shared Function Drawn(ByVal doc As PrintDocument) As Bitmap
-        Dim paper As New Paper
-        doc.PrintController = paper
-        doc.Print()
-        Return paper.Page
-    End Function
-
-    ' Whether anything is drawn in the box.
-    Private Shared Function Ink(ByVal page As Bitmap, ByVal x0 As Integer, ByVal y0 As Integer, ByVal x1 As Integer, ByVal y1 As Integer) As Boolean
-        Return Enumerable.Range(y0, y1 - y0).Any(Function(y) Enumerable.Range(x0, x1 - x0).Any(Function(x) page.GetPixel(x, y).A > 0))
     End Function
 
     <Fact>
@@ -83,12 +63,12 @@ Public Class SaleDocumentTests
                    Assert.Same(m.PrnPreview, Preview(Sub() m.Pprn_bill.PerformClick()))
                    Assert.Equal({"58.85", "ห้าสิบแปดบาทแปดสิบห้าสตางค์"}, {m.Ttotal.Text, m.TThaiBaht.Text})
                    Bsh_name = "" : member_address = ""
-                   Dim page = Drawn(m.PrnDoc)
+                   Dim page = Ui.Drawn(m.PrnDoc)
                    Assert.Equal({"ร้านของฉัน", "12 ถนนพหลโยธิน"}, {Bsh_name, member_address})
                    ' The copy's first line, on the lower half.
-                   Assert.True(Ink(page, 40, 760, 780, 790))
+                   Assert.True(Ui.Ink(page, 40, 760, 780, 790))
                    qqto1 = 0
-                   Assert.False(Ink(Drawn(m.PrnDoc), 0, 560, 850, 1100))
+                   Assert.False(Ui.Ink(Ui.Drawn(m.PrnDoc), 0, 560, 850, 1100))
                End Sub)
     End Sub
 
@@ -100,7 +80,7 @@ Public Class SaleDocumentTests
                    Assert.Same(m.PrnPreview_full, Preview(Sub() m.TS_Bill.PerformClick()))
                    Assert.Equal("สำเนา", copy_type)
                    ' The tenth line's code.
-                   Assert.True(Ink(Drawn(m.PrnDoc_full), 45, 465, 145, 480))
+                   Assert.True(Ui.Ink(Ui.Drawn(m.PrnDoc_full), 45, 465, 145, 480))
                End Sub)
     End Sub
 
@@ -111,7 +91,7 @@ Public Class SaleDocumentTests
                    Assert.Equal({"50.00", "5.00", "55.00"}, {m.Tsum_Novat.Text, m.Tvat_value.Text, m.Ttotal.Text})
                    Assert.Same(m.PrnPreview2, Preview(Sub() m.TS_BillVat.PerformClick()))
                    ' The note under the signatures, the last thing on the page.
-                   Assert.True(Ink(Drawn(m.PrnDoc2), 40, 1072, 400, 1095))
+                   Assert.True(Ui.Ink(Ui.Drawn(m.PrnDoc2), 40, 1072, 400, 1095))
                End Sub)
     End Sub
 
@@ -123,7 +103,7 @@ Public Class SaleDocumentTests
                    Assert.Same(m.PrnPreview3, Preview(Sub() m.TS_send.PerformClick()))
                    Assert.Equal("58.85", m.Ttotal.Text)
                    ' The copy's date lines, the last thing on the page.
-                   Assert.True(Ink(Drawn(m.PrnDoc3), 40, 1039, 400, 1055))
+                   Assert.True(Ui.Ink(Ui.Drawn(m.PrnDoc3), 40, 1039, 400, 1055))
                End Sub)
     End Sub
 
@@ -141,12 +121,12 @@ Public Class SaleDocumentTests
                        Ui.Answers.Enqueue(DialogResult.Yes)
                        Assert.Same(m.PrnPreview3_1, Preview(Sub() m.Bsendpro.PerformClick()))
                        Assert.Equal("ต้นฉบับ", copy_type)
-                       Dim page = Drawn(m.PrnDoc3_1)
+                       Dim page = Ui.Drawn(m.PrnDoc3_1)
                        Assert.True(page.GetPixel(60, 100).R > 200 AndAlso page.GetPixel(60, 100).G < 60)
                        ' The shop's text starts past the logo's 100 pixels (at 96 dpi when the file gives none).
                        Assert.Equal(114, logo_wide)
                        ' The date lines, the last thing on the page.
-                       Assert.True(Ink(page, 40, 1047, 400, 1065))
+                       Assert.True(Ui.Ink(page, 40, 1047, 400, 1065))
                    Finally
                        File.Delete(logo)
                    End Try
@@ -159,10 +139,10 @@ Public Class SaleDocumentTests
                    Dim m = SavedSale()
                    Assert.Same(m.PrnPreview_Vat_And_Bill, Preview(Sub() m.BPrn_Vat_And_Bill.PerformClick()))
                    Assert.Equal("ใบกำกับภาษี/ใบเสร็จรับเงิน", Header_Vat_Bill)
-                   Dim page = Drawn(m.PrnDoc_Vat_And_Bill)
+                   Dim page = Ui.Drawn(m.PrnDoc_Vat_And_Bill)
                    ' The date lines are the last thing on the page: no note below them.
-                   Assert.True(Ink(page, 40, 1043, 400, 1060))
-                   Assert.False(Ink(page, 40, 1072, 400, 1095))
+                   Assert.True(Ui.Ink(page, 40, 1043, 400, 1060))
+                   Assert.False(Ui.Ink(page, 40, 1072, 400, 1095))
                End Sub)
     End Sub
 
@@ -172,7 +152,7 @@ Public Class SaleDocumentTests
                    Dim m = SavedSale()
                    Assert.Same(m.PrnPreview_Vat_And_Bill, Preview(Sub() m.TS_Vat_And_Send.PerformClick()))
                    Assert.Equal("ใบส่งของ/ใบกำกับภาษี", Header_Vat_Bill)
-                   Assert.True(Ink(Drawn(m.PrnDoc_Vat_And_Bill), 40, 1072, 400, 1095))
+                   Assert.True(Ui.Ink(Ui.Drawn(m.PrnDoc_Vat_And_Bill), 40, 1072, 400, 1095))
                End Sub)
     End Sub
 
@@ -184,7 +164,7 @@ Public Class SaleDocumentTests
                    For Each doc In {m.PrnDoc2, m.PrnDoc3, m.PrnDoc_full, m.PrnDoc_Vat_And_Bill}
                        ' The sale number ends at the right margin, 40 in from the paper's edge.
                        Dim w = doc.DefaultPageSettings.PaperSize.Width
-                       Assert.True(Ink(Drawn(doc), w - 90, 62, w - 40, 85))
+                       Assert.True(Ui.Ink(Ui.Drawn(doc), w - 90, 62, w - 40, 85))
                    Next
                End Sub)
     End Sub

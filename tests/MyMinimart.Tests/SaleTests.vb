@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The sales screen (frmMain) from the menu's sales button, and the screens it opens.</summary>
 Public Class SaleTests
 
@@ -17,13 +15,14 @@ Public Class SaleTests
         Return App.frmMain
     End Function
 
-    ' One saved line: bill-level figures repeat on every line, as frmMain saves them.
-    Private Shared Sub SaleLine(ByVal run_id As String, ByVal member As String, ByVal day As String, ByVal paid As Boolean,
+    ' One saved line: bill-level figures repeat on every line, as frmMain saves them; pay date the sale day unless given.
+    Friend Shared Sub SaleLine(ByVal run_id As String, ByVal member As String, ByVal day As String, ByVal paid As Boolean,
                                 ByVal code As String, ByVal qty As Integer, ByVal unit As Double, ByVal cost As Double,
-                                ByVal billSum As Double, ByVal vatType As Integer, ByVal vatCost As Double, ByVal billCost As Double)
+                                ByVal billSum As Double, ByVal vatType As Integer, ByVal vatCost As Double, ByVal billCost As Double,
+                                Optional ByVal payDay As String = Nothing)
         Ui.Sql("INSERT INTO sale VALUES (?,?,?,?,'',?,?,'',?,0,?,?,7,?,?,?,?,?,?,'admin','10:00',?,?)",
                run_id, member, day & " 00:00:00", code, code, qty, unit, qty * unit, vatType, billSum - vatCost * (1 - vatType), vatCost,
-               billSum, cost, qty * cost, billCost, If(paid, "ชำระเงินแล้ว", "ยังไม่ชำระเงิน"), day & " 00:00:00")
+               billSum, cost, qty * cost, billCost, If(paid, "ชำระเงินแล้ว", "ยังไม่ชำระเงิน"), If(payDay, day) & " 00:00:00")
     End Sub
 
     ' 000001: 00001 on 1 March, unpaid, VAT added: 3 x 8850001 + 1 x 8850003 = 50 + 3.50 VAT, cost 30.
@@ -36,18 +35,9 @@ Public Class SaleTests
         SaleLine("000003", "00001", "2024-03-05", True, "8850001", 1, 10, 6, 10, 0, 0.65, 6)
     End Sub
 
-    Private Shared Sub Key(ByVal c As Control, ByVal ch As Char)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ch)})
-    End Sub
-
-    Friend Shared Sub DoubleClick(ByVal g As DataGridView, ByVal row As Integer)
-        g.CurrentCell = g.Rows(row).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
-    End Sub
-
     Friend Shared Sub Scan(ByVal m As frmMain, ByVal code As String)
         m.Tbarcode.Text = code
-        Key(m.Tbarcode, ChrW(13))
+        Ui.Press(m.Tbarcode, ChrW(13))
     End Sub
 
     Private Shared Function Opened(Of T As Form)() As T
@@ -91,14 +81,14 @@ Public Class SaleTests
                    Dim m = OpenSales()
                    m.Bopen.PerformClick()
                    m.Tproname.Text = "กาแฟ"
-                   Key(m.Tproname, ChrW(13))
+                   Ui.Press(m.Tproname, ChrW(13))
                    Assert.Equal("8850002", m.dgvsearchproduct.Rows.Cast(Of DataGridViewRow).Single().Cells(1).Value)
                    m.Tproname.Text = "0003"
-                   Key(m.Tproname, ChrW(13))
+                   Ui.Press(m.Tproname, ChrW(13))
                    Assert.Equal("[1]", m.lbl_pro_find.Text)
                    m.Rprogroup.Checked = True
                    m.Bshowgrp.PerformClick()
-                   DoubleClick(m.dgvgrppro, 0)
+                   Ui.DoubleClick(m.dgvgrppro, 0)
                    m.Bsearchpro.PerformClick()
                    Assert.Equal({"8850001", "8850002"}, m.dgvsearchproduct.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
                End Sub)
@@ -111,7 +101,7 @@ Public Class SaleTests
                    m.Bopen.PerformClick()
                    Scan(m, "8850001")
                    Scan(m, "8850001")
-                   DoubleClick(m.dgvsearchproduct, 2)
+                   Ui.DoubleClick(m.dgvsearchproduct, 2)
                    Assert.Equal(2, m.dgvsale.RowCount)
                    Assert.Equal("2", CStr(m.dgvsale.Rows(0).Cells(4).Value))
                    Assert.Equal("8850003", m.dgvsale.Rows(1).Cells(1).Value)
@@ -169,7 +159,7 @@ Public Class SaleTests
                    Assert.StartsWith("ลูกค้าทั่วไป ไม่สามารถชำระด้วยเงินเชื่อได้", Ui.Messages.Last())
                    Assert.True(m.Rpay_cash.Checked)
                    m.Bcusmember.PerformClick()
-                   DoubleClick(m.dgvcusmember, 1)
+                   Ui.DoubleClick(m.dgvcusmember, 1)
                    Assert.Equal({"00001", "สมชาย", "53.50"}, {m.Tcusid.Text, m.Tcusname.Text, m.Lsum.Text})
                    Dim shown = Ui.Messages.Count
                    m.Rpay_credit.Checked = True

@@ -1,4 +1,5 @@
 Imports System.Collections.Concurrent
+Imports System.Drawing.Printing
 Imports Mono.Data.Sqlite
 Imports System.IO
 Imports System.Reflection
@@ -83,19 +84,47 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Raises a control's Click as a mouse click does.</summary>
-    Public Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    ''' <summary>Raises a protected On... event method, found by its name and the argument's type.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
-    ''' <summary>Lets the message loop run until the condition holds (or a few seconds pass).</summary>
-    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
-        Dim until = DateTime.Now.AddSeconds(5)
-        Do Until condition() OrElse DateTime.Now > until
-            Application.DoEvents()
-            Thread.Sleep(10)
-        Loop
+    ''' <summary>Raises a control's Click as a mouse click does.</summary>
+    Public Sub Click(ByVal c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
     End Sub
+
+    ''' <summary>Raises a control's KeyPress as typing the character does.</summary>
+    Public Sub Press(ByVal c As Control, ByVal ch As Char)
+        Raise(c, "OnKeyPress", New KeyPressEventArgs(ch))
+    End Sub
+
+    ''' <summary>Selects a grid row and double-clicks it.</summary>
+    Public Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, row))
+    End Sub
+
+    Private Class Paper
+        Inherits PrintController
+        Public ReadOnly Page As New Bitmap(850, 1170)
+        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
+            Return Graphics.FromImage(Page)
+        End Function
+    End Class
+
+    ''' <summary>Prints a document through its own PrintPage handler onto one bitmap (every page on it).</summary>
+    Public Function Drawn(ByVal doc As PrintDocument) As Bitmap
+        Dim paper As New Paper
+        doc.PrintController = paper
+        doc.Print()
+        Return paper.Page
+    End Function
+
+    ''' <summary>Whether anything is drawn in the box.</summary>
+    Public Function Ink(ByVal page As Bitmap, ByVal x0 As Integer, ByVal y0 As Integer, ByVal x1 As Integer, ByVal y1 As Integer) As Boolean
+        Return Enumerable.Range(y0, y1 - y0).Any(Function(y) Enumerable.Range(x0, x1 - x0).Any(Function(x) page.GetPixel(x, y).A > 0))
+    End Function
 
     ''' <summary>
     ''' Points the program at a new database in a temporary folder, made from the shipped schema,
