@@ -159,6 +159,7 @@ Public Class frmDatashop
         Else
             qqto1 = 0
         End If
+        copyID = qqto1.ToString
         Try
             ' The file is overwritten with one line in the form db_path,qqto1. Write errors are
             ' swallowed, so qqto1 can change in memory while the file keeps the old value.

@@ -266,6 +266,7 @@ Partial Class frmFix
         '
         'dtp_give
         '
+        Me.dtp_give.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.dtp_give.Location = New System.Drawing.Point(560, 290)
         Me.dtp_give.Name = "dtp_give"
         Me.dtp_give.Size = New System.Drawing.Size(210, 23)

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' The menu shown after login. Its labels hold the shop's name, address and phone from datashop,
-''' which the report code reads; its buttons open the screens.
+''' which the report code reads, and MTname..MTfax follow them; its buttons open the screens.
 ''' </summary>
 Public Class frmMenu
     Dim Conn As New OleDbConnection
@@ -31,12 +31,16 @@ Public Class frmMenu
                 .CommandType = CommandType.Text
                 .Parameters.Clear()
                 .Connection = Conn
-                .CommandText = "Select sh_name,sh_address,sh_tel From datashop"
+                .CommandText = "Select sh_name,sh_address,sh_tel,sh_fax From datashop"
                 Dr = .ExecuteReader
                 If Dr.Read Then
                     Lshop_name.Text = Dr("sh_name").ToString
                     Lshop_address.Text = Dr("sh_address").ToString
                     Lshop_tel.Text = Dr("sh_tel").ToString
+                    MTname = Lshop_name.Text
+                    MTaddress = Lshop_address.Text
+                    MTtel = Lshop_tel.Text
+                    MTfax = Dr("sh_fax").ToString
                 End If
                 Dr.Close()
             End With

@@ -154,14 +154,10 @@ Public Class frmReturnProduct
                 .ExecuteNonQuery()
 
                 .Parameters.Clear()
-                If qty = sold Then
-                    .CommandText = "delete from sale where run_id=? and pro_code=?"
-                Else
-                    .CommandText = "update sale set pro_qty=?,pro_price=?,price_cost_sum=? where run_id=? and pro_code=?"
-                    .Parameters.AddWithValue("@pro_qty", sold - qty)
-                    .Parameters.AddWithValue("@pro_price", pro_unit * (sold - qty))
-                    .Parameters.AddWithValue("@price_cost_sum", price_cost * (sold - qty))
-                End If
+                .CommandText = "update sale set pro_qty=?,pro_price=?,price_cost_sum=? where run_id=? and pro_code=?"
+                .Parameters.AddWithValue("@pro_qty", sold - qty)
+                .Parameters.AddWithValue("@pro_price", pro_unit * (sold - qty))
+                .Parameters.AddWithValue("@price_cost_sum", price_cost * (sold - qty))
                 .Parameters.AddWithValue("@run_id", run_id)
                 .Parameters.AddWithValue("@pro_code", pro_code)
                 .ExecuteNonQuery()

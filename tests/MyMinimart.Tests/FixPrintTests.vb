@@ -32,6 +32,34 @@ Public Class FixPrintTests
     End Sub
 
     <Fact>
+    Public Sub Cash_receipt_follows_saved_shop_data_and_the_print_copy_tick_without_a_restart()
+        Ui.Run(Sub()
+                   Ui.Fresh()
+                   FixTests.SeedJob("00001", "Somchai", "0811111111", "PO")
+                   Dim f = OpenJob()
+                   f.Bprn_Pbill.PerformClick()
+                   Dim before = Ui.Drawn(Application.OpenForms.OfType(Of frmBill).Last.PrnDocBill)
+                   Assert.False(Ui.Ink(before, 0, 600, 850, 1100))
+                   Ui.Dialogs.Enqueue(Sub(d)
+                                          Dim shop = DirectCast(d, frmDatashop)
+                                          shop.Bedit.PerformClick()
+                                          shop.Tname.Text = "ร้านใหม่"
+                                          shop.Bsave.PerformClick()
+                                          shop.CprintCopy.Checked = True
+                                          shop.Close()
+                                      End Sub)
+                   App.frmMenu.Bdatashop.PerformClick()
+                   f = OpenJob()
+                   f.Bprn_Pbill.PerformClick()
+                   Dim b = Application.OpenForms.OfType(Of frmBill).Last
+                   Assert.EndsWith("ร้านใหม่", b.Text)
+                   Dim after = Ui.Drawn(b.PrnDocBill)
+                   Assert.True(Ui.Ink(after, 0, 600, 850, 1100))
+                   Assert.NotEqual(Enumerable.Range(0, 850).Select(Function(x) before.GetPixel(x, 68).A), Enumerable.Range(0, 850).Select(Function(x) after.GetPixel(x, 68).A))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Write_receipt_starts_from_the_job_price_and_the_total_follows_the_lines()
         Ui.Run(Sub()
                    Ui.Fresh()

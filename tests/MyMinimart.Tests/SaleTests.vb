@@ -169,20 +169,27 @@ Public Class SaleTests
     End Sub
 
     <Fact>
-    Public Sub Save_writes_a_row_a_line_cuts_the_stock_and_counts_on()
+    Public Sub Save_writes_a_row_a_line_cuts_the_stock_lists_the_sale_under_today_and_counts_on()
         Ui.Run(Sub()
                    Dim m = OpenSales()
+                   Ui.Sql("INSERT INTO product VALUES ('2024-01-05 00:00:00','8850004','002','กระเช้าของขวัญ',3,'ชุด',1500,1000)")
                    m.Bopen.PerformClick()
                    Scan(m, "8850001")
                    Scan(m, "8850001")
                    Scan(m, "8850003")
+                   Scan(m, "8850004")
                    Ui.Answers.Enqueue(DialogResult.Yes)
                    m.Bpay.PerformClick()
                    Assert.Equal("บันทึกข้อมูลการขายเสร็จสมบูรณ์", Ui.Messages.Last())
-                   Assert.Equal(2L, Ui.Sql("select count(*) from sale where run_id='000001'"))
-                   Assert.Equal(40.0, Ui.Sql("select pro_sum from sale where pro_code='8850003'"))
+                   Assert.Equal(3L, Ui.Sql("select count(*) from sale where run_id='000001'"))
+                   Assert.Equal(1540.0, Ui.Sql("select pro_sum from sale where pro_code='8850003'"))
                    Assert.Equal(18L, Ui.Sql("select pro_qty from product where pro_code='8850001'"))
                    Assert.Equal(11L, Ui.Sql("select pro_qty from product where pro_code='8850003'"))
+                   m.TS_pro_out2.PerformClick()
+                   Dim f = Opened(Of frmReportSale2)()
+                   f.Bprocess_report.PerformClick()
+                   Assert.Equal({"000001", "1,540.00"}, {CStr(f.dgvreportsale.Rows.Cast(Of DataGridViewRow).Single().Cells(0).Value), f.Lsale.Text})
+                   f.Close()
                    m.Bopen.PerformClick()
                    Assert.Equal("000002", m.Lrunid.Text)
                End Sub)
@@ -253,7 +260,7 @@ Public Class SaleTests
     End Sub
 
     <Fact>
-    Public Sub Return_puts_stock_back_and_takes_it_off_the_sale_never_more_than_sold()
+    Public Sub Return_puts_stock_back_and_takes_it_off_the_sale_never_more_than_sold_and_keeps_the_trial_count()
         Ui.Run(Sub()
                    Dim m = OpenSales()
                    ThreeSales()
@@ -278,15 +285,20 @@ Public Class SaleTests
                    f.Breturn.PerformClick()
                    Assert.Equal(21L, Ui.Sql("select pro_qty from product where pro_code='8850001'"))
                    Assert.Equal("2|20.0|40.0|2.8|24.0", Ui.Sql("select pro_qty||'|'||pro_price||'|'||pro_sum||'|'||vat_cost||'|'||price_cost_sum_total from sale where run_id='000001' and pro_code='8850001'"))
+                   For i = 5 To 50
+                       SaleLine(i.ToString("000000"), "00000", "2024-03-01", True, "8850001", 1, 10, 6, 10, 0, 0.65, 6)
+                   Next
                    f.dgvsale.CurrentCell = f.dgvsale.Rows(1).Cells(0)
                    f.Tqty_return.Text = "1"
                    Ui.Answers.Enqueue(DialogResult.Yes)
                    f.Breturn.PerformClick()
-                   Assert.Equal(1L, Ui.Sql("select count(*) from sale where run_id='000001'"))
+                   Assert.Equal("0|0.0", Ui.Sql("select pro_qty||'|'||pro_price from sale where run_id='000001' and pro_code='8850003'"))
                    Assert.Equal(13L, Ui.Sql("select pro_qty from product where pro_code='8850003'"))
                    Assert.Equal(20.0, Ui.Sql("select pro_sum from sale where run_id='000001'"))
                    f.Close()
                    Assert.True(m.Visible)
+                   m.Bopen.PerformClick()
+                   Assert.Contains("สิ้นสุดอายุการใช้งาน", Ui.Messages.Last())
                End Sub)
     End Sub
 
