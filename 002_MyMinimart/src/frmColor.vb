@@ -34,6 +34,10 @@ Public Class frmColor
         Me.Text = program_name & MTname
     End Sub
 
+    Private Sub frmColor_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Conn.Close()
+    End Sub
+
     ''' <summary>
     ''' Shows the new colour and updates rgb11 to rgb13 before saving, so if the save fails the
     ''' window keeps the new colour while the database keeps the old one.
@@ -65,6 +69,7 @@ Public Class frmColor
                     Tr.Commit()
                 End With
             Catch ex As Exception
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("การทำงานผิดพลาด: " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
             End Try
         End If
@@ -91,6 +96,7 @@ Public Class frmColor
                     Tr.Commit()
                 End With
             Catch ex As Exception
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("การทำงานผิดพลาด: " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
             End Try
         End If
@@ -118,6 +124,7 @@ Public Class frmColor
                     Tr.Commit()
                 End With
             Catch ex As Exception
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("การทำงานผิดพลาด: " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
             End Try
         End If
@@ -145,6 +152,7 @@ Public Class frmColor
                     Tr.Commit()
                 End With
             Catch ex As Exception
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("การทำงานผิดพลาด: " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
             End Try
         End If
@@ -172,6 +180,7 @@ Public Class frmColor
                     Tr.Commit()
                 End With
             Catch ex As Exception
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("การทำงานผิดพลาด: " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
             End Try
         End If
@@ -179,7 +188,7 @@ Public Class frmColor
 
     Private Sub Bdefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bdefault.Click
         ' Asks for confirmation first because this overwrites all five saved colours at once.
-        If MsgBox("เปลี่ยนสีเป็นค่าปริยาย", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "โปรดยืนยัน") = MsgBoxResult.Yes Then
+        If MsgBox("เปลี่ยนสีเป็นค่าปริยาย", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "โปรดยืนยัน") = MsgBoxResult.Yes Then
             Try
                 With Cmd
                     Tr = Conn.BeginTransaction
@@ -209,6 +218,7 @@ Public Class frmColor
                     color_to_txt()
                 End With
             Catch ex As Exception
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("การทำงานผิดพลาด: " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
             End Try
         End If

@@ -54,7 +54,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function BeginTransaction() As OleDbTransaction
-            Return New OleDbTransaction(Database().BeginTransaction())
+            Return New OleDbTransaction(Me, Database().BeginTransaction())
         End Function
 
         Friend Function Database() As SqliteConnection

@@ -8,10 +8,20 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbTransaction
         Private _tr As SqliteTransaction
+        Private _conn As OleDbConnection
 
-        Friend Sub New(ByVal tr As SqliteTransaction)
+        Friend Sub New(ByVal conn As OleDbConnection, ByVal tr As SqliteTransaction)
+            _conn = conn
             _tr = tr
         End Sub
+
+        ' The connection while the transaction is pending; Nothing once it is committed or rolled back.
+        Public ReadOnly Property Connection() As OleDbConnection
+            Get
+                If _tr Is Nothing Then Return Nothing
+                Return _conn
+            End Get
+        End Property
 
         Public Sub Commit()
             If _tr Is Nothing Then Throw New InvalidOperationException("This OleDbTransaction has completed; it is no longer usable.")
