@@ -162,14 +162,18 @@ Public Class frmDatashop
         copyID = qqto1.ToString
         Try
             ' The file is overwritten with one line in the form db_path,qqto1. Write errors are
-            ' swallowed, so qqto1 can change in memory while the file keeps the old value.
+            ' shown to the user; qqto1 still changes in memory while the file keeps the old value.
             Dim Ow As New StreamWriter(Application.StartupPath & "\Setting.txt")
             Ow.Write(db_path & ",")
             Ow.Write(qqto1)
             Ow.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try
     End Sub
 
+    Private Sub frmDatashop_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conn.Close()
+    End Sub
 
 End Class
