@@ -176,6 +176,7 @@ Partial Public Class frmFix
                 End If
             End With
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งผลการทำงาน")
         End Try
 
     End Sub
@@ -642,7 +643,7 @@ Partial Public Class frmFix
             Tcus.Text = dgvcus_src.CurrentRow.Cells("Tcus").Value.ToString
             Taddress.Text = dgvcus_src.CurrentRow.Cells("Taddress").Value.ToString
             Ttel.Text = dgvcus_src.CurrentRow.Cells("Ttel").Value.ToString
-            ' Only the contact details are copied. The device fields and Tpro_id are emptied so no
+            ' Only the contact details are copied. The device fields, Tpro_id and Tbrand_id are emptied so no
             ' device from the chosen past job is carried into this one.
             Tpro_name.Text = ""
             Tbrand_name.Text = ""
@@ -650,6 +651,7 @@ Partial Public Class frmFix
             Tcolor.Text = ""
             Tsn.Text = ""
             Tpro_id.Text = ""
+            Tbrand_id.Text = ""
             Pcus.Visible = False
             Bcus.Enabled = True
         End If
