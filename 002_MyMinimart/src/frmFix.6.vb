@@ -33,7 +33,7 @@ Partial Public Class frmFix
                 End If
             End With
         Catch ex As Exception
-
+            ClaimPro_Inuse = True
         End Try
     End Sub
 
@@ -63,7 +63,7 @@ Partial Public Class frmFix
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                 End Try
 
@@ -367,7 +367,7 @@ Partial Public Class frmFix
                 End If
             End With
         Catch ex As Exception
-
+            ClaimAdd_Inuse = True
         End Try
     End Sub
 
