@@ -355,7 +355,7 @@ Partial Class frmFix
         'CMS_cus
         '
         Me.CMS_cus.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CMS_use_name, Me.CMS_use_all})
-        Me.CMS_cus.Name = "CMS_del"
+        Me.CMS_cus.Name = "CMS_cus"
         Me.CMS_cus.Size = New System.Drawing.Size(196, 48)
         '
         'CMS_use_name
