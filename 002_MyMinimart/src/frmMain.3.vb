@@ -385,6 +385,7 @@ Partial Public Class frmMain
 
     Public Sub save_data_sale()
         Try
+            Tr = Nothing
             If dgvsale.RowCount > 0 Then
                 Dim result As MsgBoxResult
                 result = MessageBox.Show("บันทึกข้อมูลการขาย  ชื่อลูกค้า : " & Tcusname.Text & "", "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
@@ -392,12 +393,11 @@ Partial Public Class frmMain
                     With Cmd
                         Dim str As String
                         Dim i As Integer
-                        ' Each row gets its own transaction that commits before the next row
-                        ' starts. A failure rolls back only the row in progress, and rows already
-                        ' committed stay saved.
+                        ' All rows share one transaction that commits after the last row. A
+                        ' failure rolls back every row of the sale.
+                        Tr = Conn.BeginTransaction
                         For i = 0 To dgvsale.RowCount - 1
                             Dim vals As New List(Of String)
-                            Tr = Conn.BeginTransaction
                             .CommandType = CommandType.Text
                             ' OleDb binds "?" placeholders by position, not by name. The order of
                             ' vals.Add calls must therefore match this column list exactly.
@@ -475,8 +475,9 @@ Partial Public Class frmMain
                             Next
                             .Transaction = Tr
                             .ExecuteNonQuery()
-                            Tr.Commit()
                         Next
+                        Tr.Commit()
+                        Tr = Nothing
                         ' Stock is deducted only after all sale rows are committed. updatestock
                         ' catches its own errors, so a stock failure does not undo the sale rows.
                         updatestock()
@@ -497,7 +498,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             ' Rollback here affects only the transaction held in Tr at the time of the exception.
-            Tr.Rollback()
+            If Tr IsNot Nothing Then Tr.Rollback()
             MsgBox("การบันทึกล้มเหลว : " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "แจ้งผิดพลาด")
         End Try
     End Sub
@@ -509,25 +510,27 @@ Partial Public Class frmMain
     Public Sub updatestock()
         Try
             Dim i As Integer
+            Tr = Conn.BeginTransaction
             For i = 0 To dgvsale.RowCount - 1
                 With Cmd
-                    Tr = Conn.BeginTransaction
                     .CommandType = CommandType.Text
                     .CommandText = "update product set pro_qty=? " & _
                     "where pro_code=?"
                     .Connection = Conn
                     .Parameters.Clear()
-                    ' CInt throws on a non-integer or empty cell. The catch then rolls back only
-                    ' the current row's update.
+                    ' CInt throws on a non-integer or empty cell. The catch then rolls back the
+                    ' updates of every row.
                     .Parameters.AddWithValue("?", CStr(CInt(dgvsale.Rows(i).Cells(9).Value.ToString) - CInt(dgvsale.Rows(i).Cells(4).Value.ToString)))
                     .Parameters.AddWithValue("?", dgvsale.Rows(i).Cells(1).Value.ToString)
                     .Transaction = Tr
                     .ExecuteNonQuery()
-                    Tr.Commit()
                 End With
             Next
+            Tr.Commit()
+            Tr = Nothing
         Catch ex As Exception
             Tr.Rollback()
+            Tr = Nothing
             MsgBox("ไม่สามารถตัดสต๊อกสินค้าได้ เนื่องจาก " & ex.Message, MsgBoxStyle.Information, "แจ้งผลการทำงาน")
         End Try
     End Sub
