@@ -517,8 +517,8 @@ Partial Public Class frmQuotation
 #Region " Price & quantity "
 
     ''' <summary>
-    ''' Any exception, such as there being no current row or a bad VAT rate, is swallowed. The
-    ''' screen then keeps whatever was written before the failure.
+    ''' Any exception, such as there being no current row or a bad VAT rate, is caught. The
+    ''' computed totals and words are then cleared, so none of them is left stale.
     ''' </summary>
     Sub quotation_price()
         Try
@@ -544,12 +544,12 @@ Partial Public Class frmQuotation
                 ' and words keep their old values.
                 If RVat_in.Checked = True Then
 
-                    ' Extracts the VAT already inside a VAT-inclusive sum. The divisor is fixed at
-                    ' 107, which is 100 plus the default 7.00 rate set in clear_form. With a sum
+                    ' Extracts the VAT already inside a VAT-inclusive sum. The divisor is 100 plus
+                    ' the rate, which is 107 for the default 7.00 rate set in clear_form. With a sum
                     ' of 1,070.00 and a rate of 7, vat is 70.00 and the net is 1,000.00.
                     ' Tvat_Value.Text is converted to a number implicitly, so a non-numeric rate
                     ' throws here.
-                    vat = sum * Tvat_Value.Text / 107
+                    vat = sum * Tvat_Value.Text / (100 + CDbl(Tvat_Value.Text))
                     totala = sum - vat  '(ราคาไม่รวม vat)
                     ' In the VAT-inclusive branch Tsum_sale is overwritten with the net amount, so
                     ' it no longer shows the raw line sum.
@@ -576,7 +576,10 @@ Partial Public Class frmQuotation
             End With
 
         Catch ex As Exception
-
+            Tsum_sale.Clear()
+            TsumVat.Clear()
+            TsumTotal.Clear()
+            LThaiBaht.Text = ""
         End Try
     End Sub
 
