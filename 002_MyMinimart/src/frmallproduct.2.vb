@@ -391,6 +391,12 @@ Partial Public Class frmallproduct
                 End If
             End With
         Catch ex As Exception
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            Flagpro = False
+            pproduct.Visible = False
+            bttn_save_pro.Enabled = False
+            bttn_add_pro.Enabled = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try
     End Sub
 
@@ -537,9 +543,9 @@ Partial Public Class frmallproduct
 
     Private Sub CMS_manage_del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_manage_del.Click
         Dim Row_pro As Integer = 0
-        Row_pro = dgvallproduct.CurrentRow.Index
 
-        If dgvallproduct.Rows.Count > 0 Then
+        If dgvallproduct.Rows.Count > 0 AndAlso dgvallproduct.CurrentRow IsNot Nothing Then
+            Row_pro = dgvallproduct.CurrentRow.Index
             If MsgBox("คุณต้องการลบสินค้ารหัส # " & dgvallproduct.CurrentRow.Cells(1).Value.ToString & " : " & dgvallproduct.CurrentRow.Cells(3).Value.ToString & " ใช่หรือไม่?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "โปรดยืนยันการลบข้อมูล") = MsgBoxResult.Yes Then
                 Try
                     With Cmd
