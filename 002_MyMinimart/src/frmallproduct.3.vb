@@ -94,7 +94,9 @@ Partial Public Class frmallproduct
                 End If
             End With
         Catch ex As Exception
-
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            dgvgrp_search.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try
     End Sub
     Private Sub Bselect_grp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bselect_grp.Click
@@ -187,7 +189,8 @@ Partial Public Class frmallproduct
                 End If
             End With
         Catch ex As Exception
-
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try
     End Sub
 
@@ -213,6 +216,10 @@ Partial Public Class frmallproduct
                 ' CInt rounds to the nearest whole number, half to even: "2.5" becomes 2 and "3.5"
                 ' becomes 4. The result goes back into the string variable, so the zero check
                 ' below compares the rounded text, and "0.4" is rejected as 0.
+                If Math.Round(CDbl(tempPromptQTY)) > Integer.MaxValue OrElse Math.Round(CDbl(tempPromptQTY)) < Integer.MinValue Then
+                    MsgBox("ป้อนข้อมูลสินค้าไม่ถูกต้อง", MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
+                    Exit Sub
+                End If
                 tempPromptQTY = CInt(tempPromptQTY)
                 If tempPromptQTY = "0" Then
                     MsgBox("ป้อนข้อมูลสินค้าไม่ถูกต้อง", MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
@@ -225,15 +232,15 @@ Partial Public Class frmallproduct
                                 ' back.
                                 Tr = Conn.BeginTransaction
                                 .CommandType = CommandType.Text
-                                .CommandText = "update product set pro_qty=? Where pro_code=?"
+                                .CommandText = "update product set pro_qty=pro_qty+? Where pro_code=?"
                                 .Connection = Conn
                                 ' Cmd is one command shared by every method on this form, so
                                 ' earlier parameters must be cleared before new ones are added.
                                 .Parameters.Clear()
-                                ' The new stock is the grid's shown quantity plus the entered
-                                ' amount, not a value re-read from the database. For example, 10
-                                ' shown and 5 entered writes "15".
-                                .Parameters.AddWithValue("@pro_qty", CStr(CType(dgvallproduct.CurrentRow.Cells("pro_qty").Value.ToString(), Double) + CType(tempPromptQTY, Double)))
+                                ' The entered amount is added to the stock stored in the
+                                ' database, not to the grid's shown quantity. For example, 10
+                                ' stored and 5 entered gives 15.
+                                .Parameters.AddWithValue("@pro_qty", CType(tempPromptQTY, Double))
                                 .Parameters.AddWithValue("@pro_code", dgvallproduct.CurrentRow.Cells("pro_code").Value.ToString())
                                 .Transaction = Tr
                                 .ExecuteNonQuery()
@@ -249,7 +256,7 @@ Partial Public Class frmallproduct
                                 MsgBox("เพิ่มจำนวนสินค้าเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                             End With
                         Catch ex As Exception
-                            Tr.Rollback()
+                            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                         End Try
                     End If
