@@ -243,7 +243,7 @@ Public Class frmBill
                 Tr.Commit()
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
     End Sub

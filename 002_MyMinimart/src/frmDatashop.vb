@@ -114,7 +114,7 @@ Public Class frmDatashop
                 ' user must press Bedit to retry.
                 disable_txt()
                 Bsave.Enabled = False
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                 Exit Sub
             End Try

@@ -36,7 +36,7 @@ Partial Public Class frmFix
                 End With
 
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
             End Try
         Else
@@ -148,7 +148,7 @@ Partial Public Class frmFix
                     End With
 
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                 End Try
             Else
@@ -248,7 +248,7 @@ Partial Public Class frmFix
                     End With
 
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
 
                 End Try
@@ -305,7 +305,7 @@ Partial Public Class frmFix
                 End With
 
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
             End Try
         Else
@@ -505,7 +505,7 @@ Partial Public Class frmFix
                     End With
 
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                 End Try
             Else
@@ -552,7 +552,7 @@ Partial Public Class frmFix
                 End With
 
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
             End Try
         Else

@@ -150,7 +150,7 @@ Partial Public Class frmFix
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
             End Try
         Else
@@ -393,7 +393,7 @@ Partial Public Class frmFix
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                 End Try
 
@@ -450,7 +450,7 @@ Partial Public Class frmFix
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
             End Try
         Else

@@ -152,7 +152,7 @@ Partial Public Class frmFix
             even_bttn(False)
             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
     End Sub
@@ -175,7 +175,7 @@ Partial Public Class frmFix
                 even_bttn(False)
                 MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
             End Try
         End If

@@ -233,7 +233,7 @@ Partial Public Class frmFix
             Bshow_remark_Click(sender, e)
             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
     End Sub

@@ -498,7 +498,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             ' Rollback here affects only the transaction held in Tr at the time of the exception.
-            If Tr IsNot Nothing Then Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             MsgBox("การบันทึกล้มเหลว : " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "แจ้งผิดพลาด")
         End Try
     End Sub
@@ -529,7 +529,7 @@ Partial Public Class frmMain
             Tr.Commit()
             Tr = Nothing
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             Tr = Nothing
             MsgBox("ไม่สามารถตัดสต๊อกสินค้าได้ เนื่องจาก " & ex.Message, MsgBoxStyle.Information, "แจ้งผลการทำงาน")
         End Try

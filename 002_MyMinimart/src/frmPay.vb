@@ -477,7 +477,7 @@ Public Class frmPay
             End With
         Catch ex As Exception
             MsgBox("การบันทึกล้มเหลว : " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งผิดพลาด")
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
         End Try
     End Sub
     ''' <summary>

@@ -183,7 +183,7 @@ Partial Public Class frmQuotation
 
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", _
                 MsgBoxStyle.Information, _
                 "แจ้งข้อผิดพลาด")
@@ -211,7 +211,7 @@ Partial Public Class frmQuotation
 
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", _
             MsgBoxStyle.Information, _
             "แจ้งข้อผิดพลาด")
@@ -236,7 +236,7 @@ Partial Public Class frmQuotation
 
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", _
             MsgBoxStyle.Information, _
             "แจ้งข้อผิดพลาด")
@@ -453,7 +453,7 @@ Partial Public Class frmQuotation
             even_bttn_search()
             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
         Catch ex As Exception
-            Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             del_save_error()
             MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การบันทึกข้อมูลผิดพลาด", _
             MsgBoxStyle.Information, _

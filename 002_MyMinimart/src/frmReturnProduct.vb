@@ -176,7 +176,7 @@ Public Class frmReturnProduct
             MsgBox("รับคืนสินค้าเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
             showsale(run_id)
         Catch ex As Exception
-            If Tr IsNot Nothing Then Tr.Rollback()
+            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
             Cmd.Transaction = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try

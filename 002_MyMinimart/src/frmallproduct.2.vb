@@ -30,7 +30,7 @@ Partial Public Class frmallproduct
                         End With
                     Catch ex As Exception
                         ' Rollback undoes the uncommitted delete when ExecuteNonQuery fails.
-                        Tr.Rollback()
+                        If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                         MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                     End Try
                 End If
@@ -110,7 +110,7 @@ Partial Public Class frmallproduct
                     grp_save.Enabled = False
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
             End Try
         Else
@@ -217,7 +217,7 @@ Partial Public Class frmallproduct
                                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                                 End With
                             Catch ex As Exception
-                                Tr.Rollback()
+                                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                                 MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                             End Try
                         Else
@@ -260,7 +260,7 @@ Partial Public Class frmallproduct
                                 MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                             End With
                         Catch ex As Exception
-                            Tr.Rollback()
+                            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                         End Try
                     End If
@@ -317,7 +317,7 @@ Partial Public Class frmallproduct
                             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                         End With
                     Catch ex As Exception
-                        Tr.Rollback()
+                        If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                         MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                     End Try
                 Else
@@ -564,7 +564,7 @@ Partial Public Class frmallproduct
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                 End Try
             End If

@@ -234,7 +234,7 @@ Public Class frmmember
                             MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", (0 + 64), "แจ้งผลการทำงาน")
                         End With
                     Catch ex As Exception
-                        Tr.Rollback()
+                        If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                         MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", (0 + 64), "แจ้งข้อผิดพลาด")
                     End Try
                 End If
@@ -308,7 +308,7 @@ Public Class frmmember
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", (0 + 64), "แจ้งผลการทำงาน")
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, (0 + 16), "ข้อผิดพลาด")
             End Try
         Else

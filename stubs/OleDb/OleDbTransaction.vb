@@ -30,10 +30,8 @@ Namespace Global.System.Data.OleDb
             _tr = Nothing
         End Sub
 
-        ' Rollback of a finished transaction does nothing (OLE DB would throw), because the
-        ' program's Catch blocks call Rollback whatever state the transaction is in.
         Public Sub Rollback()
-            If _tr Is Nothing Then Exit Sub
+            If _tr Is Nothing Then Throw New InvalidOperationException("This OleDbTransaction has completed; it is no longer usable.")
             Try
                 If _tr.Connection IsNot Nothing Then _tr.Rollback()
             Finally
