@@ -116,7 +116,7 @@ Partial Public Class frmFix
                 End If
             End With
         Catch EX As Exception
-
+            Product_Inuse = True
         End Try
     End Sub
 
@@ -221,7 +221,7 @@ Partial Public Class frmFix
                 End If
             End With
         Catch EX As Exception
-
+            Dataman_Inuse = True
         End Try
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class frmFix
                 End If
             End With
         Catch EX As Exception
-
+            Brand_Inuse = True
         End Try
     End Sub
 

@@ -424,6 +424,7 @@ Partial Public Class frmallproduct
                 Dr.Close()
             End With
         Catch ex As Exception
+            Product_inStock_Inuse = True
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try
     End Sub

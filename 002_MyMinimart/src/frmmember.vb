@@ -204,6 +204,7 @@ Public Class frmmember
                 End If
             End With
         Catch ex As Exception
+            Member_Inuse = True
             MsgBox("การค้นหาผิดพลาด " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งข้อผิดพลาด")
         End Try
     End Sub
