@@ -504,8 +504,8 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Writes an absolute quantity instead of decrementing in SQL. The new value is cell 9 (stock
-    ''' read earlier) minus cell 4 (quantity sold), e.g. 24 - 3 writes 21.
+    ''' Takes cell 4 (quantity sold) off the stock stored in the database, not off cell 9 (stock
+    ''' read earlier), so a stock change made meanwhile is kept, e.g. 24 stored and 3 sold gives 21.
     ''' </summary>
     Public Sub updatestock()
         Try
@@ -514,13 +514,13 @@ Partial Public Class frmMain
             For i = 0 To dgvsale.RowCount - 1
                 With Cmd
                     .CommandType = CommandType.Text
-                    .CommandText = "update product set pro_qty=? " & _
+                    .CommandText = "update product set pro_qty=pro_qty-? " & _
                     "where pro_code=?"
                     .Connection = Conn
                     .Parameters.Clear()
                     ' CInt throws on a non-integer or empty cell. The catch then rolls back the
                     ' updates of every row.
-                    .Parameters.AddWithValue("?", CStr(CInt(dgvsale.Rows(i).Cells(9).Value.ToString) - CInt(dgvsale.Rows(i).Cells(4).Value.ToString)))
+                    .Parameters.AddWithValue("?", CStr(CInt(dgvsale.Rows(i).Cells(4).Value.ToString)))
                     .Parameters.AddWithValue("?", dgvsale.Rows(i).Cells(1).Value.ToString)
                     .Transaction = Tr
                     .ExecuteNonQuery()
