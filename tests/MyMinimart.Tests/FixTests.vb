@@ -219,6 +219,27 @@ Public Class FixTests
                    f.Bcus.PerformClick()
                    f.CMS_use_all.PerformClick()
                    Assert.Equal({"001", "Notebook", "001", "Acer", "SN-00001"}, {f.Tpro_id.Text, f.Tpro_name.Text, f.Tbrand_id.Text, f.Tbrand_name.Text, f.Tsn.Text})
+                   f.Bcus.PerformClick()
+                   f.CMS_use_name.PerformClick()
+                   Assert.Equal({"", "", "", ""}, {f.Tpro_id.Text, f.Tbrand_id.Text, f.Tbrand_name.Text, f.Tsn.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Brand_add_after_an_edit_left_by_closing_the_panel_inserts_a_new_brand()
+        Ui.Run(Sub()
+                   Ui.Fresh()
+                   Ui.Sql("insert into brand values('001','Acer')")
+                   Dim f = OpenFix()
+                   f.Badd.PerformClick()
+                   f.Bbrand.PerformClick()
+                   f.Bedit_brand.PerformClick()
+                   f.Bclose_brand.PerformClick()
+                   f.Bbrand.PerformClick()
+                   f.Badd_brand.PerformClick()
+                   f.Tbrand_name2.Text = "Asus"
+                   f.Bsave_brand.PerformClick()
+                   Assert.Equal("001 Acer|002 Asus", Ui.Sql("select group_concat(brand_id||' '||brand_name,'|') from brand"))
                End Sub)
     End Sub
 

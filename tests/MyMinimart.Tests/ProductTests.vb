@@ -172,6 +172,8 @@ Public Class ProductTests
     Public Sub Stock_in_adds_the_entered_quantity()
         Ui.Run(Sub()
                    Dim f = Opened()
+                   ' A sale made since the list was loaded (20 shown) stays taken off.
+                   Ui.Sql("update product set pro_qty=17 where pro_code='8850001'")
                    Pick(f.dgvallproduct, "8850001")
                    Ui.Dialogs.Enqueue(Sub(box)
                                           box.Controls.OfType(Of TextBox).Single().Text = "5"
@@ -179,7 +181,7 @@ Public Class ProductTests
                                       End Sub)
                    Ui.Answers.Enqueue(DialogResult.Yes)
                    f.CMS_manage_stock.PerformClick()
-                   Assert.Equal(25L, Ui.Sql("select pro_qty from product where pro_code='8850001'"))
+                   Assert.Equal(22L, Ui.Sql("select pro_qty from product where pro_code='8850001'"))
                    Assert.Equal("5", f.lbladd_ago3.Text)
                End Sub)
     End Sub

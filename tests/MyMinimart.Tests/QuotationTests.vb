@@ -67,6 +67,10 @@ Public Class QuotationTests
                    q.RVat_in.Checked = True
                    Assert.Equal({"46.73", "3.27", "50.00"}, {q.Tsum_sale.Text, q.TsumVat.Text, q.TsumTotal.Text})
                    Assert.Equal("(ห้าสิบบาทถ้วน)", q.LThaiBaht.Text)
+                   q.Tvat_Value.Text = "10.00"
+                   q.RVat_out.Checked = True
+                   q.RVat_in.Checked = True
+                   Assert.Equal({"45.45", "4.55", "50.00"}, {q.Tsum_sale.Text, q.TsumVat.Text, q.TsumTotal.Text})
                    q.Bsave.PerformClick()
                    Assert.Equal("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", Ui.Messages.Last())
                    Assert.Equal(2L, Ui.Sql("select count(*) from Quotation where Qid='00001' and Qto='สมชาย' and Qtotal='50.00' and Qshopname='ร้านของฉัน'"))

@@ -178,6 +178,8 @@ Public Class SaleTests
                    Scan(m, "8850001")
                    Scan(m, "8850003")
                    Scan(m, "8850004")
+                   ' Stock taken in elsewhere while the sale is open stays.
+                   Ui.Sql("update product set pro_qty=5 where pro_code='8850004'")
                    Ui.Answers.Enqueue(DialogResult.Yes)
                    m.Bpay.PerformClick()
                    Assert.Equal("บันทึกข้อมูลการขายเสร็จสมบูรณ์", Ui.Messages.Last())
@@ -185,6 +187,7 @@ Public Class SaleTests
                    Assert.Equal(1540.0, Ui.Sql("select pro_sum from sale where pro_code='8850003'"))
                    Assert.Equal(18L, Ui.Sql("select pro_qty from product where pro_code='8850001'"))
                    Assert.Equal(11L, Ui.Sql("select pro_qty from product where pro_code='8850003'"))
+                   Assert.Equal(4L, Ui.Sql("select pro_qty from product where pro_code='8850004'"))
                    m.TS_pro_out2.PerformClick()
                    Dim f = Opened(Of frmReportSale2)()
                    f.Bprocess_report.PerformClick()
