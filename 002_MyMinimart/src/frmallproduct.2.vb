@@ -30,7 +30,7 @@ Partial Public Class frmallproduct
                         End With
                     Catch ex As Exception
                         ' Rollback undoes the uncommitted delete when ExecuteNonQuery fails.
-                        Tr.Rollback()
+                        If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                         MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                     End Try
                 End If
@@ -110,7 +110,7 @@ Partial Public Class frmallproduct
                     grp_save.Enabled = False
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
             End Try
         Else
@@ -217,7 +217,7 @@ Partial Public Class frmallproduct
                                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                                 End With
                             Catch ex As Exception
-                                Tr.Rollback()
+                                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                                 MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                             End Try
                         Else
@@ -260,7 +260,7 @@ Partial Public Class frmallproduct
                                 MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                             End With
                         Catch ex As Exception
-                            Tr.Rollback()
+                            If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                         End Try
                     End If
@@ -317,7 +317,7 @@ Partial Public Class frmallproduct
                             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                         End With
                     Catch ex As Exception
-                        Tr.Rollback()
+                        If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                         MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
                     End Try
                 Else
@@ -391,6 +391,12 @@ Partial Public Class frmallproduct
                 End If
             End With
         Catch ex As Exception
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            Flagpro = False
+            pproduct.Visible = False
+            bttn_save_pro.Enabled = False
+            bttn_add_pro.Enabled = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try
     End Sub
 
@@ -537,9 +543,9 @@ Partial Public Class frmallproduct
 
     Private Sub CMS_manage_del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_manage_del.Click
         Dim Row_pro As Integer = 0
-        Row_pro = dgvallproduct.CurrentRow.Index
 
-        If dgvallproduct.Rows.Count > 0 Then
+        If dgvallproduct.Rows.Count > 0 AndAlso dgvallproduct.CurrentRow IsNot Nothing Then
+            Row_pro = dgvallproduct.CurrentRow.Index
             If MsgBox("คุณต้องการลบสินค้ารหัส # " & dgvallproduct.CurrentRow.Cells(1).Value.ToString & " : " & dgvallproduct.CurrentRow.Cells(3).Value.ToString & " ใช่หรือไม่?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "โปรดยืนยันการลบข้อมูล") = MsgBoxResult.Yes Then
                 Try
                     With Cmd
@@ -558,7 +564,7 @@ Partial Public Class frmallproduct
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
                 Catch ex As Exception
-                    Tr.Rollback()
+                    If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                     MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                 End Try
             End If

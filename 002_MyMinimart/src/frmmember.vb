@@ -204,6 +204,7 @@ Public Class frmmember
                 End If
             End With
         Catch ex As Exception
+            Member_Inuse = True
             MsgBox("การค้นหาผิดพลาด " & ex.Message, MsgBoxStyle.Exclamation, "แจ้งข้อผิดพลาด")
         End Try
     End Sub
@@ -234,7 +235,7 @@ Public Class frmmember
                             MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", (0 + 64), "แจ้งผลการทำงาน")
                         End With
                     Catch ex As Exception
-                        Tr.Rollback()
+                        If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                         MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", (0 + 64), "แจ้งข้อผิดพลาด")
                     End Try
                 End If
@@ -308,7 +309,7 @@ Public Class frmmember
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", (0 + 64), "แจ้งผลการทำงาน")
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
                 MsgBox(ex.Message, (0 + 16), "ข้อผิดพลาด")
             End Try
         Else
