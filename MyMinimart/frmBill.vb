@@ -36,7 +36,7 @@ Public Class frmBill
         End Try
         ' Starts with one row: number 1, quantity 1, and the unit price taken from
         ' frmFix.Tcost_cus.
-        dgvBill.Rows.Add("1", "", "1", frmFix.Tcost_cus.Text.ToString, "")
+        dgvBill.Rows.Add("1", "", "1", frmFix.Tcost_cus.Text, "")
         Call cal_price()
         Me.Text = program_name & MTname
 

@@ -400,7 +400,7 @@ Partial Public Class frmFix
 
         Tgrp_name.Enabled = False
         Tsearchgrp.Focus()
-        showgroupcus(Tsearchgrp.Text.ToString)
+        showgroupcus(Tsearchgrp.Text)
     End Sub
 
 
@@ -408,7 +408,7 @@ Partial Public Class frmFix
     ''' The list is requeried on every key release, so each keystroke costs one query.
     ''' </summary>
     Private Sub Tsearchgrp_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tsearchgrp.KeyUp
-        showgroupcus(Tsearchgrp.Text.ToString)
+        showgroupcus(Tsearchgrp.Text)
     End Sub
 
     Public Sub showgroupcus(ByVal keywordgroup As String)
@@ -487,7 +487,7 @@ Partial Public Class frmFix
         End If
         Bmanage.Enabled = False
         Pdataman.Visible = True
-        show_data_man(Tdataman.Text.ToString)
+        show_data_man(Tdataman.Text)
         Tdataman.Focus()
         Badd_data.Enabled = True
         Bdel_data.Enabled = True
@@ -534,7 +534,7 @@ Partial Public Class frmFix
     ''' The list is requeried on every text change, so typing one character costs one query.
     ''' </summary>
     Private Sub Tdataman_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tdataman.TextChanged
-        show_data_man(Tdataman.Text.ToString)
+        show_data_man(Tdataman.Text)
     End Sub
 
     Private Sub BclosePdataman_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclosePdataman.Click

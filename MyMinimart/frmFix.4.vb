@@ -31,7 +31,7 @@ Partial Public Class frmFix
                     ' Commit comes before the grid refresh, so the reloaded list reads the
                     ' committed data.
                     Tr.Commit()
-                    Call showgroupcus(Tsearchgrp.Text.ToString)
+                    Call showgroupcus(Tsearchgrp.Text)
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
 
@@ -143,7 +143,7 @@ Partial Public Class frmFix
                         .Transaction = Tr
                         .ExecuteNonQuery()      ' สั่งคำสั่งทำงาน
                         Tr.Commit()
-                        Call showgroupcus(Tsearchgrp.Text.ToString)
+                        Call showgroupcus(Tsearchgrp.Text)
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
 
@@ -243,7 +243,7 @@ Partial Public Class frmFix
                         .Transaction = Tr
                         .ExecuteNonQuery()      ' สั่งคำสั่งทำงาน
                         Tr.Commit()
-                        Call show_data_man(Tdataman.Text.ToString)
+                        Call show_data_man(Tdataman.Text)
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
 
@@ -300,7 +300,7 @@ Partial Public Class frmFix
                     Tr.Commit()
                     ' The list is reloaded with the current search text so the grid keeps its
                     ' filter after the change.
-                    Call show_data_man(Tdataman.Text.ToString)
+                    Call show_data_man(Tdataman.Text)
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
 
@@ -415,11 +415,11 @@ Partial Public Class frmFix
         Tbrand_name2.Enabled = False
         Tsearch_brand.Focus()
         ' The list loads on open with whatever text is already in the search box.
-        Call show_brand(Tsearch_brand.Text.ToString)
+        Call show_brand(Tsearch_brand.Text)
     End Sub
 
     Private Sub Tsearch_brand_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Tsearch_brand.TextChanged
-        Call show_brand(Tsearch_brand.Text.ToString)
+        Call show_brand(Tsearch_brand.Text)
     End Sub
 
     Private Sub Bclose_brand_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bclose_brand.Click
@@ -500,7 +500,7 @@ Partial Public Class frmFix
                         .Transaction = Tr
                         .ExecuteNonQuery()      ' สั่งคำสั่งทำงาน
                         Tr.Commit()
-                        Call show_brand(Tsearch_brand.Text.ToString)
+                        Call show_brand(Tsearch_brand.Text)
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
 
@@ -547,7 +547,7 @@ Partial Public Class frmFix
                     .Transaction = Tr
                     .ExecuteNonQuery()      ' สั่งคำสั่งทำงาน
                     Tr.Commit()
-                    Call show_brand(Tsearch_brand.Text.ToString)
+                    Call show_brand(Tsearch_brand.Text)
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
 
@@ -610,7 +610,7 @@ Partial Public Class frmFix
     Private Sub Bsearch_by_pro_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bsearch_by_pro.Click
         Psearch_by_pro.Visible = True
         Bsearch_by_pro.Enabled = False
-        Call showsearch_fix(Tkeyword_by_pro.Text.ToString)
+        Call showsearch_fix(Tkeyword_by_pro.Text)
 
     End Sub
 
@@ -661,7 +661,7 @@ Partial Public Class frmFix
     End Sub
 
     Private Sub Tkeyword_by_pro_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Tkeyword_by_pro.TextChanged
-        Call showsearch_fix(Tkeyword_by_pro.Text.ToString)
+        Call showsearch_fix(Tkeyword_by_pro.Text)
     End Sub
 
     ''' <summary>

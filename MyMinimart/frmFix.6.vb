@@ -58,7 +58,7 @@ Partial Public Class frmFix
                         Tr.Commit()
                         ' The grid is reloaded with the current search text, so the deleted row
                         ' disappears while the filter stays as it was.
-                        Call show_claim_pro(TsearchCpro.Text.ToString)
+                        Call show_claim_pro(TsearchCpro.Text)
 
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
@@ -145,7 +145,7 @@ Partial Public Class frmFix
                     .Transaction = Tr
                     .ExecuteNonQuery()
                     Tr.Commit()
-                    Call show_claim_pro(TsearchCpro.Text.ToString)
+                    Call show_claim_pro(TsearchCpro.Text)
 
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
@@ -171,7 +171,7 @@ Partial Public Class frmFix
         Pclaim_pro.Visible = True
         BCdevice1.Enabled = False
         BCdevice2.Enabled = True
-        Call show_claim_pro(TsearchCpro.Text.ToString)
+        Call show_claim_pro(TsearchCpro.Text)
 
     End Sub
 
@@ -221,7 +221,7 @@ Partial Public Class frmFix
 
     'search name claim product 
     Private Sub TsearchCpro_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TsearchCpro.TextChanged
-        Call show_claim_pro(TsearchCpro.Text.ToString)
+        Call show_claim_pro(TsearchCpro.Text)
 
     End Sub
 
@@ -230,7 +230,7 @@ Partial Public Class frmFix
         Pclaim_pro.Visible = True
         BCdevice1.Enabled = True
         BCdevice2.Enabled = False
-        Call show_claim_pro(TsearchCpro.Text.ToString)
+        Call show_claim_pro(TsearchCpro.Text)
     End Sub
 
     ' show claim product
@@ -388,7 +388,7 @@ Partial Public Class frmFix
                         .Transaction = Tr
                         .ExecuteNonQuery()
                         Tr.Commit()
-                        Call show_claim_add(TsearchCadd.Text.ToString)
+                        Call show_claim_add(TsearchCadd.Text)
 
                         MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                     End With
@@ -445,7 +445,7 @@ Partial Public Class frmFix
                     .Transaction = Tr
                     .ExecuteNonQuery()
                     Tr.Commit()
-                    Call show_claim_add(TsearchCadd.Text.ToString)
+                    Call show_claim_add(TsearchCadd.Text)
 
                     MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
@@ -490,7 +490,7 @@ Partial Public Class frmFix
 
     'Search name claim address
     Private Sub TsearchCadd_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TsearchCadd.TextChanged
-        Call show_claim_add(TsearchCadd.Text.ToString)
+        Call show_claim_add(TsearchCadd.Text)
     End Sub
 
     ' print claim address from datagrid
@@ -530,7 +530,7 @@ Partial Public Class frmFix
         Pclaim_add.Visible = True
         BCto1.Enabled = False
         BCto2.Enabled = True
-        Call show_claim_add(TsearchCadd.Text.ToString)
+        Call show_claim_add(TsearchCadd.Text)
     End Sub
 
     ' show claim address from
@@ -538,7 +538,7 @@ Partial Public Class frmFix
         Pclaim_add.Visible = True
         BCto1.Enabled = True
         BCto2.Enabled = False
-        Call show_claim_add(TsearchCadd.Text.ToString)
+        Call show_claim_add(TsearchCadd.Text)
     End Sub
 
     'clear print claim product 1
@@ -781,7 +781,7 @@ Partial Public Class frmFix
     'show file Pic
     Private Sub PicCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicCapture.Click
         ' The current ticket number is copied to Tcus_id_pic before the path is built from it.
-        Tcus_id_pic = Trun_id.Text.ToString
+        Tcus_id_pic = Trun_id.Text
 
         ' pro_client False means pictures live under the program's own folder. True means they
         ' live under PicPath. The file name is always the ticket number plus .jpg.
@@ -802,7 +802,7 @@ Partial Public Class frmFix
     'save pic capture
     Private Sub Btakepicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btakepicture.Click
         ' Tcus_id_pic is set before frmSavePic opens.
-        Tcus_id_pic = Trun_id.Text.ToString
+        Tcus_id_pic = Trun_id.Text
         frmSavePic.Show()
     End Sub
 
@@ -812,16 +812,16 @@ Partial Public Class frmFix
         ' crashing the form.
         Try
             If pro_client = False Then
-                If IO.File.Exists(Application.StartupPath & "\Picture\" & Trun_id.Text.ToString & ".jpg") = True Then
-                    PicCapture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\Picture\" & Trun_id.Text.ToString & ".jpg")))
+                If IO.File.Exists(Application.StartupPath & "\Picture\" & Trun_id.Text & ".jpg") = True Then
+                    PicCapture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\Picture\" & Trun_id.Text & ".jpg")))
                 Else
                     ' Tickets without a photo show the placeholder image from the resources.
                     PicCapture.Image = My.Resources.pic
                 End If
             Else
 
-                If IO.File.Exists(PicPath & "\Picture\" & Trun_id.Text.ToString & ".jpg") = True Then
-                    PicCapture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(PicPath & "\Picture\" & Trun_id.Text.ToString & ".jpg")))
+                If IO.File.Exists(PicPath & "\Picture\" & Trun_id.Text & ".jpg") = True Then
+                    PicCapture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(PicPath & "\Picture\" & Trun_id.Text & ".jpg")))
                 Else
                     PicCapture.Image = My.Resources.pic
                 End If

@@ -263,21 +263,21 @@ Partial Public Class frmMain
                 .DrawString(TThaiBaht.Text, font_c, Brushes.Black, CInt(leftmargin + 60), CInt(line_y + (row_scroll * (row_h + 2))))
                 .DrawString("ราคารวมทั้งสิ้น", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 + c3 - 20), CInt(line_y + (row_scroll * (row_h))))
             End With
-            Dim w2 As SizeF = graphic.MeasureString(Ttotal.Text.ToString(), font_c)
+            Dim w2 As SizeF = graphic.MeasureString(Ttotal.Text, font_c)
             Dim wid2 As Single = w2.Width
             ' The totals are printed from the form's text boxes as they stand. They are not summed
             ' from the grid rows, so the boxes must already be up to date.
-            graphic.DrawString((Tsum_Novat.Text).ToString(), font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h))))
+            graphic.DrawString(Tsum_Novat.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h))))
 
             graphic.DrawString("จำนวนภาษีมูลค่าเพิ่ม" & "    " & Tvat.Text & " " & "%", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 - 35), CInt(line_y + (row_scroll * (row_h + 1))))
-            Dim wvat2 As SizeF = graphic.MeasureString(Tvat_value.Text.ToString(), font_c)
+            Dim wvat2 As SizeF = graphic.MeasureString(Tvat_value.Text, font_c)
             Dim wid_vat As Single = wvat2.Width
-            graphic.DrawString((Tvat_value.Text).ToString(), font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h + 1))))
+            graphic.DrawString(Tvat_value.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h + 1))))
 
             graphic.DrawString("จำนวนเงินรวมทั้งสิ้น", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 + 13), CInt(line_y + (row_scroll * (row_h + 2))))
-            Dim wttotal As SizeF = graphic.MeasureString(Ttotal.Text.ToString(), font_c)
+            Dim wttotal As SizeF = graphic.MeasureString(Ttotal.Text, font_c)
             Dim wid_total As Single = wttotal.Width
-            graphic.DrawString((Ttotal.Text).ToString(), font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h + 2))))
+            graphic.DrawString(Ttotal.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h + 2))))
 
             'ผู้รับของ
             graphic.DrawString("ลงชื่อ..................................ผู้รับของ", font10, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_scroll * (row_h + 3)))))

@@ -199,7 +199,7 @@ Partial Public Class frmMain
         Pshowgroup.BringToFront()
         Tsearchgrp.Clear()
         ' The search box was just cleared, so the pattern is "%%" and every group is listed.
-        showgroupproduct(Tsearchgrp.Text.ToString)
+        showgroupproduct(Tsearchgrp.Text)
         Tsearchgrp.Focus()
     End Sub
 
@@ -239,7 +239,7 @@ Partial Public Class frmMain
     ''' Re-queries on every key release, so the list follows the typed text.
     ''' </summary>
     Private Sub Tsearchgrp_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tsearchgrp.KeyUp
-        showgroupproduct(Tsearchgrp.Text.ToString)
+        showgroupproduct(Tsearchgrp.Text)
     End Sub
 
     Private Sub dgvgrppro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvgrppro.CellDoubleClick
@@ -403,9 +403,9 @@ Partial Public Class frmMain
                             ' vals.Add calls must therefore match this column list exactly.
                             str = "insert into sale(run_id,member_id,pro_date,pro_code,pro_grp,pro_name,pro_qty,pro_type,pro_unit,pro_discount,pro_price,vat_type,vat_ratio,vat_less,vat_cost,pro_sum,price_cost,price_cost_sum,price_cost_sum_total,sale_name,sale_time,sale_pay,pay_date)"
                             str &= "VALUES ( ?,"
-                            vals.Add(Lrunid.Text.ToString)
+                            vals.Add(Lrunid.Text)
                             str &= "?,"
-                            vals.Add(Tcusid.Text.ToString)
+                            vals.Add(Tcusid.Text)
                             str &= "?,"
                             ' Both this date and pay_date are sent as strings formatted by the
                             ' current culture.
@@ -439,19 +439,19 @@ Partial Public Class frmMain
                             ' vat_ratio, vat_less, vat_cost and pro_sum come from the bill-level
                             ' text boxes. They repeat the same values on every row of the sale.
                             str &= "?,"
-                            vals.Add(Tvat.Text.ToString)
+                            vals.Add(Tvat.Text)
                             str &= "?,"
-                            vals.Add(Tsum_Novat.Text.ToString)
+                            vals.Add(Tsum_Novat.Text)
                             str &= "?,"
-                            vals.Add(Tvat_value.Text.ToString)
+                            vals.Add(Tvat_value.Text)
                             str &= "?,"
-                            vals.Add(Tsum_sale.Text.ToString)
+                            vals.Add(Tsum_sale.Text)
                             str &= "?,"
                             vals.Add(dgvsale.Rows(i).Cells(10).Value.ToString)
                             str &= "?,"
                             vals.Add(dgvsale.Rows(i).Cells(11).Value.ToString)
                             str &= "?,"
-                            vals.Add(txt_sum_cost.Text.ToString)
+                            vals.Add(txt_sum_cost.Text)
                             str &= "?,"
                             vals.Add(login_name)
                             str &= "?,"

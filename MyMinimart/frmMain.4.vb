@@ -425,8 +425,8 @@ Partial Public Class frmMain
                 .DrawString("(ตัวอักษร)", pFont9, Brushes.Black, x_start, CInt(y_current + 3 + rw_height * rc_row))
                 .DrawString(TThaiBaht.Text, pFont10b, Brushes.Black, CInt(x_start + 60), CInt(y_current + rw_height * rc_row))
                 .DrawString("รวมเงิน", pFont10b, Brushes.Black, CInt(x_start + wColumn1 + wColumn2 + wColumn3 + 45), CInt(y_current + rw_height * rc_row))
-                w5 = .MeasureString(Ttotal.Text.ToString, pFont10b).Width
-                .DrawString(Ttotal.Text.ToString, pFont10b, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + wColumn4 + 3, CInt(y_current + rw_height * rc_row))
+                w5 = .MeasureString(Ttotal.Text, pFont10b).Width
+                .DrawString(Ttotal.Text, pFont10b, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + wColumn4 + 3, CInt(y_current + rw_height * rc_row))
 
                 ' When serial_program equals this fixed value, the footer shows payment-method
                 ' boxes and one receiver signature. Otherwise it shows customer and receiver

@@ -274,17 +274,17 @@ Partial Public Class frmMain
                 ' TThaiBaht holds the amount in words, drawn on the same line as the grand total.
                 .DrawString(TThaiBaht.Text, Font_12B, Brushes.Black, CInt(Pos_X + 60), CInt(Pos_Y + (line_space * (line_count + 2))))
                 .DrawString("ราคารวมทั้งสิ้น", Font_12B, Brushes.Black, CInt(Pos_X + W_Column1 + W_Column2 + W_Column3 - 20), CInt(Pos_Y + (line_space * (line_count))))
-                Col5 = .MeasureString(Ttotal.Text.ToString, Font_12B).Width
+                Col5 = .MeasureString(Ttotal.Text, Font_12B).Width
                 ' The first total row prints Tsum_Novat, the second Tvat_value with the rate from
                 ' Tvat, and the third Ttotal. Each value starts 3 pixels inside the last column.
-                .DrawString(Tsum_Novat.Text.ToString, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * line_count)))
+                .DrawString(Tsum_Novat.Text, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * line_count)))
                 .DrawString("จำนวนภาษีมูลค่าเพิ่ม    " + Tvat.Text + " %", Font_12B, Brushes.Black, CInt(Pos_X + W_Column1 + W_Column2 - 35), CInt(Pos_Y + (line_space * (line_count + 1))))
-                Col5 = .MeasureString(Tvat_value.Text.ToString, Font_12B).Width
+                Col5 = .MeasureString(Tvat_value.Text, Font_12B).Width
 
-                .DrawString(Tvat_value.Text.ToString, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * (line_count + 1))))
+                .DrawString(Tvat_value.Text, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * (line_count + 1))))
                 .DrawString("จำนวนเงินรวมทั้งสิ้น", Font_12B, Brushes.Black, CInt(Pos_X + +W_Column1 + W_Column2 + 13), CInt(Pos_Y + (line_space * (line_count + 2))))
-                Col5 = .MeasureString(Ttotal.Text.ToString, Font_12B).Width
-                .DrawString(Ttotal.Text.ToString, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * (line_count + 2))))
+                Col5 = .MeasureString(Ttotal.Text, Font_12B).Width
+                .DrawString(Ttotal.Text, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * (line_count + 2))))
                 ' The signature lines start 20 pixels below the totals band, in three blocks at
                 ' offsets 0, 235 and 470 from the left margin.
                 .DrawString("ลงชื่อ..................................ผู้รับของ", Font_12, Brushes.Black, Pos_X, CInt(Pos_Y + 20 + (line_space * (line_count + 3))))

@@ -293,7 +293,7 @@ Partial Public Class frmMain
                         For i As Integer = 0 To .RowCount - 1
                             ' Matching here is trimmed but case-sensitive. A repeat scan adds one
                             ' unit to the existing line instead of adding a new line.
-                            If dgvsale.Rows(i).Cells(1).Value.ToString.Trim = Tbarcode.Text.ToString.Trim Then
+                            If dgvsale.Rows(i).Cells(1).Value.ToString.Trim = Tbarcode.Text.Trim Then
                                 dgvsale.Item(4, i).Value = Val(dgvsale.Item(4, i).Value) + 1
                                 Lproname_sale.Text = d.Rows(0).Item("pro_name").ToString
                                 ' The string is converted to Double implicitly. A non-numeric

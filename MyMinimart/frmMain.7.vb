@@ -302,9 +302,9 @@ Partial Public Class frmMain
             g.DrawString("(ตัวอักษร)", PFt, Brushes.Black, leftmargin, CInt(nowy + 3 + (chardead * conpage1)))
             g.DrawString(TThaiBaht.Text, PFt5, Brushes.Black, CInt(leftmargin + 60), CInt(nowy + (chardead * conpage1)))
             g.DrawString("รวมเงิน", PFt5, Brushes.Black, CInt(leftmargin + a1 + a2 + a3 + 45), CInt(nowy + (chardead * conpage1)))
-            d = g.MeasureString(Ttotal.Text.ToString, PFt5)
+            d = g.MeasureString(Ttotal.Text, PFt5)
             totalwidth = d.Width
-            g.DrawString(Ttotal.Text.ToString, PFt5, Brushes.Black, leftmargin + a1 + a2 + a3 + a4 + 3, CInt(nowy + (chardead * conpage1)))
+            g.DrawString(Ttotal.Text, PFt5, Brushes.Black, leftmargin + a1 + a2 + a3 + a4 + 3, CInt(nowy + (chardead * conpage1)))
             g.DrawString("ลงชื่อ..................................ผู้รับของ", PFt4, Brushes.Black, leftmargin, CInt(nowy + (chardead * (conpage1 + 1))) - 3)
             g.DrawString("ลงชื่อ..................................ผู้ส่งของ", PFt4, Brushes.Black, leftmargin + 237, CInt(nowy + (chardead * (conpage1 + 1))) - 3)
             g.DrawString("ลงชื่อ..................................ผู้มีอำนาจลงนาม", PFt4, Brushes.Black, leftmargin + 470, CInt(nowy + (chardead * (conpage1 + 1))) - 3)

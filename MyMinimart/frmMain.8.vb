@@ -337,7 +337,7 @@ Partial Public Class frmMain
         PrintWriter.DrawString(TThaiBaht.Text, Pfont16b, Brushes.Black, CInt(Plx + 60), CInt(Poy + (PLineno * LineVh)))
 
         PrintWriter.DrawString("รวมสุทธิ", Pfont16b, Brushes.Black, CInt(Plx + PcolX + PcolW + PrnqtyX + 30), CInt(Poy + (PLineno * LineVh)))
-        PrintWriter.DrawString(Ttotal.Text.ToString, Pfont16b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, CInt(Poy + (PLineno * LineVh))) 'จำนวนเงิน
+        PrintWriter.DrawString(Ttotal.Text, Pfont16b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, CInt(Poy + (PLineno * LineVh))) 'จำนวนเงิน
 
 
         ' Signatures use the rows at 235 + 29*27 = 1018, and the dates below them use 235 + 29*28

@@ -285,11 +285,11 @@ Partial Public Class frmMain
 
                 .DrawString("รวมสุทธิ", f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 30, y1 + (row_height * (fetch_col))) 'ท้ายรายการราคารวม
 
-                total_span = .MeasureString(Ttotal.Text.ToString, f14b).Width
+                total_span = .MeasureString(Ttotal.Text, f14b).Width
 
                 ' The total is printed as Ttotal's text, not reformatted, so it appears exactly as
                 ' shown on screen.
-                .DrawString(Ttotal.Text.ToString, f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + (row_height * (fetch_col))) 'จำนวนเงินรวม
+                .DrawString(Ttotal.Text, f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + (row_height * (fetch_col))) 'จำนวนเงินรวม
 
 
                 ' When serial_program equals this exact value, cash and transfer boxes plus a

@@ -89,9 +89,9 @@ Partial Public Class frmQuotation
             G.DrawString(Tadd3.Text, Font_14_N, Brushes.Black, X, y + 105) 'ที่อยู่ 3
         End If
         Dim address_width As Single
-        Dim address1_width As Single = CInt(G.MeasureString(Tadd1.Text.ToString, Head_16_B).Width)
-        Dim address2_width As Single = CInt(G.MeasureString(Tadd2.Text.ToString, Font_14_N).Width)
-        Dim address3_width As Single = CInt(G.MeasureString(Tadd3.Text.ToString, Font_14_N).Width)
+        Dim address1_width As Single = CInt(G.MeasureString(Tadd1.Text, Head_16_B).Width)
+        Dim address2_width As Single = CInt(G.MeasureString(Tadd2.Text, Font_14_N).Width)
+        Dim address3_width As Single = CInt(G.MeasureString(Tadd3.Text, Font_14_N).Width)
         ' Strict ">" means a tie for the widest line (e.g. 200, 200, 150) falls through to the
         ' fixed width of 300.
         If address1_width > address2_width And address1_width > address3_width Then
@@ -106,8 +106,8 @@ Partial Public Class frmQuotation
         Dim rectFoot As New Rectangle(X_startH, y + 50, address_width + 20, G.MeasureString("ก", Font_14_N).Height * 3)
 
         'เลขที่ วันที่
-        Dim Tnowidth As Single = CInt(G.MeasureString(Tno.Text.ToString, Font_14_N).Width)
-        Dim Tdatewidth As Single = CInt(G.MeasureString(Tdate.Text.ToString, Font_14_N).Width)
+        Dim Tnowidth As Single = CInt(G.MeasureString(Tno.Text, Font_14_N).Width)
+        Dim Tdatewidth As Single = CInt(G.MeasureString(Tdate.Text, Font_14_N).Width)
         G.DrawString("เลขที่", Font_14_B, Brushes.Black, X + 600, y + 55)
         G.DrawString("วันที่", Font_14_B, Brushes.Black, X + 600, y + 80)
         ' Number and date are right-aligned to end 60 units before the paper's right edge,
@@ -135,7 +135,7 @@ Partial Public Class frmQuotation
         G.DrawString("โทรศัพท์", Font_14_B, Brushes.Black, X, y + 255)
         G.DrawString(Ttel.Text, Font_14_N, Brushes.Black, X + 70, y + 255)
         'ขอเสนอราคา
-        Dim Tel_width As Single = CInt(G.MeasureString(Ttel.Text.ToString, Font_14_N).Width)
+        Dim Tel_width As Single = CInt(G.MeasureString(Ttel.Text, Font_14_N).Width)
         ' The sentence follows the phone number: 70 is the number's own offset, plus a 20-unit
         ' gap.
         G.DrawString("ขอเสนอราคา ดังต่อไปนี้", Font_14_N, Brushes.Black, X + Tel_width + 90, y + 255)
@@ -249,9 +249,9 @@ Partial Public Class frmQuotation
         Dim total_vat_w As Single = 0
         Dim total_w As Single = 0
 
-        total_sum_w = CInt(G.MeasureString(Tsum_sale.Text.ToString, Head_16).Width)
-        total_vat_w = CInt(G.MeasureString(TsumVat.Text.ToString, Head_16).Width)
-        total_w = CInt(G.MeasureString(TsumTotal.Text.ToString, Head_16_B).Width)
+        total_sum_w = CInt(G.MeasureString(Tsum_sale.Text, Head_16).Width)
+        total_vat_w = CInt(G.MeasureString(TsumVat.Text, Head_16).Width)
+        total_w = CInt(G.MeasureString(TsumTotal.Text, Head_16_B).Width)
 
         G.DrawString(TextBox23.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * y_print)) 'รวมเงิน
         G.DrawString(Tsum_sale.Text, Head_16, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * y_print)) 'price
@@ -274,13 +274,13 @@ Partial Public Class frmQuotation
         ' Each value is placed after the measured width of the text before it, plus a 15-unit gap,
         ' so longer text pushes the following words right.
         G.DrawString(Tlife.Text, Font_14_B, Brushes.Black, X_startH + Width1 + 15, y + 540)
-        Dim Width2 As Single = (G.MeasureString(Tlife.Text.ToString, Font_14_B).Width)
+        Dim Width2 As Single = (G.MeasureString(Tlife.Text, Font_14_B).Width)
         G.DrawString("วัน นับจากวันที่เสนอราคา", Font_14_N, Brushes.Black, X_startH + Width1 + 15 + Width2 + 15, y + 540)
 
         G.DrawString("กำหนดส่งมอบของหรือทำงานให้เสร็จภายใน", Font_14_N, Brushes.Black, X_startH, y + 565)
         Dim Width3 As Single = (G.MeasureString("กำหนดส่งมอบของหรือทำงานให้เสร็จภายใน", Font_14_N).Width)
         G.DrawString(Tsubmit.Text, Font_14_B, Brushes.Black, X_startH + Width3 + 15, y + 565)
-        Dim Width4 As Single = (G.MeasureString(Tsubmit.Text.ToString, Font_14_B).Width)
+        Dim Width4 As Single = (G.MeasureString(Tsubmit.Text, Font_14_B).Width)
         G.DrawString("วัน นับจากวันที่ได้รับคำสั่งซื้อ", Font_14_N, Brushes.Black, X_startH + Width3 + 15 + Width4 + 15, y + 565)
 
         G.DrawString("จึงเสนอราคามาเพื่อพิจารณา ถ้าตกลงขอได้โปรดออกใบสั่งซื้อให้ด้วย", Font_14_N, Brushes.Black, X_startH, y + 590)
@@ -335,8 +335,8 @@ Partial Public Class frmQuotation
                 ' added before the Qto pattern. With an empty search box the pattern becomes "%%",
                 ' which matches every row whose Qto is not null.
                 .CommandText = "Select Qid,Qdate,Qto,Qtotal from quotation where Qid=? OR Qto like ? GROUP BY Qid,Qdate,Qto,Qtotal"
-                .Parameters.AddWithValue("Qid", Tquot_src.Text.Trim.ToString)
-                .Parameters.AddWithValue("Qto", "%" & Tquot_src.Text.Trim.ToString & "%")
+                .Parameters.AddWithValue("Qid", Tquot_src.Text.Trim)
+                .Parameters.AddWithValue("Qto", "%" & Tquot_src.Text.Trim & "%")
             Else
                 ' Dates are written as Access #month-day-year# literals, so the format must stay
                 ' month first. BETWEEN includes both ends, and a begin date later than the end

@@ -64,7 +64,7 @@ Partial Public Class frmallproduct
             If Flaggroup = False Then
                 'ตรวจสอบชื่อกลุ่ม
                 For i = 0 To dgvgrp.RowCount - 1
-                    If dgvgrp.Rows(i).Cells(1).Value.ToString.ToLower.Trim = Tgrp_name.Text.ToString.ToLower.Trim Then
+                    If dgvgrp.Rows(i).Cells(1).Value.ToString.ToLower.Trim = Tgrp_name.Text.ToLower.Trim Then
                         MsgBox("มีกลุ่มสินค้านี้แล้ว", MsgBoxStyle.Exclamation, "แจ้งเตือน")
                         Exit Sub
                     End If
@@ -149,16 +149,16 @@ Partial Public Class frmallproduct
             ' rather than a Date value.
             .AddWithValue("@pro_date", CStr(Date.Today.Date))
             If forinsert Then
-                .AddWithValue("@pro_code", Tcode.Text.ToString.Trim)
+                .AddWithValue("@pro_code", Tcode.Text.Trim)
             End If
-            .AddWithValue("@grp_id", Tgrp_id_pro.Text.ToString.Trim)
-            .AddWithValue("@pro_name", Tname.Text.ToString.Trim)
-            .AddWithValue("@pro_qty", Tqty.Text.ToString.Trim)
-            .AddWithValue("@pro_type", Ttype.Text.ToString.Trim)
-            .AddWithValue("@pro_price_sale", Tprice_sale.Text.ToString.Trim)
-            .AddWithValue("@pro_price_cost", Tprice_cost.Text.ToString.Trim)
+            .AddWithValue("@grp_id", Tgrp_id_pro.Text.Trim)
+            .AddWithValue("@pro_name", Tname.Text.Trim)
+            .AddWithValue("@pro_qty", Tqty.Text.Trim)
+            .AddWithValue("@pro_type", Ttype.Text.Trim)
+            .AddWithValue("@pro_price_sale", Tprice_sale.Text.Trim)
+            .AddWithValue("@pro_price_cost", Tprice_cost.Text.Trim)
             If Not forinsert Then
-                .AddWithValue("@pro_code", Tcode.Text.ToString.Trim)
+                .AddWithValue("@pro_code", Tcode.Text.Trim)
             End If
         End With
     End Sub
@@ -490,7 +490,7 @@ Partial Public Class frmallproduct
         Pshowgroup.BringToFront()
         Tsearchgrp.Clear()
         ' Clearing the search box first makes the popup open with the full group list.
-        Call showgroupproduct(Tsearchgrp.Text.ToString())
+        Call showgroupproduct(Tsearchgrp.Text)
     End Sub
 
     Public Sub showgroupproduct(ByVal keywordgroup As String)
@@ -534,7 +534,7 @@ Partial Public Class frmallproduct
     End Sub
 
     Private Sub Tsearchgrp_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tsearchgrp.KeyUp
-        Call showgroupproduct(Tsearchgrp.Text.ToString())
+        Call showgroupproduct(Tsearchgrp.Text)
     End Sub
 
     Private Sub bttnexit_grp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bttnexit_grp.Click

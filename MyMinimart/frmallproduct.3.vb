@@ -6,7 +6,7 @@ Partial Public Class frmallproduct
     ''' one is found.
     ''' </summary>
     Private Sub Tcode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tcode.LostFocus
-        search_procode(Tcode.Text.ToString())
+        search_procode(Tcode.Text)
     End Sub
 
     Sub clear_txt_addpro()
@@ -104,11 +104,11 @@ Partial Public Class frmallproduct
         ' Bselect_grp stays disabled while the group panel is open. It is enabled again only by
         ' the panel's exit button or by picking a group.
         Bselect_grp.Enabled = False
-        showgroupproduct_search(Tsearchgrp_search.Text.ToString())
+        showgroupproduct_search(Tsearchgrp_search.Text)
     End Sub
 
     Private Sub Tsearchgrp_search_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tsearchgrp_search.KeyUp
-        showgroupproduct_search(Tsearchgrp_search.Text.ToString())
+        showgroupproduct_search(Tsearchgrp_search.Text)
     End Sub
 
     Private Sub dgvgrp_search_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvgrp_search.CellDoubleClick

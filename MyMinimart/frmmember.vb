@@ -190,7 +190,7 @@ Public Class frmmember
                 .CommandText = "Select member_id" & _
                                " From sale " & _
                                "where member_id=?"
-                .Parameters.AddWithValue("@member_id", Tid.Text.ToString)
+                .Parameters.AddWithValue("@member_id", Tid.Text)
                 Dr = .ExecuteReader
                 If Dr.HasRows = True Then
                     Dim dt As New DataTable
@@ -291,15 +291,15 @@ Public Class frmmember
                     .Parameters.Clear()
                     ' OleDb binds ? placeholders by position, not name. member_id goes first for
                     ' the insert and last for the update, matching the Where clause.
-                    If Flag = False Then .Parameters.AddWithValue("@member_id", Tid.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_idcode", Tidcode.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_name", Tname.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_shop", Tshop.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_address", Taddress.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_tel", Ttel.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_fax", Tfax.Text.ToString.Trim)
-                    .Parameters.AddWithValue("@member_email", Temail.Text.ToString.Trim)
-                    If Flag = True Then .Parameters.AddWithValue("@member_id", Tid.Text.ToString.Trim)
+                    If Flag = False Then .Parameters.AddWithValue("@member_id", Tid.Text.Trim)
+                    .Parameters.AddWithValue("@member_idcode", Tidcode.Text.Trim)
+                    .Parameters.AddWithValue("@member_name", Tname.Text.Trim)
+                    .Parameters.AddWithValue("@member_shop", Tshop.Text.Trim)
+                    .Parameters.AddWithValue("@member_address", Taddress.Text.Trim)
+                    .Parameters.AddWithValue("@member_tel", Ttel.Text.Trim)
+                    .Parameters.AddWithValue("@member_fax", Tfax.Text.Trim)
+                    .Parameters.AddWithValue("@member_email", Temail.Text.Trim)
+                    If Flag = True Then .Parameters.AddWithValue("@member_id", Tid.Text.Trim)
                     .Transaction = Tr
                     .ExecuteNonQuery()
                     Tr.Commit()
