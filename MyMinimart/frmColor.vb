@@ -19,9 +19,8 @@ Public Class frmColor
     Private Sub frmColor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             With Conn
-                ' A state of 1 means the connection is already open, and its connection string
-                ' cannot be changed until it is closed.
-                If .State = 1 Then .Close()
+                ' An open connection's connection string cannot be changed until it is closed.
+                If .State = ConnectionState.Open Then .Close()
                 .ConnectionString = strconn
                 .Open()
             End With

@@ -585,7 +585,7 @@ Partial Public Class frmFix
 
     Private Sub Tcus_src_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tcus_src.KeyPress
         ' Enter runs the search, as Bsearchcus does.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             show_data_cus(Tcus_src.Text.Trim)
         End If
     End Sub

@@ -186,7 +186,7 @@ Partial Public Class frmFix
     End Sub
 
     Private Sub Tsearch_by_no_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tsearch_by_no.KeyPress
-        If e.KeyChar = Chr(13) Then search_fix()
+        If e.KeyChar = ChrW(Keys.Enter) Then search_fix()
     End Sub
 
     Sub search_fix()

@@ -261,7 +261,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Tproname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tproname.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             search_product()
         End If
     End Sub

@@ -532,9 +532,9 @@ Partial Public Class frmMain
         showreportsale()
     End Sub
     Private Sub Tkeyword_no_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tkeyword_no.KeyPress
-        ' Chr(13) is Enter. It runs the same lookup as the button but does not call
+        ' Enter runs the same lookup as the button but does not call
         ' showreportsale.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Tvat.ReadOnly = True
             Flagdgvsale = True
             showkeyword_no(Tkeyword_no.Text)

@@ -236,7 +236,7 @@ Public Class frmPay
     End Sub
     Private Sub Trun_id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Trun_id.KeyPress
         ' Enter runs the search.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             showreportsale()
         End If
     End Sub

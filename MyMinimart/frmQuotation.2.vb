@@ -391,9 +391,9 @@ Partial Public Class frmQuotation
     End Sub
 
     Private Sub Tquot_src_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tquot_src.KeyPress
-        ' Chr(13) is the Enter key, so pressing Enter in the box runs the same search as the
+        ' Pressing Enter in the box runs the same search as the
         ' button.
-        If e.KeyChar = Chr(13) Then showquot()
+        If e.KeyChar = ChrW(Keys.Enter) Then showquot()
     End Sub
 
     Private Sub RVat_in_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RVat_in.CheckedChanged

@@ -41,7 +41,7 @@ Public Class frmReturnProduct
     End Sub
 
     Private Sub Trun_id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Trun_id.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Bsearch.PerformClick()
         End If
     End Sub
@@ -102,7 +102,7 @@ Public Class frmReturnProduct
 
     Private Sub Tqty_return_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tqty_return.KeyPress
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Breturn.PerformClick()
         End If
     End Sub

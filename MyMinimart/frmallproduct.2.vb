@@ -589,7 +589,7 @@ Partial Public Class frmallproduct
         ' CheckNumberChar.
         e.Handled = CheckNumberChar(Asc(e.KeyChar))
         ' Enter (character 13) moves on to the product name instead of being typed.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Tname.Focus()
         End If
     End Sub

@@ -127,7 +127,7 @@ Partial Public Class frmallproduct
 
     Private Sub Tsearch_qty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         e.Handled = CheckDigitOnly2(Asc(e.KeyChar))
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             addStockNow()
         End If
     End Sub
@@ -477,7 +477,7 @@ Partial Public Class frmallproduct
     End Sub
 
     Private Sub Tcode1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tcode1.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             allproduct(True)
         End If
     End Sub

@@ -216,7 +216,7 @@ Public Class frmmember
             ' Code 00000 is never deleted, and Bedit never edits it.
             If Tid.Text <> "00000" Then
                 ' 4 + 32 is Yes/No buttons with a question icon. Only Yes goes on to delete.
-                If MsgBox("คุณต้องการลบข้อมูลลูกค้ารหัส " & Tid.Text & " ใช่หรือไม่?", (4 + 32), "โปรดยืนยันการลบข้อมูล") = MsgBoxResult.Yes Then
+                If MsgBox("คุณต้องการลบข้อมูลลูกค้ารหัส " & Tid.Text & " ใช่หรือไม่?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "โปรดยืนยันการลบข้อมูล") = MsgBoxResult.Yes Then
                     Try
                         With Cmd
                             ' While a transaction is open on Conn, the command must carry that
@@ -232,17 +232,17 @@ Public Class frmmember
                             Tr.Commit()
                             showcusmember()
                             form_normal()
-                            MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", (0 + 64), "แจ้งผลการทำงาน")
+                            MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                         End With
                     Catch ex As Exception
                         If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
-                        MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", (0 + 64), "แจ้งข้อผิดพลาด")
+                        MsgBox("หมายเลขผิดพลาด  (" & Err.Number & ");" & ex.Message & "การลบข้อมูลผิดพลาด", MsgBoxStyle.Information, "แจ้งข้อผิดพลาด")
                     End Try
                 End If
-            Else : MsgBox("ไม่อนุญาตให้ลบชื่อนี้", (0 + 64), "แจ้งผลการทำงาน")
+            Else : MsgBox("ไม่อนุญาตให้ลบชื่อนี้", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
             End If
         Else
-            MsgBox("มีข้อมูลลูกค้ารหัส : " & Tid.Text & " กำลังใช้งานอยู่ในระบบ", (16), "แจ้งผลการทำงาน")
+            MsgBox("มีข้อมูลลูกค้ารหัส : " & Tid.Text & " กำลังใช้งานอยู่ในระบบ", MsgBoxStyle.Critical, "แจ้งผลการทำงาน")
         End If
     End Sub
 
@@ -252,9 +252,9 @@ Public Class frmmember
                 txt_enable()
                 Bsave.Enabled = True
                 Flag = True
-            Else : MsgBox("กรุณาเลือกรายชื่อที่ต้องการแก้ไข", (0 + 64), "แจ้งผลการทำงาน")
+            Else : MsgBox("กรุณาเลือกรายชื่อที่ต้องการแก้ไข", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
             End If
-        Else : MsgBox("ไม่อนุญาตให้แก้ไขชื่อนี้", (0 + 64), "แจ้งผลการทำงาน")
+        Else : MsgBox("ไม่อนุญาตให้แก้ไขชื่อนี้", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
         End If
     End Sub
 
@@ -306,14 +306,14 @@ Public Class frmmember
                     showcusmember()
                     form_normal()
                     Flag = False
-                    MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", (0 + 64), "แจ้งผลการทำงาน")
+                    MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                 End With
             Catch ex As Exception
                 If Tr IsNot Nothing AndAlso Tr.Connection IsNot Nothing Then Tr.Rollback()
-                MsgBox(ex.Message, (0 + 16), "ข้อผิดพลาด")
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
             End Try
         Else
-            MsgBox("กรุณาป้อนข้อมูลหลักให้ครบ", (0 + 48), "แจ้งผลการทำงาน")
+            MsgBox("กรุณาป้อนข้อมูลหลักให้ครบ", MsgBoxStyle.Exclamation, "แจ้งผลการทำงาน")
         End If
     End Sub
 
@@ -414,7 +414,7 @@ Public Class frmmember
             crvViewer.crvMember.ReportSource = rptMember
             crvViewer.Show()
         Catch ex As Exception
-            MsgBox(ex.Message, (0 + 16), "แจ้งข้อผิดพลาด")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
     End Sub
 End Class
