@@ -5,8 +5,8 @@ using System.Windows.Forms;
 namespace ManageDB
 {
     // Chooses the database that MyMinimart opens. MyMinimart finds it through Setting.txt beside
-    // the exe: one line "db_path,qqto1" with no newline (frmDatashop writes it the same way).
-    // qqto1 is MyMinimart's print-copy setting and is written back as the file holds it.
+    // the exe: one line "db_path,print_copy" with no newline (frmDatashop writes it the same way).
+    // print_copy is MyMinimart's print-copy setting and is written back as the file holds it.
     public partial class frmManageDBiCom : Form
     {
         // The Setting.txt that MyMinimart reads; the two programs ship in one folder.
@@ -22,8 +22,8 @@ namespace ManageDB
             try
             {
                 string db_path;
-                int qqto1;
-                ReadSetting(out db_path, out qqto1);
+                int print_copy;
+                ReadSetting(out db_path, out print_copy);
                 Tdb_path.Text = db_path;
             }
             catch (Exception ex)
@@ -32,11 +32,11 @@ namespace ManageDB
             }
         }
 
-        // Reads Setting.txt. No file yet gives an empty path and qqto1 = 0.
-        private void ReadSetting(out string db_path, out int qqto1)
+        // Reads Setting.txt. No file yet gives an empty path and print_copy = 0.
+        private void ReadSetting(out string db_path, out int print_copy)
         {
             db_path = "";
-            qqto1 = 0;
+            print_copy = 0;
             if (!File.Exists(SettingFile))
             {
                 return;
@@ -49,7 +49,7 @@ namespace ManageDB
                 return;
             }
             db_path = line.Substring(0, comma);
-            int.TryParse(line.Substring(comma + 1).Trim(), out qqto1);
+            int.TryParse(line.Substring(comma + 1).Trim(), out print_copy);
         }
 
         private void Bbrowse_Click(object sender, EventArgs e)
@@ -91,11 +91,11 @@ namespace ManageDB
             }
             try
             {
-                // qqto1 is read again now, so a print-copy change made in MyMinimart meanwhile is kept.
+                // print_copy is read again now, so a print-copy change made in MyMinimart meanwhile is kept.
                 string old_path;
-                int qqto1;
-                ReadSetting(out old_path, out qqto1);
-                File.WriteAllText(SettingFile, db_path + "," + qqto1);
+                int print_copy;
+                ReadSetting(out old_path, out print_copy);
+                File.WriteAllText(SettingFile, db_path + "," + print_copy);
                 Tdb_path.Text = db_path;
                 MessageBox.Show("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", "แจ้งผลการทำงาน", MessageBoxButtons.OK, MessageBoxIcon.Information);
             }

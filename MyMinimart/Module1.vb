@@ -3,10 +3,10 @@
 ''' for titles and letterheads, the status colours, and the flags one form sets for the next.
 ''' </summary>
 Module Module1
-    'ฐานข้อมูล: Setting.txt บรรทัดเดียว "db_path,qqto1" อ่านตอนเริ่มโปรแกรม
+    'ฐานข้อมูล: Setting.txt บรรทัดเดียว "db_path,print_copy" อ่านตอนเริ่มโปรแกรม
     Public strconn As String
     Public db_path As String
-    Public qqto1 As Integer
+    Public print_copy As Integer
     Public program_name As String = "MyMinimart"
 
     'ข้อมูลร้านค้าจาก datashop

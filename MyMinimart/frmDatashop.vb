@@ -23,9 +23,9 @@ Public Class frmDatashop
 
         ' Setting Checked to True raises CheckedChanged, which rewrites Setting.txt during load.
         ' Any value other than 0 or 1 leaves the box as the designer set it.
-        If qqto1 = 1 Then
+        If print_copy = 1 Then
             CprintCopy.Checked = True
-        ElseIf qqto1 = 0 Then
+        ElseIf print_copy = 0 Then
             CprintCopy.Checked = False
         End If
 
@@ -155,17 +155,17 @@ Public Class frmDatashop
 
     Private Sub CprintCopy_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CprintCopy.CheckedChanged
         If CprintCopy.Checked = True Then
-            qqto1 = 1
+            print_copy = 1
         Else
-            qqto1 = 0
+            print_copy = 0
         End If
-        copyID = qqto1.ToString
+        copyID = print_copy.ToString
         Try
-            ' The file is overwritten with one line in the form db_path,qqto1. Write errors are
-            ' shown to the user; qqto1 still changes in memory while the file keeps the old value.
+            ' The file is overwritten with one line in the form db_path,print_copy. Write errors are
+            ' shown to the user; print_copy still changes in memory while the file keeps the old value.
             Dim Ow As New StreamWriter(Application.StartupPath & "\Setting.txt")
             Ow.Write(db_path & ",")
-            Ow.Write(qqto1)
+            Ow.Write(print_copy)
             Ow.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")

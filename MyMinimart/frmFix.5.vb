@@ -32,12 +32,12 @@ Partial Public Class frmFix
             Y = Xsum
             Dim p As Integer = 0, Wbill2, wtel, wdate, wuser, bfm As Single
 
-            ' qqto1 sets the number of copies. At 0 the loop runs once, no label is drawn, and Y
+            ' print_copy sets the number of copies. At 0 the loop runs once, no label is drawn, and Y
             ' keeps the value 30 from above. At 1 the first pass draws the first label at the top,
             ' and the second pass starts 550 lower with the second label.
-            For p = 0 To qqto1
+            For p = 0 To print_copy
                 '' เริ่ม group ที่ 2
-                If qqto1 = 0 Then
+                If print_copy = 0 Then
 
                 ElseIf p = 1 Then
                     Y = 550 + 30 : .DrawString("สำเนา", Ftb, Brushes.Black, 725 + 13, 550 + 25)
@@ -91,7 +91,7 @@ Partial Public Class frmFix
                 If p = 0 Then
                     .DrawLine(Pens.Black, CInt(xleft), CInt(Y + 115), xleft + 740, CInt(Y + 115))
                     'หัวform1
-                    If qqto1 = 1 Then
+                    If print_copy = 1 Then
                         ' The grey divider at Y+520 is drawn only when two copies print, and it
                         ' sits between them.
                         .DrawLine(Pens.DarkGray, 0, CInt(Y + 520), xleft + 800, CInt(Y + 520))

@@ -36,7 +36,7 @@ Partial Public Class frmFix
     End Sub
 
     ''' <summary>
-    ''' The repair receipt of the job on screen (one copy, or original and copy when qqto1 is 1),
+    ''' The repair receipt of the job on screen (one copy, or original and copy when print_copy is 1),
     ''' with the remark lines refix1..3.
     ''' </summary>
     Private Sub PrnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
@@ -56,9 +56,9 @@ Partial Public Class frmFix
             Next
             If Tother.Text.Trim <> "" Then items.Add(Tother.Text.Trim)
 
-            For p As Integer = 0 To qqto1
+            For p As Integer = 0 To print_copy
                 If p = 0 Then Y = 0 Else Y = 550
-                If qqto1 = 1 Then
+                If print_copy = 1 Then
                     If p = 0 Then
                         .DrawString("ต้นฉบับ", Ftb, Brushes.Black, 725, 25)
                         .DrawLine(Pens.DarkGray, 0, 550, xleft + 800, 550)

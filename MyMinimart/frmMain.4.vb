@@ -172,7 +172,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Draws one page holding either one receipt or two (original on top, copy below), depending on
-    ''' qqto1. All coordinates are in the printer graphics' default unit of 1/100 inch. The item
+    ''' print_copy. All coordinates are in the printer graphics' default unit of 1/100 inch. The item
     ''' table has room for rc_row (9) rows, and callers send more than 9 rows to another document.
     ''' </summary>
     Private Sub PrnDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
@@ -259,10 +259,10 @@ Partial Public Class frmMain
             x_current = x_start
             y_current = y_start
             Dim pword As Integer
-            ' qqto1 = 0 draws one receipt with no original/copy label. qqto1 = 1 draws the
+            ' print_copy = 0 draws one receipt with no original/copy label. print_copy = 1 draws the
             ' original at the top (y 30) and the copy at the bottom (y 580) of the same page.
-            For pword = 0 To qqto1
-                If qqto1 = 0 Then
+            For pword = 0 To print_copy
+                If print_copy = 0 Then
                 Else
                     If pword = 1 Then
                         y_current = 580
@@ -444,7 +444,7 @@ Partial Public Class frmMain
             Next
             ' The dashed tear line is drawn once, after both receipts, at y 540. That is between
             ' the original's signature line and the copy's header at 580.
-            If qqto1 = 1 Then
+            If print_copy = 1 Then
                 .DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", pFont10, Brushes.Black, 1, 540)
             End If
         End With

@@ -8,7 +8,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Draws the delivery note: shop header, customer, a nine-row item table, the total in words
-    ''' and figures, and signature lines. With qqto1 = 0 it draws one note; with qqto1 = 1 it draws
+    ''' and figures, and signature lines. With print_copy = 0 it draws one note; with print_copy = 1 it draws
     ''' an original and a copy on one page.
     ''' </summary>
     Private Sub PrnDoc3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc3.PrintPage
@@ -125,11 +125,11 @@ Partial Public Class frmMain
         nowx = leftmargin
         nowy = topmargin
 
-        ' With qqto1 = 0 only one pass runs, at the top, and no original/copy label is drawn. Any
-        ' other value makes the loop run qqto1 + 1 times, but only pass 1 gets the lower-half
-        ' position. With qqto1 = 1, pass 1 draws the copy on the lower half of the same page.
-        For ii = 0 To qqto1 ' พิมพ์กลุ่ม
-            If qqto1 <> 0 Then
+        ' With print_copy = 0 only one pass runs, at the top, and no original/copy label is drawn. Any
+        ' other value makes the loop run print_copy + 1 times, but only pass 1 gets the lower-half
+        ' position. With print_copy = 1, pass 1 draws the copy on the lower half of the same page.
+        For ii = 0 To print_copy ' พิมพ์กลุ่ม
+            If print_copy <> 0 Then
                 If ii = 1 Then
                     nowy = 580
                     g.DrawString("สำเนา", PFt5, Brushes.Black, 733, 575)
@@ -314,7 +314,7 @@ Partial Public Class frmMain
 
         Next
 
-        If qqto1 = 1 Then
+        If print_copy = 1 Then
             ' The dashed cut line at y 540 falls between the original's date line near 489 and the
             ' copy's label at 575.
             g.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", PFt4, Brushes.Black, 1, 540)

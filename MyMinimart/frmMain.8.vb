@@ -135,8 +135,8 @@ Partial Public Class frmMain
         'set LineBit print
 
         Poy = Pox
-        ' copy_type is printed only when qqto1 is non-zero, at a fixed top-right position.
-        If qqto1 = 0 Then
+        ' copy_type is printed only when print_copy is non-zero, at a fixed top-right position.
+        If print_copy = 0 Then
         Else
             PrintWriter.DrawString(copy_type, Pfont16b, Brushes.Black, 733, 25)
         End If

@@ -94,8 +94,8 @@ Partial Public Class frmMain
 
                 y1 = top_margin 'กำหนดค่า y1
 
-                ' copy_type is drawn at a fixed spot only when qqto1 is nonzero.
-                If qqto1 = 0 Then
+                ' copy_type is drawn at a fixed spot only when print_copy is nonzero.
+                If print_copy = 0 Then
                 Else
                     .DrawString(copy_type, f14b, Brushes.Black, 733, 25)
                 End If

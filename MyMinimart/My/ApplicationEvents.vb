@@ -6,7 +6,7 @@ Namespace My
     Partial Friend Class MyApplication
 
         ''' <summary>
-        ''' Before frmLogin opens: reads Setting.txt ("db_path,qqto1", written by frmDatashop),
+        ''' Before frmLogin opens: reads Setting.txt ("db_path,print_copy", written by frmDatashop),
         ''' builds strconn, and loads the shop's name, address, phone and fax and the five status
         ''' colours from the database.
         ''' </summary>
@@ -18,8 +18,8 @@ Namespace My
             Dim startup As String = System.Windows.Forms.Application.StartupPath
             Dim setting() As String = File.ReadAllText(startup & "\Setting.txt").Trim.Split(","c)
             db_path = setting(0)
-            qqto1 = CInt(setting(1))
-            copyID = qqto1.ToString
+            print_copy = CInt(setting(1))
+            copyID = print_copy.ToString
             If Path.GetDirectoryName(db_path) = "" Then db_path = Path.Combine(startup, db_path)
             strconn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db_path
             PicPath = Path.GetDirectoryName(db_path)

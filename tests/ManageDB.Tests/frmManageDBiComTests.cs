@@ -38,7 +38,7 @@ namespace ManageDB.Tests
                     Assert.Equal(chosen + ",1", File.ReadAllText(setting));
                     Assert.Equal(new KeyValuePair<string, string>("แจ้งผลการทำงาน", "กรุณาเลือกไฟล์ฐานข้อมูล"), boxes.Seen[boxes.Seen.Count - 1]);
 
-                    // With no Setting.txt yet, qqto1 is 0.
+                    // With no Setting.txt yet, print_copy is 0.
                     File.Delete(setting);
                     frm.Tdb_path.Text = chosen;
                     frm.Bsave.PerformClick();

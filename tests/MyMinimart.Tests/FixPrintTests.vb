@@ -20,11 +20,11 @@ Public Class FixPrintTests
                    FixTests.SeedJob("00001", "Somchai", "0811111111", "PO")
                    Dim f = OpenJob()
                    For Each doc In {f.PrnDoc, f.PrnDoc2}
-                       qqto1 = 0
+                       print_copy = 0
                        Dim one = Ui.Drawn(doc)
                        Assert.True(Ui.Ink(one, 0, 30, 850, 540))
                        Assert.False(Ui.Ink(one, 0, 560, 850, 1170))
-                       qqto1 = 1
+                       print_copy = 1
                        Assert.True(Ui.Ink(Ui.Drawn(doc), 0, 600, 850, 1100))
                    Next
                    Assert.Equal({"Keep this receipt", "Warranty 30 days", "ร้านของฉัน"}, {refix1, regive1, Bsh_name})

@@ -59,7 +59,7 @@ Public Class SaleDocumentTests
     Public Sub Receipt_is_a_half_page_with_original_and_copy_when_print_copy_is_on()
         Ui.Run(Sub()
                    Dim m = SavedSale(vatAdded:=True)
-                   qqto1 = 1
+                   print_copy = 1
                    Assert.Same(m.PrnPreview, Preview(Sub() m.Pprn_bill.PerformClick()))
                    Assert.Equal({"58.85", "ห้าสิบแปดบาทแปดสิบห้าสตางค์"}, {m.Ttotal.Text, m.TThaiBaht.Text})
                    Bsh_name = "" : member_address = ""
@@ -67,7 +67,7 @@ Public Class SaleDocumentTests
                    Assert.Equal({"ร้านของฉัน", "12 ถนนพหลโยธิน"}, {Bsh_name, member_address})
                    ' The copy's first line, on the lower half.
                    Assert.True(Ui.Ink(page, 40, 760, 780, 790))
-                   qqto1 = 0
+                   print_copy = 0
                    Assert.False(Ui.Ink(Ui.Drawn(m.PrnDoc), 0, 560, 850, 1100))
                End Sub)
     End Sub
@@ -99,7 +99,7 @@ Public Class SaleDocumentTests
     Public Sub Delivery_note_is_a_half_page_with_original_and_copy_and_keeps_the_VAT_added_total()
         Ui.Run(Sub()
                    Dim m = SavedSale(vatAdded:=True)
-                   qqto1 = 1
+                   print_copy = 1
                    Assert.Same(m.PrnPreview3, Preview(Sub() m.TS_send.PerformClick()))
                    Assert.Equal("58.85", m.Ttotal.Text)
                    ' The copy's date lines, the last thing on the page.

@@ -35,10 +35,10 @@ Public Class ShopTests
                    shop.Show()
                    shop.CprintCopy.Checked = True
                    Assert.Equal(db & ",1", File.ReadAllText(setting))
-                   Assert.Equal(1, qqto1)
+                   Assert.Equal(1, print_copy)
                    shop.CprintCopy.Checked = False
                    Assert.Equal(db & ",0", File.ReadAllText(setting))
-                   Assert.Equal(0, qqto1)
+                   Assert.Equal(0, print_copy)
                    shop.Close()
                End Sub)
     End Sub
