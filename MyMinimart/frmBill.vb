@@ -267,9 +267,8 @@ Public Class frmBill
     ''' </summary>
     Private Sub PrnDocBill_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDocBill.PrintPage
         Try
-            Dim beginHigh, beginLeft, beginRight, m_top, m_left As Single
-            Dim m_font10B, m_font10, m_font10I, m_font12, m_font12B, m_font14B, m_font14, m_font15, m_font16, m_font16B As Font
-            Dim m_font16U, m_font18, m_font20B, m_font8 As Font
+            Dim labelX, posY, marginX, titleX, marginTop As Single
+            Dim m_font10B, m_font10, m_font10I, m_font12B As Font
             Dim beginWide As Integer
             Dim countline As Integer
             Dim paperWidth As Integer
@@ -277,35 +276,24 @@ Public Class frmBill
             Dim lineNumber, Mqty, itemName As String
             Dim unitPrice, amount As Double
 
-            m_left = 30.0F
-            beginRight = 40.0F
-            beginHigh = 0.0F
-            m_top = 0.0F
-            beginLeft = 0.0F
+            marginTop = 30.0F
+            marginX = 40.0F
+            labelX = 0.0F
+            titleX = 0.0F
+            posY = 0.0F
             countline = 10
 
             paperWidth = PrnDocBill.DefaultPageSettings.PaperSize.Width
 
-            m_font8 = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
             m_font10 = New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
             m_font10I = New Font("Tahoma", 10, FontStyle.Italic, GraphicsUnit.Point)
             m_font10B = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-            m_font12 = New Font("Tahoma", 12, FontStyle.Regular, GraphicsUnit.Point)
             m_font12B = New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point)
-            m_font14 = New Font("Tahoma", 14, FontStyle.Regular, GraphicsUnit.Point)
-            m_font14B = New Font("Tahoma", 14, FontStyle.Bold, GraphicsUnit.Point)
-            m_font15 = New Font("Tahoma", 15, FontStyle.Regular, GraphicsUnit.Point)
-            m_font16 = New Font("Tahoma", 16, FontStyle.Regular, GraphicsUnit.Point)
-            m_font16U = New Font("Tahoma", 16, FontStyle.Underline, GraphicsUnit.Point)
-            m_font16B = New Font("Tahoma", 16, FontStyle.Bold, GraphicsUnit.Point)
-            m_font18 = New Font("Tahoma", 18, FontStyle.Bold, GraphicsUnit.Point)
-            m_font20B = New Font("Tahoma", 20, FontStyle.Bold, GraphicsUnit.Point)
             With e.Graphics
 
 
-                ' beginLeft is the running y position, and beginRight is the 40-unit x margin.
-                beginHigh = beginRight
-                beginLeft = m_left
+                labelX = marginX
+                posY = marginTop
                 beginWide = 6
                 wide1 = 45
                 wide2 = 450
@@ -318,68 +306,67 @@ Public Class frmBill
                     Mqty_copy = 0
                 Else
                     Mqty_copy = 1
-                    .DrawString("ส่วนลูกค้า", m_font10I, Brushes.Black, paperWidth - beginRight - .MeasureString("ส่วนลูกค้า", m_font10I).Width, beginLeft + 18)
-                    .DrawString("ส่วนร้านค้า", m_font10I, Brushes.Black, paperWidth - beginRight - .MeasureString("ส่วนร้านค้า", m_font10I).Width, beginLeft + 550 + 18)
-                    .DrawLine(Pens.Gray, 0, CInt(beginLeft + 520), paperWidth, CInt(beginLeft + 520))
+                    .DrawString("ส่วนลูกค้า", m_font10I, Brushes.Black, paperWidth - marginX - .MeasureString("ส่วนลูกค้า", m_font10I).Width, posY + 18)
+                    .DrawString("ส่วนร้านค้า", m_font10I, Brushes.Black, paperWidth - marginX - .MeasureString("ส่วนร้านค้า", m_font10I).Width, posY + 550 + 18)
+                    .DrawLine(Pens.Gray, 0, CInt(posY + 520), paperWidth, CInt(posY + 520))
                 End If
                 For i = 0 To Mqty_copy
                     If i = 1 Then
                         ' The shop copy restarts at y 580, just below the dividing line. Its label
                         ' was drawn at 598 (30 + 550 + 18).
-                        beginLeft = 580
+                        posY = 580
                     End If
                     If pro_client = False Then
                         If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
-                            .DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(beginRight, beginLeft + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
-                            .DrawString(MTname, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 30)
-                            .DrawString(MTaddress, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 48)
-                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 66)
+                            .DrawImage(Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(marginX, posY + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
+                            .DrawString(MTname, m_font10B, Brushes.Black, marginX + logo_wide, posY + 30)
+                            .DrawString(MTaddress, m_font10B, Brushes.Black, marginX + logo_wide, posY + 48)
+                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, marginX + logo_wide, posY + 66)
                         Else
-                            .DrawString(MTname, m_font10B, Brushes.Black, beginRight, beginLeft + 30)
-                            .DrawString(MTaddress, m_font10B, Brushes.Black, beginRight, beginLeft + 48)
-                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, beginRight, beginLeft + 66)
+                            .DrawString(MTname, m_font10B, Brushes.Black, marginX, posY + 30)
+                            .DrawString(MTaddress, m_font10B, Brushes.Black, marginX, posY + 48)
+                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, marginX, posY + 66)
                         End If
                     Else
                         If System.IO.File.Exists(PicPath & "\logo.JPG") Then
-                            .DrawImage(Image.FromFile(IO.Path.Combine(PicPath, "logo.JPG")), New Point(beginRight, beginLeft + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
-                            .DrawString(MTname, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 30)
-                            .DrawString(MTaddress, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 48)
-                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, beginRight + logo_wide, beginLeft + 66)
+                            .DrawImage(Image.FromFile(IO.Path.Combine(PicPath, "logo.JPG")), New Point(marginX, posY + 30)) 'โลโก้และชื่อบริษัท สารบบบจ.
+                            .DrawString(MTname, m_font10B, Brushes.Black, marginX + logo_wide, posY + 30)
+                            .DrawString(MTaddress, m_font10B, Brushes.Black, marginX + logo_wide, posY + 48)
+                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, marginX + logo_wide, posY + 66)
                         Else
-                            .DrawString(MTname, m_font10B, Brushes.Black, beginRight, beginLeft + 30)
-                            .DrawString(MTaddress, m_font10B, Brushes.Black, beginRight, beginLeft + 48)
-                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, beginRight, beginLeft + 66)
+                            .DrawString(MTname, m_font10B, Brushes.Black, marginX, posY + 30)
+                            .DrawString(MTaddress, m_font10B, Brushes.Black, marginX, posY + 48)
+                            .DrawString("โทรศัพท์   " & MTtel & "   แฟกซ์   " & MTfax, m_font10B, Brushes.Black, marginX, posY + 66)
                         End If
                     End If
-                    .DrawString("เลขที่", m_font10B, Brushes.Black, beginHigh + 580, beginLeft + 46)
-                    .DrawString("วันที่", m_font10B, Brushes.Black, beginHigh + 586, beginLeft + 66)
+                    .DrawString("เลขที่", m_font10B, Brushes.Black, labelX + 580, posY + 46)
+                    .DrawString("วันที่", m_font10B, Brushes.Black, labelX + 586, posY + 66)
                     Dim comidWide As Single = .MeasureString(frmFix.Trun_id.Text, m_font10).Width
                     Dim comdateWide As Single = .MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth), m_font10).Width
-                    .DrawString(frmFix.Trun_id.Text, m_font10, Brushes.Black, paperWidth - comidWide - beginRight, beginLeft + 46)
+                    .DrawString(frmFix.Trun_id.Text, m_font10, Brushes.Black, paperWidth - comidWide - marginX, posY + 46)
                     ' The th-TH culture formats the year in the Thai Buddhist era.
-                    If Cnodate.Checked Then .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth), m_font10, Brushes.Black, paperWidth - comdateWide - beginRight, beginLeft + 66)
-                    ' Centres the title between the two margins. Here m_top is used as the x
-                    ' coordinate.
-                    m_top = beginRight + ((paperWidth - (beginRight * 2)) / 2) - (.MeasureString("ใบเสร็จรับเงิน", m_font12B).Width / 2)
-                    .DrawString("ใบเสร็จรับเงิน", m_font12B, Brushes.Black, m_top, beginLeft) 'หัวเรื่อง
-                    beginLeft = beginLeft + 95
+                    If Cnodate.Checked Then .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth), m_font10, Brushes.Black, paperWidth - comdateWide - marginX, posY + 66)
+                    ' Centres the title between the two margins.
+                    titleX = marginX + ((paperWidth - (marginX * 2)) / 2) - (.MeasureString("ใบเสร็จรับเงิน", m_font12B).Width / 2)
+                    .DrawString("ใบเสร็จรับเงิน", m_font12B, Brushes.Black, titleX, posY) 'หัวเรื่อง
+                    posY = posY + 95
                     'Table 'ชื่อลูกค้า-เบอร์ติดต่อ
                     wide6 = 230
                     wide7 = 240
                     wide8 = 280
                     high = 25
-                    .DrawString(" ชื่อลูกค้า : " & frmFix.Tcus.Text, m_font10, Brushes.Black, beginRight, beginLeft + beginWide)
-                    .DrawString(" เบอร์ติดต่อ : " & frmFix.Ttel.Text, m_font10, Brushes.Black, beginRight + wide6 + wide7 + 20, beginLeft + beginWide)
-                    beginLeft = beginLeft + high + beginWide
+                    .DrawString(" ชื่อลูกค้า : " & frmFix.Tcus.Text, m_font10, Brushes.Black, marginX, posY + beginWide)
+                    .DrawString(" เบอร์ติดต่อ : " & frmFix.Ttel.Text, m_font10, Brushes.Black, marginX + wide6 + wide7 + 20, posY + beginWide)
+                    posY = posY + high + beginWide
 
                     'Table 'ที่ a สินค้า b จำนวน c ราคา d รวม
-                    Dim recNumber As Rectangle = New Rectangle(beginRight, beginLeft, wide1, high)
+                    Dim recNumber As Rectangle = New Rectangle(marginX, posY, wide1, high)
                     ' Every column rectangle starts at the same x with a growing width, so the
                     ' stacked outlines form dividers at x 85, 535, 600, 695 and 790.
-                    Dim recName As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2, high)
-                    Dim recMqty As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3, high)
-                    Dim recPric As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3 + wide4, high)
-                    Dim recTotal As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3 + wide4 + wide5, high)
+                    Dim recName As Rectangle = New Rectangle(marginX, posY, wide1 + wide2, high)
+                    Dim recMqty As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3, high)
+                    Dim recPric As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3 + wide4, high)
+                    Dim recTotal As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3 + wide4 + wide5, high)
 
                     .FillRectangle(Brushes.LightGray, recNumber)
                     .FillRectangle(Brushes.LightGray, recName)
@@ -393,18 +380,18 @@ Public Class frmBill
                     .DrawRectangle(Pens.Black, recPric)
                     .DrawRectangle(Pens.Black, recTotal)
 
-                    .DrawString("ที่", m_font10B, Brushes.Black, beginRight + 12, beginLeft + beginWide)
-                    .DrawString("รายการ", m_font10B, Brushes.Black, beginRight + 250, beginLeft + beginWide)
-                    .DrawString("จำนวน", m_font10B, Brushes.Black, beginRight + 503, beginLeft + beginWide)
-                    .DrawString("หน่วยละ", m_font10B, Brushes.Black, beginRight + 580, beginLeft + beginWide)
-                    .DrawString("จำนวนเงิน", m_font10B, Brushes.Black, beginRight + 668, beginLeft + beginWide)
-                    beginLeft = beginLeft + high
+                    .DrawString("ที่", m_font10B, Brushes.Black, marginX + 12, posY + beginWide)
+                    .DrawString("รายการ", m_font10B, Brushes.Black, marginX + 250, posY + beginWide)
+                    .DrawString("จำนวน", m_font10B, Brushes.Black, marginX + 503, posY + beginWide)
+                    .DrawString("หน่วยละ", m_font10B, Brushes.Black, marginX + 580, posY + beginWide)
+                    .DrawString("จำนวนเงิน", m_font10B, Brushes.Black, marginX + 668, posY + beginWide)
+                    posY = posY + high
 
-                    Dim recNumber1 As Rectangle = New Rectangle(beginRight, beginLeft, wide1, high * countline)
-                    Dim recName1 As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2, high * countline)
-                    Dim recMqty1 As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3, high * countline)
-                    Dim recPric1 As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3 + wide4, high * countline)
-                    Dim recTotal1 As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3 + wide4 + wide5, high * countline)
+                    Dim recNumber1 As Rectangle = New Rectangle(marginX, posY, wide1, high * countline)
+                    Dim recName1 As Rectangle = New Rectangle(marginX, posY, wide1 + wide2, high * countline)
+                    Dim recMqty1 As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3, high * countline)
+                    Dim recPric1 As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3 + wide4, high * countline)
+                    Dim recTotal1 As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3 + wide4 + wide5, high * countline)
                     .DrawRectangle(Pens.Black, recNumber1)
                     .DrawRectangle(Pens.Black, recName1)
                     .DrawRectangle(Pens.Black, recMqty1)
@@ -412,10 +399,10 @@ Public Class frmBill
                     .DrawRectangle(Pens.Black, recTotal1)
                     ' Its width, 230 + 240 + 280 = 750, equals the five column widths, so this is
                     ' the outer border of the ten-line box.
-                    Dim recTableData As Rectangle = New Rectangle(beginRight, beginLeft, wide6 + wide7 + wide8, high * countline)
+                    Dim recTableData As Rectangle = New Rectangle(marginX, posY, wide6 + wide7 + wide8, high * countline)
                     .DrawRectangle(Pens.Black, recTableData)
                     Dim heightDetail As Integer = 0
-                    beginLeft = beginLeft + 10
+                    posY = posY + 10
                     For j = 0 To dgvBill.RowCount - 1
                         lineNumber = dgvBill.Rows(j).Cells(0).Value
                         itemName = dgvBill.Rows(j).Cells(1).Value
@@ -425,11 +412,11 @@ Public Class frmBill
                         unitPrice = dgvBill.Rows(j).Cells(3).Value
                         amount = dgvBill.Rows(j).Cells(4).Value
 
-                        .DrawString(lineNumber, m_font10, Brushes.Black, beginRight + 12, beginLeft + heightDetail)
-                        .DrawString(itemName, m_font10, Brushes.Black, beginRight + wide1 + 5, beginLeft + heightDetail)
-                        .DrawString(Mqty, m_font10, Brushes.Black, beginRight + wide1 + wide2 + 5, beginLeft + heightDetail)
-                        .DrawString(unitPrice.ToString("#,##0.00"), m_font10, Brushes.Black, beginRight + wide1 + wide2 + wide3 + 3, beginLeft + heightDetail)
-                        .DrawString(amount.ToString("#,##0.00"), m_font10, Brushes.Black, beginRight + wide1 + wide2 + wide3 + wide4 + 3, beginLeft + heightDetail)
+                        .DrawString(lineNumber, m_font10, Brushes.Black, marginX + 12, posY + heightDetail)
+                        .DrawString(itemName, m_font10, Brushes.Black, marginX + wide1 + 5, posY + heightDetail)
+                        .DrawString(Mqty, m_font10, Brushes.Black, marginX + wide1 + wide2 + 5, posY + heightDetail)
+                        .DrawString(unitPrice.ToString("#,##0.00"), m_font10, Brushes.Black, marginX + wide1 + wide2 + wide3 + 3, posY + heightDetail)
+                        .DrawString(amount.ToString("#,##0.00"), m_font10, Brushes.Black, marginX + wide1 + wide2 + wide3 + wide4 + 3, posY + heightDetail)
 
                         ' Lines are 22 units apart, so ten lines take 220 of the 250-unit box.
                         heightDetail += high - 3
@@ -437,31 +424,31 @@ Public Class frmBill
 
                     ' Moves y to the bottom of the 250-unit box, undoing the 10-unit offset added
                     ' before the rows.
-                    beginLeft = beginLeft + (high * countline) - 10
-                    Dim recPriceletter As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3, high)
-                    Dim recUnitPrice As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3 + wide4, high)
-                    Dim recTotalPrice As Rectangle = New Rectangle(beginRight, beginLeft, wide1 + wide2 + wide3 + wide4 + wide5, high)
-                    Dim letterString As Single
+                    posY = posY + (high * countline) - 10
+                    Dim recPriceletter As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3, high)
+                    Dim recUnitPrice As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3 + wide4, high)
+                    Dim recTotalPrice As Rectangle = New Rectangle(marginX, posY, wide1 + wide2 + wide3 + wide4 + wide5, high)
+                    Dim letterX As Single
                     ' Centres the spelled-out total under the first three columns, which are 560
                     ' units wide.
-                    letterString = beginRight + (CSng((wide1 + wide2 + wide3) / 2) - (.MeasureString(Baht, m_font10).Width / 2))
+                    letterX = marginX + (CSng((wide1 + wide2 + wide3) / 2) - (.MeasureString(Baht, m_font10).Width / 2))
 
                     .DrawRectangle(Pens.Black, recPriceletter)
                     .DrawRectangle(Pens.Black, recUnitPrice)
                     .DrawRectangle(Pens.Black, recTotalPrice)
 
                     'Print Price letter(สรุปราคาเป็นตัวอักษร)
-                    .DrawString("(" & Baht & ")", m_font10, Brushes.Black, letterString, beginLeft + beginWide)
-                    .DrawString("รวมเงิน", m_font10B, Brushes.Black, beginRight + wide1 + wide2 + wide3 + wide4 - 60, beginLeft + beginWide)
-                    .DrawString(Ttotal.Text, m_font10B, Brushes.Black, beginRight + wide1 + wide2 + wide3 + wide4 + 3, beginLeft + beginWide)
+                    .DrawString("(" & Baht & ")", m_font10, Brushes.Black, letterX, posY + beginWide)
+                    .DrawString("รวมเงิน", m_font10B, Brushes.Black, marginX + wide1 + wide2 + wide3 + wide4 - 60, posY + beginWide)
+                    .DrawString(Ttotal.Text, m_font10B, Brushes.Black, marginX + wide1 + wide2 + wide3 + wide4 + 3, posY + beginWide)
 
                     'Sign
-                    .DrawString("ลงชื่อ  ...................................  ผู้รับสินค้า", m_font10, Brushes.Black, beginRight + 55, beginLeft + 50)
-                    .DrawString("ลงชื่อ  ...................................  ผู้รับเงิน", m_font10, Brushes.Black, beginRight + 400, beginLeft + 50)
+                    .DrawString("ลงชื่อ  ...................................  ผู้รับสินค้า", m_font10, Brushes.Black, marginX + 55, posY + 50)
+                    .DrawString("ลงชื่อ  ...................................  ผู้รับเงิน", m_font10, Brushes.Black, marginX + 400, posY + 50)
                     'Date
 
-                    .DrawString("วันที่    ....../................../........", m_font10, Brushes.Black, beginRight + 55, beginLeft + 75)
-                    .DrawString("วันที่    ....../................../........", m_font10, Brushes.Black, beginRight + 400, beginLeft + 75)
+                    .DrawString("วันที่    ....../................../........", m_font10, Brushes.Black, marginX + 55, posY + 75)
+                    .DrawString("วันที่    ....../................../........", m_font10, Brushes.Black, marginX + 400, posY + 75)
                 Next
             End With
         Catch ex As Exception
@@ -473,10 +460,10 @@ Public Class frmBill
     ''' Runs each time the preview opens, so it always shows maximized at 100% zoom.
     ''' </summary>
     Private Sub PrnPreDlgBill_Load(ByVal sender As Object, ByVal e As EventArgs) Handles PrnPreDlgBill.Load
-        Dim Pdlg As New PrintPreviewDialog
-        Pdlg = PrnPreDlgBill
-        Pdlg.WindowState = FormWindowState.Maximized
-        Pdlg.PrintPreviewControl.Zoom = 1
+        With PrnPreDlgBill
+            .WindowState = FormWindowState.Maximized
+            .PrintPreviewControl.Zoom = 1
+        End With
     End Sub
 
     Private Sub CMSbill_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMSbill_del.Click

@@ -12,30 +12,24 @@ Partial Public Class frmMain
     ''' prints with whatever was drawn before it.
     ''' </summary>
     Private Sub PrnDoc_Vat_And_Bill_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc_Vat_And_Bill.PrintPage
-        Dim font9 As Font : Dim font8 As Font : Dim font_sh As Font : Dim font_h As Font : Dim font10 As Font : Dim font_c As Font
-        Dim font_f As Font : Dim font_nb As Font : Dim font_u As Font : Dim font_b As Font : Dim font_header As Font : Dim font_HN As Font
+        Dim font9 As Font : Dim font8 As Font : Dim font_sh As Font : Dim font10 As Font : Dim font_c As Font
+        Dim font_header As Font
 
-        Dim count_col() As Integer = {5, 25, 5, 10, 10} : Dim row_header() As String = {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"}
+        Dim row_header() As String = {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"}
         'เส้น ตาราง
         Dim topmargin As Single = 30 : Dim leftmargin As Single = 40
         Dim line_x As Single = 0 : Dim line_c As Single = 0 : Dim line_y As Single = 0
-        Dim line_movex As Single = 0 : Dim count_page As Single = 0 : Dim count_row As Integer
+        Dim count_row As Integer
         ' PaperSize.Width is in hundredths of an inch, the same unit the page is drawn in by
         ' default.
-        Dim row_h As Integer = 23 : Dim row_scroll As Integer = 29 : Dim line_w As Integer = PrnDoc_Vat_And_Bill.DefaultPageSettings.PaperSize.Width
+        Dim row_count As Integer = 23 : Dim row_height As Integer = 29 : Dim line_w As Integer = PrnDoc_Vat_And_Bill.DefaultPageSettings.PaperSize.Width
 
         font9 = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
         font8 = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
         font_sh = New Font("AngsanaUPC", 13, FontStyle.Regular, GraphicsUnit.Point)
-        font_h = New Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
         font10 = New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
         font_c = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-        font_f = New Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-        font_nb = New Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-        font_u = New Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-        font_b = New Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
         font_header = New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-        font_HN = New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
 
         Try
             'piture
@@ -150,22 +144,19 @@ Partial Public Class frmMain
             line_y = 235
             ' The table is 740 wide, which is the sum of c1 to c5 (110 + 375 + 65 + 95 + 95).
             ' Changing a column width means changing 740 here and in the lines below.
-            Dim r_table As New Rectangle(CInt(leftmargin), CInt(line_y), 740, row_scroll * row_h)
+            Dim r_table As New Rectangle(CInt(leftmargin), CInt(line_y), 740, row_height * row_count)
             Dim r_header As New Rectangle(CInt(leftmargin), CInt(line_y), 740, 25)
-            Dim r_c1 As New Rectangle(CInt(leftmargin), CInt(line_y), c1, row_scroll * row_h)
-            Dim r_c2 As New Rectangle(CInt(leftmargin + c1), CInt(line_y), c2, row_scroll * row_h)
-            Dim r_c3 As New Rectangle(CInt(leftmargin + c1 + c2), CInt(line_y), c3, row_scroll * row_h)
-            Dim r_c4 As New Rectangle(CInt(leftmargin + c1 + c2 + c3), CInt(line_y), c4, row_scroll * row_h)
-            Dim r_c5 As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y), c5, row_scroll * row_h)
+            Dim r_c1 As New Rectangle(CInt(leftmargin), CInt(line_y), c1, row_height * row_count)
+            Dim r_c2 As New Rectangle(CInt(leftmargin + c1), CInt(line_y), c2, row_height * row_count)
+            Dim r_c3 As New Rectangle(CInt(leftmargin + c1 + c2), CInt(line_y), c3, row_height * row_count)
+            Dim r_c4 As New Rectangle(CInt(leftmargin + c1 + c2 + c3), CInt(line_y), c4, row_height * row_count)
+            Dim r_c5 As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y), c5, row_height * row_count)
             'ลูกค้า
-            Dim r_cusid As New Rectangle(CInt(leftmargin), CInt(line_y + (row_scroll * row_h)), 740, row_scroll * 3 + 1)
-            Dim r_bwidth As New Rectangle(CInt(leftmargin + c1 + c2), CInt(line_y + (row_scroll * row_h)), c3 + c4 + c5, row_scroll * 1)
-            Dim r_total As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y + (row_scroll * row_h)), c5, row_scroll * 1)
-            Dim r_bwidth_vat As New Rectangle(CInt(leftmargin + c1 + c2), CInt(line_y + (row_scroll * (row_h + 1))), c3 + c4 + c5, row_scroll * 1)
-            Dim r_vat As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y + (row_scroll * (row_h + 1))), c5, row_scroll * 1)
+            Dim r_cusid As New Rectangle(CInt(leftmargin), CInt(line_y + (row_height * row_count)), 740, row_height * 3 + 1)
+            Dim r_total As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y + (row_height * row_count)), c5, row_height * 1)
+            Dim r_vat As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y + (row_height * (row_count + 1))), c5, row_height * 1)
             ' The extra 1 keeps this row level with the bottom edge of the 88-high box above.
-            Dim r_bwidth_ttotal As New Rectangle(CInt(leftmargin + c1 + c2), CInt(line_y + (row_scroll * (row_h + 2) + 1)), c3 + c4 + c5, row_scroll * 1)
-            Dim r_ttotal As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y + (row_scroll * (row_h + 2) + 1)), c5, row_scroll * 1)
+            Dim r_ttotal As New Rectangle(CInt(leftmargin + c1 + c2 + c3 + c4), CInt(line_y + (row_height * (row_count + 2) + 1)), c5, row_height * 1)
             'รูปทรง
             graphic.DrawRectangle(Pens.Black, r_table)
             graphic.DrawRectangle(Pens.Black, r_header)
@@ -183,7 +174,7 @@ Partial Public Class frmMain
                 .DrawRectangle(Pens.Black, r_ttotal)
                 .DrawLine(Pens.Black, CInt(leftmargin), CInt(line_y), leftmargin + 740, CInt(line_y))
                 .DrawLine(Pens.Black, CInt(leftmargin), CInt(line_y + 25), leftmargin + 740, CInt(line_y + 25))
-                .DrawLine(Pens.Black, CInt(leftmargin), CInt(line_y + (row_scroll * row_h)), leftmargin + 740, line_y + (row_scroll * row_h))
+                .DrawLine(Pens.Black, CInt(leftmargin), CInt(line_y + (row_height * row_count)), leftmargin + 740, line_y + (row_height * row_count))
                 .DrawString(row_header(0), font_c, Brushes.Black, leftmargin + 5, line_y + 3)
                 .DrawString(row_header(1), font_c, Brushes.Black, leftmargin + 233, line_y + 3)
                 .DrawString(row_header(2), font_c, Brushes.Black, leftmargin + c1 + c2 + 3, line_y + 3)
@@ -191,9 +182,7 @@ Partial Public Class frmMain
                 .DrawString(row_header(4), font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, line_y + 3)
             End With
             'ข้อมูลในตาราง
-            Dim wx As Single = 0 : Dim wy As Single = 0 : Dim wz As Single = 0 : Dim wa As Single = 0
-            Dim total As Double : Dim vat2 As Double : Dim atotal As Double
-            Dim wtotal As Single = 0
+            Dim line_discount As Double : Dim unit_price As Double : Dim line_amount As Double
             count_row = 0
             ' Rows start at 240 + 25 = 265, just below the header band (235 to 260). The table
             ' body ends at 235 + 29 * 23 = 902, so about 26 rows fit before text runs into the
@@ -208,17 +197,12 @@ Partial Public Class frmMain
                     ' Strings are converted to Double implicitly, using the current culture. A
                     ' blank or non-numeric cell throws here, which ends the page partway through
                     ' the item table.
-                    vat2 = dgvsale.Rows(row).Cells(6).Value.ToString()
-                    total = dgvsale.Rows(row).Cells(7).Value.ToString()
-                    atotal = dgvsale.Rows(row).Cells(8).Value.ToString()
-                    'w_vat2(add line)
+                    unit_price = dgvsale.Rows(row).Cells(6).Value.ToString()
+                    line_discount = dgvsale.Rows(row).Cells(7).Value.ToString()
+                    line_amount = dgvsale.Rows(row).Cells(8).Value.ToString()
+                    ' wa0 is not used. The line stays because reading the quantity cell here throws on
+                    ' an empty cell before any of this row is drawn.
                     Dim wa0 As SizeF = graphic.MeasureString(dgvsale.Rows(row).Cells(4).Value.ToString(), font10)
-                    Dim stra0 As Single = CInt(wa0.Width)
-                    'เลือกไว้เปรียบเทียบ
-                    Dim w1 As SizeF = graphic.MeasureString((vat2).ToString(), font10)
-                    Dim str1 As Single = CInt(w1.Width)
-                    Dim wAt As SizeF = graphic.MeasureString((atotal).ToString(), font10)
-                    Dim strA As Single = CInt(wAt.Width)
 
                     ' The product code is printed smaller so that long codes fit in the 110-wide
                     ' column.
@@ -227,29 +211,24 @@ Partial Public Class frmMain
                     graphic.DrawString(dgvsale.Rows(row).Cells(4).Value.ToString(), font10, Brushes.Black, leftmargin + c1 + c2 + 10, line_y + count_row)
                     ' For example, 1234.5 prints as 1,234.50. The separators follow the current
                     ' culture.
-                    graphic.DrawString((vat2).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + 3, line_y + count_row)
-                    graphic.DrawString((atotal).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, line_y + count_row)
+                    graphic.DrawString((unit_price).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + 3, line_y + count_row)
+                    graphic.DrawString((line_amount).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, line_y + count_row)
                 Next
             Else
                 For row = 0 To dgvsale2.RowCount - 1
                     count_row += 25
-                    vat2 = dgvsale2.Rows(row).Cells(8).Value.ToString()
-                    total = dgvsale2.Rows(row).Cells(9).Value.ToString()
-                    atotal = dgvsale2.Rows(row).Cells(10).Value.ToString()
-                    'w_vat2(add line)
+                    unit_price = dgvsale2.Rows(row).Cells(8).Value.ToString()
+                    line_discount = dgvsale2.Rows(row).Cells(9).Value.ToString()
+                    line_amount = dgvsale2.Rows(row).Cells(10).Value.ToString()
+                    ' wa0 is not used. The line stays because reading the quantity cell here throws on
+                    ' an empty cell before any of this row is drawn.
                     Dim wa0 As SizeF = graphic.MeasureString(dgvsale2.Rows(row).Cells(6).Value.ToString(), font10)
-                    Dim stra0 As Single = CInt(wa0.Width)
-                    'เลือกไว้เปรียบเทียบ
-                    Dim w1 As SizeF = graphic.MeasureString((vat2).ToString(), font10)
-                    Dim str1 As Single = CInt(w1.Width)
-                    Dim wAt As SizeF = graphic.MeasureString((atotal).ToString(), font10)
-                    Dim strA As Single = CInt(wAt.Width)
 
                     graphic.DrawString(dgvsale2.Rows(row).Cells(3).Value.ToString(), font8, Brushes.Black, leftmargin + 3, line_y + count_row)
                     graphic.DrawString(dgvsale2.Rows(row).Cells(5).Value.ToString(), font10, Brushes.Black, leftmargin + c1 + 3, line_y + count_row)
                     graphic.DrawString(dgvsale2.Rows(row).Cells(6).Value.ToString(), font10, Brushes.Black, leftmargin + c1 + c2 + 10, line_y + count_row)
-                    graphic.DrawString((vat2).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + 3, line_y + count_row)
-                    graphic.DrawString((atotal).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, line_y + count_row)
+                    graphic.DrawString((unit_price).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + 3, line_y + count_row)
+                    graphic.DrawString((line_amount).ToString("#,##0.00"), font10, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, line_y + count_row)
                 Next
             End If
 
@@ -259,43 +238,37 @@ Partial Public Class frmMain
             With graphic
                 ' The totals sit at fixed offsets from line_y = 240, not after the last item row.
                 ' Net total is at 907, VAT at 936, and grand total and amount in words at 965.
-                .DrawString("(ตัวอักษร)", font9, Brushes.Black, leftmargin, CInt(line_y + 3 + (row_scroll * (row_h + 2))))
-                .DrawString(TThaiBaht.Text, font_c, Brushes.Black, CInt(leftmargin + 60), CInt(line_y + (row_scroll * (row_h + 2))))
-                .DrawString("ราคารวมทั้งสิ้น", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 + c3 - 20), CInt(line_y + (row_scroll * (row_h))))
+                .DrawString("(ตัวอักษร)", font9, Brushes.Black, leftmargin, CInt(line_y + 3 + (row_height * (row_count + 2))))
+                .DrawString(TThaiBaht.Text, font_c, Brushes.Black, CInt(leftmargin + 60), CInt(line_y + (row_height * (row_count + 2))))
+                .DrawString("ราคารวมทั้งสิ้น", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 + c3 - 20), CInt(line_y + (row_height * (row_count))))
             End With
-            Dim w2 As SizeF = graphic.MeasureString(Ttotal.Text, font_c)
-            Dim wid2 As Single = w2.Width
             ' The totals are printed from the form's text boxes as they stand. They are not summed
             ' from the grid rows, so the boxes must already be up to date.
-            graphic.DrawString(Tsum_Novat.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h))))
+            graphic.DrawString(Tsum_Novat.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_height * (row_count))))
 
-            graphic.DrawString("จำนวนภาษีมูลค่าเพิ่ม" & "    " & Tvat.Text & " " & "%", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 - 35), CInt(line_y + (row_scroll * (row_h + 1))))
-            Dim wvat2 As SizeF = graphic.MeasureString(Tvat_value.Text, font_c)
-            Dim wid_vat As Single = wvat2.Width
-            graphic.DrawString(Tvat_value.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h + 1))))
+            graphic.DrawString("จำนวนภาษีมูลค่าเพิ่ม" & "    " & Tvat.Text & " " & "%", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 - 35), CInt(line_y + (row_height * (row_count + 1))))
+            graphic.DrawString(Tvat_value.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_height * (row_count + 1))))
 
-            graphic.DrawString("จำนวนเงินรวมทั้งสิ้น", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 + 13), CInt(line_y + (row_scroll * (row_h + 2))))
-            Dim wttotal As SizeF = graphic.MeasureString(Ttotal.Text, font_c)
-            Dim wid_total As Single = wttotal.Width
-            graphic.DrawString(Ttotal.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_scroll * (row_h + 2))))
+            graphic.DrawString("จำนวนเงินรวมทั้งสิ้น", font_c, Brushes.Black, CInt(leftmargin + c1 + c2 + 13), CInt(line_y + (row_height * (row_count + 2))))
+            graphic.DrawString(Ttotal.Text, font_c, Brushes.Black, leftmargin + c1 + c2 + c3 + c4 + 3, CInt(line_y + (row_height * (row_count + 2))))
 
             'ผู้รับของ
-            graphic.DrawString("ลงชื่อ..................................ผู้รับของ", font10, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_scroll * (row_h + 3)))))
+            graphic.DrawString("ลงชื่อ..................................ผู้รับของ", font10, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_height * (row_count + 3)))))
             ' The middle signature depends on an exact match with the header text. Any other
             ' header leaves that slot empty.
             If Header_Vat_Bill = "ใบกำกับภาษี/ใบเสร็จรับเงิน" Then
-                graphic.DrawString("ลงชื่อ..................................ผู้รับเงิน", font10, Brushes.Black, leftmargin + 235, CInt((line_y + 20 + (row_scroll * (row_h + 3)))))
+                graphic.DrawString("ลงชื่อ..................................ผู้รับเงิน", font10, Brushes.Black, leftmargin + 235, CInt((line_y + 20 + (row_height * (row_count + 3)))))
             ElseIf Header_Vat_Bill = "ใบส่งของ/ใบกำกับภาษี" Then
-                graphic.DrawString("ลงชื่อ..................................ผู้ส่งของ", font10, Brushes.Black, leftmargin + 235, CInt((line_y + 20 + (row_scroll * (row_h + 3)))))
+                graphic.DrawString("ลงชื่อ..................................ผู้ส่งของ", font10, Brushes.Black, leftmargin + 235, CInt((line_y + 20 + (row_height * (row_count + 3)))))
             End If
-            graphic.DrawString("ลงชื่อ..................................ผู้มีอำนาจลงนาม", font10, Brushes.Black, leftmargin + 470, CInt((line_y + 20 + (row_scroll * (row_h + 3)))))
+            graphic.DrawString("ลงชื่อ..................................ผู้มีอำนาจลงนาม", font10, Brushes.Black, leftmargin + 470, CInt((line_y + 20 + (row_height * (row_count + 3)))))
 
-            graphic.DrawString("วันที่  ......./....................../...........", font10, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_scroll * (row_h + 4)))))
-            graphic.DrawString("วันที่  ......./....................../...........", font10, Brushes.Black, leftmargin + 235, CInt((line_y + 20 + (row_scroll * (row_h + 4)))))
-            graphic.DrawString("วันที่  ......./....................../...........", font10, Brushes.Black, leftmargin + 470, CInt((line_y + 20 + (row_scroll * (row_h + 4)))))
+            graphic.DrawString("วันที่  ......./....................../...........", font10, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_height * (row_count + 4)))))
+            graphic.DrawString("วันที่  ......./....................../...........", font10, Brushes.Black, leftmargin + 235, CInt((line_y + 20 + (row_height * (row_count + 4)))))
+            graphic.DrawString("วันที่  ......./....................../...........", font10, Brushes.Black, leftmargin + 470, CInt((line_y + 20 + (row_height * (row_count + 4)))))
             ' The ownership note is printed only on the delivery note.
             If Header_Vat_Bill = "ใบส่งของ/ใบกำกับภาษี" Then
-                graphic.DrawString("หมายเหตุ : สินค้าตามใบส่งของนี้ แม้จะได้ส่งมอบแก่ผู้ซื้อแล้วยังคงเป็นทรัพย์สินของผู้ขาย จนกว่าผู้ซื้อได้ชำระเงินเสร็จเรียบร้อยแล้ว", font_sh, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_scroll * (row_h + 5)))))
+                graphic.DrawString("หมายเหตุ : สินค้าตามใบส่งของนี้ แม้จะได้ส่งมอบแก่ผู้ซื้อแล้วยังคงเป็นทรัพย์สินของผู้ขาย จนกว่าผู้ซื้อได้ชำระเงินเสร็จเรียบร้อยแล้ว", font_sh, Brushes.Black, leftmargin, CInt((line_y + 20 + (row_height * (row_count + 5)))))
             End If
 
         Catch ex As Exception
@@ -307,10 +280,10 @@ Partial Public Class frmMain
     ''' Each time the preview loads, it opens maximised at 100% zoom.
     ''' </summary>
     Private Sub PrnPreview_Vat_And_Bill_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrnPreview_Vat_And_Bill.Load
-        Dim pre As New PrintPreviewDialog
-        pre = PrnPreview_Vat_And_Bill
-        pre.WindowState = FormWindowState.Maximized
-        pre.PrintPreviewControl.Zoom = 1
+        With PrnPreview_Vat_And_Bill
+            .WindowState = FormWindowState.Maximized
+            .PrintPreviewControl.Zoom = 1
+        End With
     End Sub
 
     ''' <summary>

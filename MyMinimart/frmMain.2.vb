@@ -48,8 +48,8 @@ Partial Public Class frmMain
             .Connection = Conn
             .CommandText = "SELECT MAX(run_id) FROM sale"
 
-            Dim objobjdbNull As Object = .ExecuteScalar
-            If IsDBNull(objobjdbNull) = True Then
+            Dim max_run_id As Object = .ExecuteScalar
+            If IsDBNull(max_run_id) = True Then
                 nid = 1
                 Lrunid.Text = nid.ToString("000000")
             Else
@@ -84,7 +84,7 @@ Partial Public Class frmMain
             Else
                 vBaht = vBaht & "บาท" & vTextAmount & "สตางค์"
             End If
-            Return vBaht & ""
+            Return vBaht
         End If
     End Function
     Private Shared Function NumberToText(ByVal pAmount As Double) As String

@@ -73,8 +73,7 @@ Partial Public Class frmMain
                         .Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         .Columns(7).HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
                         ' RowCount counts grid rows, which is the number of products found.
-                        Dim numrows As Integer = .RowCount
-                        lbl_pro_find.Text = "[" & numrows & "]"
+                        lbl_pro_find.Text = "[" & .RowCount & "]"
                     End With
                 Else
                     Dr.Close()
@@ -388,7 +387,7 @@ Partial Public Class frmMain
             Tr = Nothing
             If dgvsale.RowCount > 0 Then
                 Dim result As MsgBoxResult
-                result = MessageBox.Show("บันทึกข้อมูลการขาย  ชื่อลูกค้า : " & Tcusname.Text & "", "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                result = MessageBox.Show("บันทึกข้อมูลการขาย  ชื่อลูกค้า : " & Tcusname.Text, "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                 If result = MsgBoxResult.Yes Then
                     With Cmd
                         Dim str As String

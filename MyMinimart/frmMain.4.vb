@@ -176,35 +176,25 @@ Partial Public Class frmMain
     ''' table has room for rc_row (9) rows, and callers send more than 9 rows to another document.
     ''' </summary>
     Private Sub PrnDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
-        Dim userCols As Integer() = {5, 25, 5, 10, 10}    'สร้างตัวแปรสำหรับเก็บความกว้างของแต่ละคอลัมน์ใน Cells
         Dim Uhead As String() = {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"}    'สร้างตัวแปรสำหรับเก็บ Header ของแต่ละคอลัมน์
         Dim y_start As Single = 30
         Dim x_start As Single = 40
         Dim x_current As Single = 0
         Dim x_title As Single = 0
         Dim y_current As Single = 0
-        Dim x_rack As Single = 0
-        Dim y_rack As Single = 0
         ' With rw_height 29, the table box is 9 * 29 = 261 units tall. Item rows step 25 units, so
         ' the 9th row starts at 190 + 225 = 415 and the box ends at 185 + 261 = 446.
         Dim rc_row As Integer = 9    'จำนวน Row ในตาราง
         Dim rw_height As Integer = 29    'ความสูงของ Row
         ' PaperSize.Width is in 1/100 inch. For A4 (827) the title centre below is 40 + (827 - 80)
         ' / 2 = 413.5.
-        Dim firstPage As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width  'ความกว้างของเส้นเปลี่ยนหน้า กำหนดจากขนาดกระดาษที่เลือกไว้ใน PrnDoc.DefaulPageSetting
+        Dim page_width As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width  'ความกว้างของเส้นเปลี่ยนหน้า กำหนดจากขนาดกระดาษที่เลือกไว้ใน PrnDoc.DefaulPageSetting
         'ประกาศ Font ที่จะใช้พิมพ์
-        Dim pFont7 As Font = New Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point)
         Dim pFont8 As Font = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
         Dim pFont9 As Font = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
-        Dim pFont9b As Font = New Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
         Dim pFont10 As Font = New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
         Dim pFont10b As Font = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-        Dim pFontcom As Font = New Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-        Dim pFont15 As Font = New Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-        Dim pFont15u As Font = New Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-        Dim pFont15b As Font = New Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
         Dim pFont13 As Font = New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-        Dim pFont17b As Font = New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
         With e.Graphics
             Try
                 ' Shop details come from the first row of datashop. If the table is empty or the
@@ -258,13 +248,13 @@ Partial Public Class frmMain
             End Try
             x_current = x_start
             y_current = y_start
-            Dim pword As Integer
+            Dim copy_no As Integer
             ' print_copy = 0 draws one receipt with no original/copy label. print_copy = 1 draws the
             ' original at the top (y 30) and the copy at the bottom (y 580) of the same page.
-            For pword = 0 To print_copy
+            For copy_no = 0 To print_copy
                 If print_copy = 0 Then
                 Else
-                    If pword = 1 Then
+                    If copy_no = 1 Then
                         y_current = 580
                         .DrawString("สำเนา", pFont10b, Brushes.Black, 733, 575)
                     Else
@@ -274,7 +264,7 @@ Partial Public Class frmMain
                 End If
                 ' drawA is the horizontal centre between the two 40-unit side margins. The title
                 ' is then shifted left by half its measured width.
-                Dim drawA As Single = x_start + ((firstPage - x_start * 2) / 2)
+                Dim drawA As Single = x_start + ((page_width - x_start * 2) / 2)
                 Dim widthSTR As SizeF
                 widthSTR = .MeasureString("ใบเสร็จรับเงิน", pFont13)
                 x_title = drawA - (widthSTR.Width / 2)
@@ -313,21 +303,20 @@ Partial Public Class frmMain
                 Dim widthRcDate As Single = .MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, pFont10).Width
                 ' Right-aligned: the receipt number ends 40 units (x_start) in from the paper's
                 ' right edge.
-                .DrawString(Lrunid.Text, pFont10, Brushes.Black, firstPage - widthRcId - x_start, y_current + 35)
+                .DrawString(Lrunid.Text, pFont10, Brushes.Black, page_width - widthRcId - x_start, y_current + 35)
                 ' The date and time are printed only when Cnodate is checked. The date uses the
                 ' dtth culture with a dd/MM/yyyy pattern.
                 If Cnodate.Checked = True Then
-                    .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, pFont10, Brushes.Black, firstPage - widthRcDate - x_start, y_current + 60)
+                    .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, pFont10, Brushes.Black, page_width - widthRcDate - x_start, y_current + 60)
                 End If
                 If Cref.Checked = True Then
                     .DrawString("อ้างอิง", pFont10b, Brushes.Black, x_current + 586, y_current + 85)
-                    .DrawString(ref_no, pFont10, Brushes.Black, firstPage - widthRcId - 60, y_current + 85)
+                    .DrawString(ref_no, pFont10, Brushes.Black, page_width - widthRcId - 60, y_current + 85)
                 Else
 
                 End If
                 .DrawString("ลูกค้า", pFont10b, Brushes.Black, x_current, y_current + 115)
                 .DrawString(Tcusname.Text, pFont10, Brushes.Black, x_current + 50, y_current + 115)
-                Dim widthCus As Single = .MeasureString(Tcusname.Text, pFont10).Width
                 .DrawString("ที่อยู่", pFont10b, Brushes.Black, x_current, y_current + 135)
                 .DrawString(member_address, pFont10, Brushes.Black, x_current + 50, y_current + 135)
 
@@ -342,7 +331,7 @@ Partial Public Class frmMain
                 ' Absolute positions, not relative to y_current. The copy's table at 735 is 550
                 ' lower, the same offset as its header (580 - 30).
                 y_current = 185
-                If pword = 1 Then      'ต้นฉบับอยู่บน - สำเนาอยู่ล่าง
+                If copy_no = 1 Then      'ต้นฉบับอยู่บน - สำเนาอยู่ล่าง
                     y_current = 735
                 End If
                 Dim rc2 As Rectangle = New Rectangle(x_start, y_current, 740, rw_height * rc_row)                                            'ตัวแปร Rect ของตาราง ทั้งหมด
@@ -373,11 +362,11 @@ Partial Public Class frmMain
                 .DrawString(Uhead(2), pFont10b, Brushes.Black, x_start + wColumn1 + wColumn2 + 3, y_current + 3)    'header จำนวน
                 .DrawString(Uhead(3), pFont10b, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + 3, y_current + 3)    'header หน่วยละ
                 .DrawString(Uhead(4), pFont10b, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + wColumn4 + 3, y_current + 3)    'header จำนวนเงิน
-                Dim w1, w2, w3, w4, w5 As Single : w1 = 0 : w2 = 0 : w3 = 0 : w4 = 0 : w5 = 0 : Dim y_row As Integer = 0
+                Dim w1 As Single : Dim y_row As Integer = 0
                 ' Row text starts 5 units below the box top. y_row is increased before each draw,
                 ' so the first item row lands at 215, just under the header line at 210.
                 y_current = 190
-                If pword = 1 Then
+                If copy_no = 1 Then
                     y_current = 740
                 End If
                 ' The two grids hold the same fields at different positions. dgvsale uses cells 1,
@@ -385,36 +374,34 @@ Partial Public Class frmMain
                 If Flagdgvsale = False Then
 
                     For i As Integer = 0 To dgvsale.RowCount - 1
-                        y_row = y_row + 25 : Dim qty, price, price_total As Double
+                        y_row = y_row + 25 : Dim unit_price, line_discount, price_total As Double
                         ' The cell text is converted to Double using the current culture, so cells
                         ' 6 to 8 must hold numbers in that culture's format.
-                        qty = dgvsale.Rows(i).Cells(6).Value.ToString
-                        price = dgvsale.Rows(i).Cells(7).Value.ToString
+                        unit_price = dgvsale.Rows(i).Cells(6).Value.ToString
+                        line_discount = dgvsale.Rows(i).Cells(7).Value.ToString
                         price_total = dgvsale.Rows(i).Cells(8).Value.ToString
+                        ' w1 is not used. The line stays because reading the quantity cell here
+                        ' throws on an empty cell before any of this row is drawn.
                         w1 = CInt(.MeasureString(dgvsale.Rows(i).Cells(4).Value.ToString, pFont10).Width)    'รายการสินคา
-                        w2 = CInt(.MeasureString(qty.ToString, pFont10).Width)    'จำนวน
-                        w4 = CInt(.MeasureString(price_total.ToString, pFont10).Width)    'จำนวนเงิน
                         .DrawString(dgvsale.Rows(i).Cells(1).Value.ToString, pFont8, Brushes.Black, x_start + 3, y_current + y_row)
                         .DrawString(dgvsale.Rows(i).Cells(3).Value.ToString, pFont10, Brushes.Black, x_start + wColumn1 + 3, y_current + y_row)
                         .DrawString(dgvsale.Rows(i).Cells(4).Value.ToString, pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + 10, y_current + y_row)
                         ' Amounts are shown with thousands separators and two decimals, for
                         ' example 1234.5 becomes "1,234.50".
-                        .DrawString(qty.ToString("#,##0.00"), pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + 3, y_current + y_row)
+                        .DrawString(unit_price.ToString("#,##0.00"), pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + 3, y_current + y_row)
                         .DrawString(price_total.ToString("#,##0.00"), pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + wColumn4 + 3, y_current + y_row)
                     Next
                 Else
                     For i As Integer = 0 To dgvsale2.RowCount - 1
-                        y_row = y_row + 25 : Dim qty, price, price_total As Double
-                        qty = dgvsale2.Rows(i).Cells(8).Value.ToString
-                        price = dgvsale2.Rows(i).Cells(9).Value.ToString
+                        y_row = y_row + 25 : Dim unit_price, line_discount, price_total As Double
+                        unit_price = dgvsale2.Rows(i).Cells(8).Value.ToString
+                        line_discount = dgvsale2.Rows(i).Cells(9).Value.ToString
                         price_total = dgvsale2.Rows(i).Cells(10).Value.ToString
                         w1 = CInt(.MeasureString(dgvsale2.Rows(i).Cells(6).Value.ToString, pFont10).Width)    'รายการสินคา
-                        w2 = CInt(.MeasureString(qty.ToString, pFont10).Width)    'จำนวน
-                        w4 = CInt(.MeasureString(price_total.ToString, pFont10).Width)    'จำนวนเงิน
                         .DrawString(dgvsale2.Rows(i).Cells(3).Value.ToString, pFont8, Brushes.Black, x_start + 3, y_current + y_row)
                         .DrawString(dgvsale2.Rows(i).Cells(5).Value.ToString, pFont10, Brushes.Black, x_start + wColumn1 + 3, y_current + y_row)
                         .DrawString(dgvsale2.Rows(i).Cells(6).Value.ToString, pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + 10, y_current + y_row)
-                        .DrawString(qty.ToString("#,##0.00"), pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + 3, y_current + y_row)
+                        .DrawString(unit_price.ToString("#,##0.00"), pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + 3, y_current + y_row)
                         .DrawString(price_total.ToString("#,##0.00"), pFont10, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + wColumn4 + 3, y_current + y_row)
                     Next
                 End If
@@ -425,7 +412,6 @@ Partial Public Class frmMain
                 .DrawString("(ตัวอักษร)", pFont9, Brushes.Black, x_start, CInt(y_current + 3 + rw_height * rc_row))
                 .DrawString(TThaiBaht.Text, pFont10b, Brushes.Black, CInt(x_start + 60), CInt(y_current + rw_height * rc_row))
                 .DrawString("รวมเงิน", pFont10b, Brushes.Black, CInt(x_start + wColumn1 + wColumn2 + wColumn3 + 45), CInt(y_current + rw_height * rc_row))
-                w5 = .MeasureString(Ttotal.Text, pFont10b).Width
                 .DrawString(Ttotal.Text, pFont10b, Brushes.Black, x_start + wColumn1 + wColumn2 + wColumn3 + wColumn4 + 3, CInt(y_current + rw_height * rc_row))
 
                 ' When serial_program equals this fixed value, the footer shows payment-method

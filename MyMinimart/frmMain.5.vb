@@ -8,15 +8,12 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Private Sub PrnDoc2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc2.PrintPage
-        Dim No_Width() As Integer = {5, 25, 5, 10, 10}
         Dim Ch_Name() As String = {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"}
         Dim Start_Y As Single = 30
         Dim Pos_X As Single = 40
         Dim Left_X As Single = 0
         Dim Title_X As Single = 0
         Dim Pos_Y As Single = 0
-        Dim Tmp_X As Single = 0
-        Dim Tmp_Y As Single = 0
         ' The grid is 23 rows × 29 = 667 pixels high. It starts at Y 235, so the totals band
         ' starts at 235 + 667 = 902.
         Dim line_count As Integer = 23
@@ -33,15 +30,9 @@ Partial Public Class frmMain
         Dim Font_10 As New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
         Dim Font_8 As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
         Dim Font_11B As New Font("AngsanaUPC", 13, FontStyle.Regular, GraphicsUnit.Point)
-        Dim Font_10_Bold As New Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
         Dim Font_12 As New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
         Dim Font_12B As New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-        Dim Font_15B As New Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-        Dim Font_16 As New Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-        Dim Font_16u As New Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-        Dim Font_16B As New Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
         Dim Font_18B As New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-        Dim Font_20B As New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
         Try
             With e.Graphics
                 ' Cmd, Dr and Conn are shared. Parameters.Clear is needed because the next query
@@ -218,13 +209,9 @@ Partial Public Class frmMain
                 .DrawString(Ch_Name(4), Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, Pos_Y + 3) ' Total
 
                 Dim Col1 As Single = 0
-                Dim Col2 As Single = 0
-                Dim Col3 As Single = 0
-                Dim Col4 As Single = 0
-                Dim Col5 As Single = 0
                 Dim Score_Y As Integer = 0
-                Dim qty As Double
-                Dim Unit_price As Double
+                Dim unit_price As Double
+                Dim line_discount As Double
                 Dim Total As Double
                 ' Item rows start at 240 + 25 = 265, just below the 25-pixel heading band
                 ' (235–260). They step 25 pixels, not the 29 of line_space, so the 667-pixel grid
@@ -238,16 +225,16 @@ Partial Public Class frmMain
                         ' CDbl throws on an empty or non-numeric cell. The empty Catch at the end
                         ' then ends the page there, so later rows, the totals and the signature
                         ' boxes are not drawn.
-                        qty = CDbl(dgvsale.Rows(Row).Cells(6).Value.ToString)
-                        Unit_price = CDbl(dgvsale.Rows(Row).Cells(7).Value.ToString)
+                        unit_price = CDbl(dgvsale.Rows(Row).Cells(6).Value.ToString)
+                        line_discount = CDbl(dgvsale.Rows(Row).Cells(7).Value.ToString)
                         Total = CDbl(dgvsale.Rows(Row).Cells(8).Value.ToString)
+                        ' Col1 is not used. The line stays because reading the quantity cell here
+                        ' throws on an empty cell before any of this row is drawn.
                         Col1 = CInt(.MeasureString(dgvsale.Rows(Row).Cells(4).Value.ToString, Font_12).Width)
-                        Col2 = CInt(.MeasureString(qty.ToString, Font_12).Width)
-                        Col4 = CInt(.MeasureString(Total.ToString, Font_12).Width)
                         .DrawString(dgvsale.Rows(Row).Cells(1).Value.ToString, Font_8, Brushes.Black, Pos_X + 3, Pos_Y + Score_Y) ' SKU
                         .DrawString(dgvsale.Rows(Row).Cells(3).Value.ToString, Font_12, Brushes.Black, Pos_X + W_Column1 + 3, Pos_Y + Score_Y)     'detail
                         .DrawString(dgvsale.Rows(Row).Cells(4).Value.ToString, Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + 10, Pos_Y + Score_Y)   'Qty.
-                        .DrawString(qty.ToString("#,##0.00"), Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + 3, Pos_Y + Score_Y)   ' Unit.
+                        .DrawString(unit_price.ToString("#,##0.00"), Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + 3, Pos_Y + Score_Y)   ' Unit.
                         .DrawString(Total.ToString("#,##0.00"), Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, Pos_Y + Score_Y) ' Total
 
                     Next
@@ -256,16 +243,14 @@ Partial Public Class frmMain
                     ' 3,5,6,8,9,10 here match cells 1,3,4,6,7,8 above.
                     For Row As Integer = 0 To dgvsale2.RowCount - 1
                         Score_Y = Score_Y + 25
-                        qty = CDbl(dgvsale2.Rows(Row).Cells(8).Value.ToString)
-                        Unit_price = CDbl(dgvsale2.Rows(Row).Cells(9).Value.ToString)
+                        unit_price = CDbl(dgvsale2.Rows(Row).Cells(8).Value.ToString)
+                        line_discount = CDbl(dgvsale2.Rows(Row).Cells(9).Value.ToString)
                         Total = CDbl(dgvsale2.Rows(Row).Cells(10).Value.ToString)
                         Col1 = CInt(.MeasureString(dgvsale2.Rows(Row).Cells(6).Value.ToString, Font_12).Width)
-                        Col2 = CInt(.MeasureString(qty.ToString, Font_12).Width)
-                        Col4 = CInt(.MeasureString(Total.ToString, Font_12).Width)
                         .DrawString(dgvsale2.Rows(Row).Cells(3).Value.ToString, Font_8, Brushes.Black, Pos_X + 3, Pos_Y + Score_Y) ' SKU
                         .DrawString(dgvsale2.Rows(Row).Cells(5).Value.ToString, Font_12, Brushes.Black, Pos_X + W_Column1 + 3, Pos_Y + Score_Y)     'detail
                         .DrawString(dgvsale2.Rows(Row).Cells(6).Value.ToString, Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + 10, Pos_Y + Score_Y)   'Qty.
-                        .DrawString(qty.ToString("#,##0.00"), Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + 3, Pos_Y + Score_Y)   ' Unit.
+                        .DrawString(unit_price.ToString("#,##0.00"), Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + 3, Pos_Y + Score_Y)   ' Unit.
                         .DrawString(Total.ToString("#,##0.00"), Font_12, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, Pos_Y + Score_Y) ' Total
                     Next
                 End If
@@ -274,16 +259,13 @@ Partial Public Class frmMain
                 ' TThaiBaht holds the amount in words, drawn on the same line as the grand total.
                 .DrawString(TThaiBaht.Text, Font_12B, Brushes.Black, CInt(Pos_X + 60), CInt(Pos_Y + (line_space * (line_count + 2))))
                 .DrawString("ราคารวมทั้งสิ้น", Font_12B, Brushes.Black, CInt(Pos_X + W_Column1 + W_Column2 + W_Column3 - 20), CInt(Pos_Y + (line_space * (line_count))))
-                Col5 = .MeasureString(Ttotal.Text, Font_12B).Width
                 ' The first total row prints Tsum_Novat, the second Tvat_value with the rate from
                 ' Tvat, and the third Ttotal. Each value starts 3 pixels inside the last column.
                 .DrawString(Tsum_Novat.Text, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * line_count)))
                 .DrawString("จำนวนภาษีมูลค่าเพิ่ม    " + Tvat.Text + " %", Font_12B, Brushes.Black, CInt(Pos_X + W_Column1 + W_Column2 - 35), CInt(Pos_Y + (line_space * (line_count + 1))))
-                Col5 = .MeasureString(Tvat_value.Text, Font_12B).Width
 
                 .DrawString(Tvat_value.Text, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * (line_count + 1))))
                 .DrawString("จำนวนเงินรวมทั้งสิ้น", Font_12B, Brushes.Black, CInt(Pos_X + +W_Column1 + W_Column2 + 13), CInt(Pos_Y + (line_space * (line_count + 2))))
-                Col5 = .MeasureString(Ttotal.Text, Font_12B).Width
                 .DrawString(Ttotal.Text, Font_12B, Brushes.Black, Pos_X + W_Column1 + W_Column2 + W_Column3 + W_Column4 + 3, CInt(Pos_Y + (line_space * (line_count + 2))))
                 ' The signature lines start 20 pixels below the totals band, in three blocks at
                 ' offsets 0, 235 and 470 from the left margin.
@@ -304,23 +286,20 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub PrnPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreview.Load
-        Dim MyPrintPreviewDialog As New PrintPreviewDialog    ' Set the properties of the PrintPreviewDialog.
-        ' The dialog made by New is replaced right away, so these settings apply to the PrnPreview
-        ' instance itself. A Zoom of 1 shows the page at 100%.
-        MyPrintPreviewDialog = PrnPreview
-        MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
-        'Set Zoom
-        MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1
+        ' A Zoom of 1 shows the page at 100%.
+        With PrnPreview
+            .WindowState = FormWindowState.Maximized
+            .PrintPreviewControl.Zoom = 1
+        End With
     End Sub
 
 
     Private Sub PrnPreview2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreview2.Load
 
-        Dim MyPrintPreviewDialog As New PrintPreviewDialog    ' Set the properties of the PrintPreviewDialog.
-        MyPrintPreviewDialog = PrnPreview2
-        MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
-        'Set Zoom
-        MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1
+        With PrnPreview2
+            .WindowState = FormWindowState.Maximized
+            .PrintPreviewControl.Zoom = 1
+        End With
     End Sub
 
     Private Sub Bcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bcancel.Click

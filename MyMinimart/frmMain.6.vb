@@ -5,7 +5,6 @@ Partial Public Class frmMain
 
     Sub showkeyword_no(ByVal keywordno As String)
         Try
-            Dim vat_s As Double = 0.0
             With Cmd
                 .CommandType = CommandType.Text
                 .Parameters.Clear()
@@ -37,23 +36,19 @@ Partial Public Class frmMain
                         .DefaultCellStyle.Font = New Font("Tahoma", 9.75, FontStyle.Regular)
                         .DataSource = d1
 
-                        Dim pro_dateu As Date = Nothing
                         ' Header fields are read from the first row only, since every line of the
                         ' sale repeats them. A null or unparsable date throws and ends in the
                         ' generic search-error message.
-                        pro_dateu = CDate(d1.Rows(0).Item("pro_date").ToString)
-                        Lsaledate.Text = pro_dateu
+                        Lsaledate.Text = CDate(d1.Rows(0).Item("pro_date").ToString)
 
                         Lsaler.Text = d1.Rows(0).Item("sale_name").ToString
 
-                        Dim pro_sum As Double = CDbl(d1.Rows(0).Item("pro_sum").ToString)
-                        Tsum_sale.Text = pro_sum.ToString("#,##0.00")
+                        Tsum_sale.Text = CDbl(d1.Rows(0).Item("pro_sum").ToString).ToString("#,##0.00")
 
                         Tcusname.Text = d1.Rows(0).Item("member_name").ToString
                         Tcusid.Text = d1.Rows(0).Item("member_id").ToString
 
-                        vat_s = CDbl(d1.Rows(0).Item("vat_ratio").ToString)
-                        Tvat.Text = vat_s.ToString("#,##0.00")
+                        Tvat.Text = CDbl(d1.Rows(0).Item("vat_ratio").ToString).ToString("#,##0.00")
                         ' vat_type "0" is stored for VAT included. Any other value selects VAT
                         ' added.
                         If d1.Rows(0).Item("vat_type").ToString = "0" Then
@@ -177,14 +172,13 @@ Partial Public Class frmMain
     Sub listsaletransaction()
         Try
             With dgvsale
-                Dim sum_total, total_nova, vat_value, vat_pro, total_value, sum_cost, cost_total As Double
+                Dim sum_total, total_nova, vat_value, vat_pro, total_value, cost_total As Double
                 sum_total = 0
                 vat_value = 0
                 total_nova = 0
                 total_value = 0
                 vat_pro = 0
                 cost_total = 0
-                sum_cost = 0
 
                 ' Line totals are rebuilt from quantity times unit price (column 8) and quantity
                 ' times unit cost (column 11). Val gives 0 for blank or non-numeric cells, so
@@ -235,15 +229,11 @@ Partial Public Class frmMain
     End Sub
 
     Sub cal_price_for_find()
-        Dim sum_total, total_nova, vat_value, vat_pro, total_value, cost_value, cost_pro, value_adjust As Double
+        Dim sum_total, total_nova, vat_value, total_value As Double
         sum_total = 0
         vat_value = 0
         total_nova = 0
         total_value = 0
-        vat_pro = 0
-        cost_value = 0
-        cost_pro = 0
-        value_adjust = 0
         If Rvatin.Checked = True Then
             ' Same rule as listsaletransaction, but the figures come from the textbox strings and
             ' are converted implicitly. Ttotal keeps the stored sum text as it stands.
@@ -296,10 +286,9 @@ Partial Public Class frmMain
                             If dgvsale.Rows(i).Cells(1).Value.ToString.Trim = Tbarcode.Text.Trim Then
                                 dgvsale.Item(4, i).Value = Val(dgvsale.Item(4, i).Value) + 1
                                 Lproname_sale.Text = d.Rows(0).Item("pro_name").ToString
-                                ' The string is converted to Double implicitly. A non-numeric
-                                ' price throws into the Catch and shows the search-error message.
-                                Dim price_salex As Double = d.Rows(0).Item("pro_price_sale").ToString
-                                Lprice_unit.Text = price_salex.ToString("#,##0.00")
+                                ' A non-numeric price makes CDbl throw into the Catch, which
+                                ' shows the search-error message.
+                                Lprice_unit.Text = CDbl(d.Rows(0).Item("pro_price_sale").ToString).ToString("#,##0.00")
                                 listsaletransaction()
                                 Tbarcode.Clear()
                                 Tbarcode.Focus()
@@ -328,8 +317,7 @@ Partial Public Class frmMain
                             ' quantity changes.
                             dgvsale.Item(4, row_sl).Value = "1"
                             Lproname_sale.Text = d.Rows(0).Item("pro_name").ToString
-                            Dim price_sale As Double = d.Rows(0).Item("pro_price_sale").ToString
-                            Lprice_unit.Text = price_sale.ToString("#,##0.00")
+                            Lprice_unit.Text = CDbl(d.Rows(0).Item("pro_price_sale").ToString).ToString("#,##0.00")
                             listsaletransaction()
                             Tbarcode.Clear()
                             Tbarcode.Focus()
@@ -339,15 +327,15 @@ Partial Public Class frmMain
                     End With
                 Else
                     Dr.Close()
-                    Dim hwsystem As MsgBoxResult = MessageBox.Show("ไม่พบรายการสินค้าที่คุณต้องการ กรุณาเลือกการทำรายการ" & vbNewLine & "กด [Yes] เพื่อต้องการเพิ่มข้อมูลสินค้าใหม่ หรือ" & vbNewLine & "กด [No] เพื่อต้องการยกเลิกการทำรายการ", "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                    Dim result As MsgBoxResult = MessageBox.Show("ไม่พบรายการสินค้าที่คุณต้องการ กรุณาเลือกการทำรายการ" & vbNewLine & "กด [Yes] เพื่อต้องการเพิ่มข้อมูลสินค้าใหม่ หรือ" & vbNewLine & "กด [No] เพื่อต้องการยกเลิกการทำรายการ", "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                     ' This form is hidden, not closed, before frmallproduct opens, so the current
                     ' sale list stays in place. add_from_sale is set before the other form is
                     ' shown.
-                    If hwsystem = MsgBoxResult.Yes Then
+                    If result = MsgBoxResult.Yes Then
                         add_from_sale = True
                         Me.Hide()
                         frmallproduct.Show()
-                        If hwsystem = MsgBoxResult.No Then
+                        If result = MsgBoxResult.No Then
                         End If
                     End If
                     Tbarcode.Clear()
@@ -380,8 +368,7 @@ Partial Public Class frmMain
                             If dgvsale.Rows(i).Cells(1).Value.ToString.Trim = dgvsearchproduct.CurrentRow.Cells(1).Value.ToString Then
                                 dgvsale.Item(4, i).Value = Val(dgvsale.Item(4, i).Value) + 1
                                 Lproname_sale.Text = d.Rows(0).Item("pro_name").ToString
-                                Dim price_salex As Double = d.Rows(0).Item("pro_price_sale").ToString
-                                Lprice_unit.Text = price_salex.ToString("#,##0.00")
+                                Lprice_unit.Text = CDbl(d.Rows(0).Item("pro_price_sale").ToString).ToString("#,##0.00")
                                 listsaletransaction()
                                 Tbarcode.Clear()
                                 Tbarcode.Focus()
@@ -407,8 +394,7 @@ Partial Public Class frmMain
                             ' already sees the stock in column 9.
                             dgvsale.Item(4, row_sl).Value = "1"
                             Lproname_sale.Text = d.Rows(0).Item("pro_name").ToString
-                            Dim price_sale As Double = d.Rows(0).Item("pro_price_sale").ToString
-                            Lprice_unit.Text = price_sale.ToString("#,##0.00")
+                            Lprice_unit.Text = CDbl(d.Rows(0).Item("pro_price_sale").ToString).ToString("#,##0.00")
                             listsaletransaction()
                             Tbarcode.Clear()
                             Tbarcode.Focus()
@@ -418,12 +404,12 @@ Partial Public Class frmMain
                     End With
                 Else
                     Dr.Close()
-                    Dim hwsystem As MsgBoxResult = MessageBox.Show("ไม่พบรายการสินค้าที่คุณต้องการ กรุณาเลือกการทำรายการ" & vbNewLine & "กด [Yes] เพื่อต้องการเพิ่มข้อมูลสินค้าใหม่ หรือ" & vbNewLine & "กด [No] เพื่อต้องการยกเลิกการทำรายการ", "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                    If hwsystem = MsgBoxResult.Yes Then
+                    Dim result As MsgBoxResult = MessageBox.Show("ไม่พบรายการสินค้าที่คุณต้องการ กรุณาเลือกการทำรายการ" & vbNewLine & "กด [Yes] เพื่อต้องการเพิ่มข้อมูลสินค้าใหม่ หรือ" & vbNewLine & "กด [No] เพื่อต้องการยกเลิกการทำรายการ", "ยืนยันการทำรายการ", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                    If result = MsgBoxResult.Yes Then
                         add_from_sale = True
                         Me.Hide()
                         frmallproduct.Show()
-                        If hwsystem = MsgBoxResult.No Then
+                        If result = MsgBoxResult.No Then
                         End If
                     End If
                     Tbarcode.Clear()
@@ -438,9 +424,9 @@ Partial Public Class frmMain
         ' Confirmation is asked only while a sale is open. Otherwise the form closes straight
         ' away.
         If Bopen.Enabled = False Then
-            Dim hwsystem As MsgBoxResult = MessageBox.Show("ขณะนี้คุณได้เปิดทำรายการขายอยู่ ต้องการออกจากระบบการขายใช่หรือไม่", "ยืนยันการทำรายการ", _
+            Dim result As MsgBoxResult = MessageBox.Show("ขณะนี้คุณได้เปิดทำรายการขายอยู่ ต้องการออกจากระบบการขายใช่หรือไม่", "ยืนยันการทำรายการ", _
                                                            MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-            If hwsystem = MsgBoxResult.Yes Then
+            If result = MsgBoxResult.Yes Then
                 Me.Close()
             Else
             End If
@@ -499,9 +485,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub PrnPreview3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrnPreview3.Load
-        Dim PrintPreviewDialog1 As New PrintPreviewDialog
-        PrintPreviewDialog1 = PrnPreview3
-        With PrintPreviewDialog1
+        With PrnPreview3
             ' Every time the preview loads it opens maximized at 100% zoom.
             .WindowState = FormWindowState.Maximized
             .PrintPreviewControl.Zoom = 1.0 ' 1=100%, 0.5 = 50%

@@ -12,49 +12,35 @@ Partial Public Class frmMain
     ''' an original and a copy on one page.
     ''' </summary>
     Private Sub PrnDoc3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc3.PrintPage
-        Dim CW() As Integer 'CW=column width
         Dim itemPos() As String
-        Dim PFt, PFt2, PFt3, PFt4, PFt5, PFt6, PFt7, PFt8, PFt9, PFt10, pfta1, pfta2 As Font
+        Dim PFt, PFt4, PFt5, PFt10, pfta1 As Font
         Dim leftmargin As Single
         Dim topmargin As Single
-        Dim ii, last_row, chardead, conpage1 As Integer
+        Dim ii, last_row, row_height, row_count As Integer
         Dim a1, a2, a3, a4, a5 As Integer
         Dim nowx, nowy, centerx As Single
-        Dim hh, ww As Single
-        Dim ss, sr, sumtop, sumwidth, totalwidth As Single
-        Dim telwidth, vatwidth, cusnamewidth, runidwidth, datewidth As Single
-        Dim price, col7, amount As Double
+        Dim telwidth, vatwidth, runidwidth, datewidth As Single
+        Dim price, line_discount, amount As Double
         Dim dt, dt4 As DataTable
         Dim ex4, ex5 As Exception
         Dim d As SizeF
 
-        CW = New Integer() {5, 25, 5, 10, 10}
         itemPos = New String() {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"}
         topmargin = 30
         leftmargin = 40
         nowx = 0
         centerx = 0
         nowy = 0
-        hh = 0
-        ww = 0
-        conpage1 = 9 'จำนวนรายการ/หน้า
-        chardead = 29 'ความสูงต่อบรรทัด
+        row_count = 9 'จำนวนรายการ/หน้า
+        row_height = 29 'ความสูงต่อบรรทัด
         ' Page coordinates are in hundredths of an inch, the unit of PaperSize.Width. The table's
         ' 40 + 740 = 780 fits within an A4 width of 827.
         Dim width As Integer = PrnDoc3.DefaultPageSettings.PaperSize.Width
         pfta1 = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
         PFt = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
-        PFt2 = New Font("AngsanaUPC", 13, FontStyle.Regular, GraphicsUnit.Point)
-        PFt3 = New Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
         PFt4 = New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
         PFt5 = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-        PFt6 = New Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-        PFt7 = New Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-        PFt8 = New Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-        PFt9 = New Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
         PFt10 = New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-
-        pfta2 = New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
 
         Dim g As Graphics = e.Graphics
         ' หัวกระดาษ
@@ -191,8 +177,6 @@ Partial Public Class frmMain
 
             g.DrawString("ลูกค้า", PFt5, Brushes.Black, nowx, nowy + 109)
             g.DrawString(Tcusname.Text, PFt4, Brushes.Black, nowx + 50, nowy + 109)
-            d = g.MeasureString(Tcusname.Text, PFt4)
-            cusnamewidth = d.Width
             g.DrawString("ที่อยู่", PFt5, Brushes.Black, nowx, nowy + 129)
             g.DrawString(member_address, PFt4, Brushes.Black, nowx + 50, nowy + 129)
 
@@ -208,31 +192,31 @@ Partial Public Class frmMain
             ' is the same offset as the header start, 580 - 30, so the copy repeats the original's
             ' layout.
             If ii = 1 Then nowy = 730
-            ' The table is chardead * conpage1 = 29 * 9 = 261 units high. For the original it
+            ' The table is row_height * row_count = 29 * 9 = 261 units high. For the original it
             ' spans y 180 to 441, and the totals row starts at 441. The signature line sits at 180
             ' + 29*10 - 3 = 467 and the date line at 180 + 29*11 - 10 = 489.
-            Dim BigTa As Rectangle = New Rectangle(leftmargin, nowy, 740, chardead * conpage1)
+            Dim BigTa As Rectangle = New Rectangle(leftmargin, nowy, 740, row_height * row_count)
             Dim Bline As Rectangle = New Rectangle(leftmargin, nowy, 740, 25)
-            Dim Ba1 As Rectangle = New Rectangle(leftmargin, nowy, a1, chardead * conpage1)
-            Dim Ba2 As Rectangle = New Rectangle(leftmargin + a1, nowy, a2, chardead * conpage1)
-            Dim Ba3 As Rectangle = New Rectangle(leftmargin + a1 + a2, nowy, a3, chardead * conpage1)
-            Dim Ba4 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy, a4, chardead * (conpage1 + 1))
-            Dim Ba5 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy, a5, chardead * conpage1)
+            Dim Ba1 As Rectangle = New Rectangle(leftmargin, nowy, a1, row_height * row_count)
+            Dim Ba2 As Rectangle = New Rectangle(leftmargin + a1, nowy, a2, row_height * row_count)
+            Dim Ba3 As Rectangle = New Rectangle(leftmargin + a1 + a2, nowy, a3, row_height * row_count)
+            Dim Ba4 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy, a4, row_height * (row_count + 1))
+            Dim Ba5 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy, a5, row_height * row_count)
 
-            Dim b1 As Rectangle = New Rectangle(leftmargin, nowy + (chardead * conpage1), 740, chardead * 1)
-            Dim b4 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy + (chardead * conpage1), a4 + a5, chardead * 1)
-            Dim b5 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy + (chardead * conpage1), a5, chardead * 1)
+            Dim b1 As Rectangle = New Rectangle(leftmargin, nowy + (row_height * row_count), 740, row_height * 1)
+            Dim b4 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy + (row_height * row_count), a4 + a5, row_height * 1)
+            Dim b5 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy + (row_height * row_count), a5, row_height * 1)
 
-            Dim b24 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy + (chardead * (conpage1 + 1)), a4 + a5, chardead * 1)
-            Dim b45 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy + (chardead * (conpage1 + 2)), a5, chardead * 1)
+            Dim b24 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy + (row_height * (row_count + 1)), a4 + a5, row_height * 1)
+            Dim b45 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy + (row_height * (row_count + 2)), a5, row_height * 1)
 
-            Dim f14 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy + (chardead * (conpage1 + 2)), a4 + a5, chardead * 1)
-            Dim f1 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy + (chardead * (conpage1 + 2)), a5, chardead * 1)
+            Dim f14 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3, nowy + (row_height * (row_count + 2)), a4 + a5, row_height * 1)
+            Dim f1 As Rectangle = New Rectangle(leftmargin + a1 + a2 + a3 + a4, nowy + (row_height * (row_count + 2)), a5, row_height * 1)
 
             g.FillRectangle(Brushes.WhiteSmoke, Bline)
             g.DrawLine(Pens.Black, CInt(leftmargin), CInt(nowy), leftmargin + 740, CInt(nowy))
             g.DrawLine(Pens.Black, CInt(leftmargin), CInt(nowy + 25), leftmargin + 740, CInt(nowy + 25))
-            g.DrawLine(Pens.Black, CInt(leftmargin), CInt(nowy + (chardead * conpage1)), leftmargin + 740, nowy + (chardead * conpage1))
+            g.DrawLine(Pens.Black, CInt(leftmargin), CInt(nowy + (row_height * row_count)), leftmargin + 740, nowy + (row_height * row_count))
 
             'print item
             g.DrawString(itemPos(0), PFt5, Brushes.Black, leftmargin + 5, nowy + 3)
@@ -241,11 +225,6 @@ Partial Public Class frmMain
             g.DrawString(itemPos(3), PFt5, Brushes.Black, leftmargin + a1 + a2 + a3 + 3, nowy + 3)
             g.DrawString(itemPos(4), PFt5, Brushes.Black, leftmargin + a1 + a2 + a3 + a4 + 3, nowy + 3)
 
-            ss = 0
-            sr = 0
-            sumtop = 0
-            sumwidth = 0
-            totalwidth = 0
             last_row = 0
             ' Rows start 5 below the table top, and last_row grows by 25 before each draw. The
             ' first item lands at 210, just under the heading band that ends at 205. The ninth
@@ -262,14 +241,11 @@ Partial Public Class frmMain
                     ' Cells 6, 7 and 8 must hold numeric text in the current culture. CDbl throws
                     ' on anything else, and nothing in this method catches it.
                     price = CDbl(dgvsale.Rows(i).Cells(6).Value.ToString)
-                    col7 = CDbl(dgvsale.Rows(i).Cells(7).Value.ToString)
+                    line_discount = CDbl(dgvsale.Rows(i).Cells(7).Value.ToString)
                     amount = CDbl(dgvsale.Rows(i).Cells(8).Value.ToString)
+                    ' d is not read after this. The line stays because reading the quantity cell
+                    ' here throws on an empty cell before any of this row is drawn.
                     d = g.MeasureString(dgvsale.Rows(i).Cells(4).Value.ToString, PFt4)
-                    ss = CInt(d.Width)
-                    d = g.MeasureString(price.ToString, PFt4)
-                    sr = CInt(d.Width)
-                    d = g.MeasureString(amount.ToString, PFt4)
-                    sumwidth = CInt(d.Width)
 
                     g.DrawString(dgvsale.Rows(i).Cells(1).Value.ToString, pfta1, Brushes.Black, leftmargin + 3, nowy + (last_row))
                     g.DrawString(dgvsale.Rows(i).Cells(3).Value.ToString, PFt4, Brushes.Black, leftmargin + a1 + 3, nowy + (last_row))
@@ -282,14 +258,9 @@ Partial Public Class frmMain
                 For i As Integer = 0 To dgvsale2.RowCount - 1
                     last_row = last_row + 25
                     price = CDbl(dgvsale2.Rows(i).Cells(8).Value.ToString)
-                    col7 = CDbl(dgvsale2.Rows(i).Cells(9).Value.ToString)
+                    line_discount = CDbl(dgvsale2.Rows(i).Cells(9).Value.ToString)
                     amount = CDbl(dgvsale2.Rows(i).Cells(10).Value.ToString)
                     d = g.MeasureString(dgvsale2.Rows(i).Cells(6).Value.ToString, PFt4)
-                    ss = CInt(d.Width)
-                    d = g.MeasureString(price.ToString, PFt4)
-                    sr = CInt(d.Width)
-                    d = g.MeasureString(amount.ToString, PFt4)
-                    sumwidth = CInt(d.Width)
 
                     g.DrawString(dgvsale2.Rows(i).Cells(3).Value.ToString, pfta1, Brushes.Black, leftmargin + 3, nowy + (last_row))
                     g.DrawString(dgvsale2.Rows(i).Cells(5).Value.ToString, PFt4, Brushes.Black, leftmargin + a1 + 3, nowy + (last_row))
@@ -299,18 +270,16 @@ Partial Public Class frmMain
                 Next
             End If
 
-            g.DrawString("(ตัวอักษร)", PFt, Brushes.Black, leftmargin, CInt(nowy + 3 + (chardead * conpage1)))
-            g.DrawString(TThaiBaht.Text, PFt5, Brushes.Black, CInt(leftmargin + 60), CInt(nowy + (chardead * conpage1)))
-            g.DrawString("รวมเงิน", PFt5, Brushes.Black, CInt(leftmargin + a1 + a2 + a3 + 45), CInt(nowy + (chardead * conpage1)))
-            d = g.MeasureString(Ttotal.Text, PFt5)
-            totalwidth = d.Width
-            g.DrawString(Ttotal.Text, PFt5, Brushes.Black, leftmargin + a1 + a2 + a3 + a4 + 3, CInt(nowy + (chardead * conpage1)))
-            g.DrawString("ลงชื่อ..................................ผู้รับของ", PFt4, Brushes.Black, leftmargin, CInt(nowy + (chardead * (conpage1 + 1))) - 3)
-            g.DrawString("ลงชื่อ..................................ผู้ส่งของ", PFt4, Brushes.Black, leftmargin + 237, CInt(nowy + (chardead * (conpage1 + 1))) - 3)
-            g.DrawString("ลงชื่อ..................................ผู้มีอำนาจลงนาม", PFt4, Brushes.Black, leftmargin + 470, CInt(nowy + (chardead * (conpage1 + 1))) - 3)
-            g.DrawString("วันที่  ......./....................../...........", PFt4, Brushes.Black, leftmargin, CInt(nowy + (chardead * (conpage1 + 2))) - 10)
-            g.DrawString("วันที่  ......./....................../...........", PFt4, Brushes.Black, leftmargin + 235, CInt(nowy + (chardead * (conpage1 + 2))) - 10)
-            g.DrawString("วันที่  ......./....................../...........", PFt4, Brushes.Black, leftmargin + 470, CInt(nowy + (chardead * (conpage1 + 2))) - 10)
+            g.DrawString("(ตัวอักษร)", PFt, Brushes.Black, leftmargin, CInt(nowy + 3 + (row_height * row_count)))
+            g.DrawString(TThaiBaht.Text, PFt5, Brushes.Black, CInt(leftmargin + 60), CInt(nowy + (row_height * row_count)))
+            g.DrawString("รวมเงิน", PFt5, Brushes.Black, CInt(leftmargin + a1 + a2 + a3 + 45), CInt(nowy + (row_height * row_count)))
+            g.DrawString(Ttotal.Text, PFt5, Brushes.Black, leftmargin + a1 + a2 + a3 + a4 + 3, CInt(nowy + (row_height * row_count)))
+            g.DrawString("ลงชื่อ..................................ผู้รับของ", PFt4, Brushes.Black, leftmargin, CInt(nowy + (row_height * (row_count + 1))) - 3)
+            g.DrawString("ลงชื่อ..................................ผู้ส่งของ", PFt4, Brushes.Black, leftmargin + 237, CInt(nowy + (row_height * (row_count + 1))) - 3)
+            g.DrawString("ลงชื่อ..................................ผู้มีอำนาจลงนาม", PFt4, Brushes.Black, leftmargin + 470, CInt(nowy + (row_height * (row_count + 1))) - 3)
+            g.DrawString("วันที่  ......./....................../...........", PFt4, Brushes.Black, leftmargin, CInt(nowy + (row_height * (row_count + 2))) - 10)
+            g.DrawString("วันที่  ......./....................../...........", PFt4, Brushes.Black, leftmargin + 235, CInt(nowy + (row_height * (row_count + 2))) - 10)
+            g.DrawString("วันที่  ......./....................../...........", PFt4, Brushes.Black, leftmargin + 470, CInt(nowy + (row_height * (row_count + 2))) - 10)
 
         Next
 
@@ -474,10 +443,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub PrnPreview3_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreview3_1.Load
-        Dim prp As New PrintPreviewDialog
-        prp = PrnPreview3_1
-        prp.WindowState = FormWindowState.Maximized
-        ' Zoom 1 shows the page at 100 percent in the maximized preview.
-        prp.PrintPreviewControl.Zoom = 1 ' ขยายหน้าจอ
+        With PrnPreview3_1
+            .WindowState = FormWindowState.Maximized
+            ' Zoom 1 shows the page at 100 percent in the maximized preview.
+            .PrintPreviewControl.Zoom = 1 ' ขยายหน้าจอ
+        End With
     End Sub
 End Class

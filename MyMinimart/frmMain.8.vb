@@ -8,11 +8,10 @@ Partial Public Class frmMain
     Private Sub PrnDoc3_1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc3_1.PrintPage
         Dim Plx As Single
         Dim Pstring() As String
-        Dim Pcolpos() As Integer
         Dim PLineno As Integer
-        Dim Pox As Single, Poy As Single, Dy As Single, Pheight As Single, PBoldx As Single
-        Dim Pfont10, Pfont9, Pfont8, Pfont16b, Pfont14b, Pfont16, pfont20b, Pfont10b, Pfont18b, Pfont15b, Pfont13b, Pfont16bold As Font
-        Dim PrnGh, PrnVh As Single
+        Dim Pox As Single, Poy As Single, PBoldx As Single
+        Dim Pfont8, PfontBodyBold, PfontSmall, PfontBody, Pfont13b As Font
+        Dim PrnGh As Single
         Dim PrnMx, LineVh As Integer
         Dim D1 As SizeF
         Dim Pbmx As Single
@@ -23,31 +22,19 @@ Partial Public Class frmMain
         Dim rect4 As Rectangle
         Dim rect5 As Rectangle
         Dim rect6 As Rectangle
-        Dim rect7 As Rectangle
-        Dim rect8 As Rectangle
-        Dim rect9 As Rectangle
-        Dim rect10 As Rectangle
-        Dim rect11 As Rectangle
-        Dim rect12 As Rectangle
         Dim rect13 As Rectangle
-        Dim rectT As Rectangle
-        Dim PrnqtyDw, PriceDw, VatDw As Double
-        Dim PrnqtyUp, PriceUp, VatUp As Single
-        Dim PrnqtyX, PriceX, VatX As Integer
+        Dim UnitPriceDw, DiscountDw, AmountDw As Double
+        Dim PrnqtyX, PriceX, AmountX As Integer
         Dim ToLine As Integer
         Dim i As Integer
         Dim blk As Integer
 
-        Pcolpos = New Integer() {5, 25, 5, 10, 10}
         Pstring = New String() {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"}
 
         Pox = 30
         Plx = 40
         PBoldx = 0
-        Dy = 0
         Poy = 0
-        PrnVh = 0
-        Pheight = 0
         ' The table body is 25 rows of 29 units, so 725 units tall. It spans y 230 to 955.
         ' e.HasMorePages is never set, so the note is always a single page.
         PLineno = 25 ' Lindno Max
@@ -57,20 +44,11 @@ Partial Public Class frmMain
         ' default, so all coordinates here are page units.
         PrnMx = PrnDoc3_1.DefaultPageSettings.PaperSize.Width
 
-        ' Font variable names do not encode their sizes. Go by the constructor arguments, e.g.
-        ' Pfont18b is Tahoma 10 regular.
         Pfont8 = New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
-        Pfont10b = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
-        Pfont10 = New Font("AngsanaUPC", 13, FontStyle.Regular, GraphicsUnit.Point)
-        Pfont9 = New Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
-        Pfont18b = New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
-        Pfont16b = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-        Pfont16 = New Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-        Pfont14b = New Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-        Pfont15b = New Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-        Pfont16bold = New Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
+        PfontSmall = New Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
+        PfontBody = New Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
+        PfontBodyBold = New Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
         Pfont13b = New Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-        pfont20b = New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
 
 
         Dim PrintWriter As Graphics = e.Graphics
@@ -138,7 +116,7 @@ Partial Public Class frmMain
         ' copy_type is printed only when print_copy is non-zero, at a fixed top-right position.
         If print_copy = 0 Then
         Else
-            PrintWriter.DrawString(copy_type, Pfont16b, Brushes.Black, 733, 25)
+            PrintWriter.DrawString(copy_type, PfontBodyBold, Brushes.Black, 733, 25)
         End If
         PBoldx = Plx
         ' This is the horizontal centre of the area inside the 40-unit margins. For a paper width
@@ -152,61 +130,59 @@ Partial Public Class frmMain
         ' own size from y 75.
         If System.IO.File.Exists(Application.StartupPath & "\logo.JPG") Then
             PrintWriter.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.JPG")), New Point(PBoldx, Poy + 45))
-            PrintWriter.DrawString(Bsh_name, Pfont16b, Brushes.Black, PBoldx + logo_wide, (Poy + 35)) 'ชื่อร้าน
-            PrintWriter.DrawString(Bsh_address, Pfont18b, Brushes.Black, PBoldx + logo_wide, (Poy + 60)) 'ที่ตั้ง
-            PrintWriter.DrawString("โทรศัพท์", Pfont18b, Brushes.Black, PBoldx + logo_wide, (Poy + 85)) 'เบอร์โทร
-            PrintWriter.DrawString(Bsh_tel, Pfont18b, Brushes.Black, PBoldx + logo_wide + 65, (Poy + 85)) 'เบอร์โทร
+            PrintWriter.DrawString(Bsh_name, PfontBodyBold, Brushes.Black, PBoldx + logo_wide, (Poy + 35)) 'ชื่อร้าน
+            PrintWriter.DrawString(Bsh_address, PfontBody, Brushes.Black, PBoldx + logo_wide, (Poy + 60)) 'ที่ตั้ง
+            PrintWriter.DrawString("โทรศัพท์", PfontBody, Brushes.Black, PBoldx + logo_wide, (Poy + 85)) 'เบอร์โทร
+            PrintWriter.DrawString(Bsh_tel, PfontBody, Brushes.Black, PBoldx + logo_wide + 65, (Poy + 85)) 'เบอร์โทร
 
 
             ' Fax is placed after the measured width of the phone number, so a long number pushes
             ' the fax right instead of overlapping it.
-            Dim dlen As SizeF = PrintWriter.MeasureString(Bsh_tel, Pfont18b)
+            Dim dlen As SizeF = PrintWriter.MeasureString(Bsh_tel, PfontBody)
             Dim len_site As Single = dlen.Width
-            PrintWriter.DrawString("แฟกซ์", Pfont18b, Brushes.Black, PBoldx + logo_wide + 85 + len_site, (Poy + 85)) 'fax
-            PrintWriter.DrawString(Bsh_fax, Pfont18b, Brushes.Black, PBoldx + logo_wide + 135 + len_site, (Poy + 85)) 'fax
-            PrintWriter.DrawString("เลขประจำตัวผู้เสียภาษี", Pfont16b, Brushes.Black, PBoldx + logo_wide, (Poy + 110))
-            PrintWriter.DrawString(Bsh_vat_no, Pfont18b, Brushes.Black, PBoldx + logo_wide + 140, (Poy + 110))
+            PrintWriter.DrawString("แฟกซ์", PfontBody, Brushes.Black, PBoldx + logo_wide + 85 + len_site, (Poy + 85)) 'fax
+            PrintWriter.DrawString(Bsh_fax, PfontBody, Brushes.Black, PBoldx + logo_wide + 135 + len_site, (Poy + 85)) 'fax
+            PrintWriter.DrawString("เลขประจำตัวผู้เสียภาษี", PfontBodyBold, Brushes.Black, PBoldx + logo_wide, (Poy + 110))
+            PrintWriter.DrawString(Bsh_vat_no, PfontBody, Brushes.Black, PBoldx + logo_wide + 140, (Poy + 110))
 
         Else
-            PrintWriter.DrawString(Bsh_name, Pfont16b, Brushes.Black, PBoldx, (Poy + 35)) 'ชื่อร้าน
-            PrintWriter.DrawString(Bsh_address, Pfont18b, Brushes.Black, PBoldx, (Poy + 60)) 'ที่ตั้ง
-            PrintWriter.DrawString("โทรศัพท์", Pfont18b, Brushes.Black, PBoldx, (Poy + 85)) 'เบอร์โทร
-            PrintWriter.DrawString(Bsh_tel, Pfont18b, Brushes.Black, PBoldx + 65, (Poy + 85)) 'เบอร์โทร
+            PrintWriter.DrawString(Bsh_name, PfontBodyBold, Brushes.Black, PBoldx, (Poy + 35)) 'ชื่อร้าน
+            PrintWriter.DrawString(Bsh_address, PfontBody, Brushes.Black, PBoldx, (Poy + 60)) 'ที่ตั้ง
+            PrintWriter.DrawString("โทรศัพท์", PfontBody, Brushes.Black, PBoldx, (Poy + 85)) 'เบอร์โทร
+            PrintWriter.DrawString(Bsh_tel, PfontBody, Brushes.Black, PBoldx + 65, (Poy + 85)) 'เบอร์โทร
 
 
-            Dim dlen As SizeF = PrintWriter.MeasureString(Bsh_tel, Pfont18b)
+            Dim dlen As SizeF = PrintWriter.MeasureString(Bsh_tel, PfontBody)
             Dim len_site As Single = dlen.Width
-            PrintWriter.DrawString("แฟกซ์", Pfont18b, Brushes.Black, PBoldx + 85 + len_site, (Poy + 85)) 'fax
-            PrintWriter.DrawString(Bsh_fax, Pfont18b, Brushes.Black, PBoldx + 135 + len_site, (Poy + 85)) 'fax
-            PrintWriter.DrawString("เลขประจำตัวผู้เสียภาษี", Pfont16b, Brushes.Black, PBoldx, (Poy + 110))
-            PrintWriter.DrawString(Bsh_vat_no, Pfont18b, Brushes.Black, PBoldx + 140, (Poy + 110))
+            PrintWriter.DrawString("แฟกซ์", PfontBody, Brushes.Black, PBoldx + 85 + len_site, (Poy + 85)) 'fax
+            PrintWriter.DrawString(Bsh_fax, PfontBody, Brushes.Black, PBoldx + 135 + len_site, (Poy + 85)) 'fax
+            PrintWriter.DrawString("เลขประจำตัวผู้เสียภาษี", PfontBodyBold, Brushes.Black, PBoldx, (Poy + 110))
+            PrintWriter.DrawString(Bsh_vat_no, PfontBody, Brushes.Black, PBoldx + 140, (Poy + 110))
 
         End If
 
-        PrintWriter.DrawString("เลขที่", Pfont16b, Brushes.Black, PBoldx + 580, (Poy + 35)) 'เลขที่
-        PrintWriter.DrawString("วันที่", Pfont16b, Brushes.Black, PBoldx + 586, (Poy + 60)) 'วันที่
+        PrintWriter.DrawString("เลขที่", PfontBodyBold, Brushes.Black, PBoldx + 580, (Poy + 35)) 'เลขที่
+        PrintWriter.DrawString("วันที่", PfontBodyBold, Brushes.Black, PBoldx + 586, (Poy + 60)) 'วันที่
 
-        D1 = PrintWriter.MeasureString(Lrunid.Text, Pfont18b)
+        D1 = PrintWriter.MeasureString(Lrunid.Text, PfontBody)
         Dim cdt2 As Single
         ' This measures the same text that is drawn below. Keep the two format strings identical
         ' or the right alignment drifts.
-        Dim m1b As SizeF = PrintWriter.MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, Pfont18b)
+        Dim m1b As SizeF = PrintWriter.MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, PfontBody)
         cdt2 = m1b.Width
-        Dim mvat As SizeF = PrintWriter.MeasureString(Bsh_vat_no, Pfont18b)
-        Dim len_vat As Single = mvat.Width
 
         ' The right edge of the text ends Plx from the paper edge. For 827 wide and text 60 wide,
         ' x = 827 - 60 - 40 = 727.
-        PrintWriter.DrawString(Lrunid.Text, Pfont18b, Brushes.Black, PrnMx - D1.Width - Plx, (Poy + 35)) 'Lr
+        PrintWriter.DrawString(Lrunid.Text, PfontBody, Brushes.Black, PrnMx - D1.Width - Plx, (Poy + 35)) 'Lr
         ' The date line is printed only when Cnodate is checked.
         If Cnodate.Checked = True Then
-            PrintWriter.DrawString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, Pfont18b, Brushes.Black, PrnMx - cdt2 - Plx, (Poy + 60)) 'Date
+            PrintWriter.DrawString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, PfontBody, Brushes.Black, PrnMx - cdt2 - Plx, (Poy + 60)) 'Date
         Else
         End If
-        PrintWriter.DrawString("ลูกค้า", Pfont16b, Brushes.Black, PBoldx, (Poy + 140)) 'ลูกค้า
-        PrintWriter.DrawString(Tcusname.Text, Pfont18b, Brushes.Black, PBoldx + 50, (Poy + 140))
-        PrintWriter.DrawString("ที่อยู่", Pfont16b, Brushes.Black, PBoldx, (Poy + 165)) 'ที่อยู่
-        PrintWriter.DrawString(member_address, Pfont18b, Brushes.Black, PBoldx + 50, (Poy + 165)) 'ที่อยู่
+        PrintWriter.DrawString("ลูกค้า", PfontBodyBold, Brushes.Black, PBoldx, (Poy + 140)) 'ลูกค้า
+        PrintWriter.DrawString(Tcusname.Text, PfontBody, Brushes.Black, PBoldx + 50, (Poy + 140))
+        PrintWriter.DrawString("ที่อยู่", PfontBodyBold, Brushes.Black, PBoldx, (Poy + 165)) 'ที่อยู่
+        PrintWriter.DrawString(member_address, PfontBody, Brushes.Black, PBoldx + 50, (Poy + 165)) 'ที่อยู่
 
         ' The five column widths add up to 740 (110+405+60+85+80). That matches the 740-wide
         ' frame, header band and total row, so any width change must keep this sum.
@@ -214,11 +190,10 @@ Partial Public Class frmMain
         PcolW = 405 'Integer 
         PrnqtyX = 60 'Integer
         PriceX = 85 'Integer
-        VatX = 80 'Integer
+        AmountX = 80 'Integer
 
         'drawline bit
         Poy = 200 + 30
-        rectT = New Rectangle(Plx, Poy, 740, PLineno * LineVh)
         rect1 = New Rectangle(Plx, Poy, 740, 25)
         rect2 = New Rectangle(Plx, Poy, PcolX, PLineno * LineVh)
         rect3 = New Rectangle(Plx + PcolX, Poy, PcolW, PLineno * LineVh)
@@ -226,15 +201,9 @@ Partial Public Class frmMain
         ' The price column is one row taller than the others. It reaches into the total row and
         ' boxes the total label.
         rect5 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX, Poy, PriceX, (PLineno + 1) * LineVh)
-        rect6 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX + PriceX, Poy, VatX, PLineno * LineVh)
+        rect6 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX + PriceX, Poy, AmountX, PLineno * LineVh)
 
         rect13 = New Rectangle(Plx, Poy + (LineVh * PLineno), 740, LineVh * 1)
-        rect7 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX, Poy + (LineVh * PLineno), PriceX + VatX, LineVh * 1)
-        rect8 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX + PriceX, Poy + (LineVh * PLineno), VatX, LineVh * 1)
-        rect9 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX, Poy + (LineVh * (PLineno + 1)), PriceX + VatX, LineVh * 1)
-        rect10 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX + PriceX, Poy + (LineVh * (PLineno + 2)), VatX, LineVh * 1)
-        rect11 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX, Poy + (LineVh * (PLineno + 2)), PriceX + VatX, LineVh * 1)
-        rect12 = New Rectangle(Plx + PcolX + PcolW + PrnqtyX + PriceX, Poy + (LineVh * (PLineno + 2)), VatX, LineVh * 1)
 
         PrintWriter.FillRectangle(Brushes.WhiteSmoke, rect1)     '***** สีบรรทัดบนสุด
 
@@ -249,22 +218,17 @@ Partial Public Class frmMain
         PrintWriter.DrawLine(Pens.Black, CInt(Plx), CInt(Poy + 25), Plx + 740, CInt(Poy + 25)) '************************บรรทัดบนสุด
 
         PrintWriter.DrawLine(Pens.Black, CInt(Plx), CInt(Poy + (PLineno * LineVh)), Plx + 740, Poy + (PLineno * LineVh))
-        PrintWriter.DrawString(Pstring(0), Pfont16b, Brushes.Black, Plx + 5, Poy + 3)
+        PrintWriter.DrawString(Pstring(0), PfontBodyBold, Brushes.Black, Plx + 5, Poy + 3)
         ' The item column header sits at a fixed offset, not one derived from PcolX, so it does
         ' not move if the columns change.
-        PrintWriter.DrawString(Pstring(1), Pfont16b, Brushes.Black, Plx + 233, Poy + 3)
-        PrintWriter.DrawString(Pstring(2), Pfont16b, Brushes.Black, Plx + PcolX + PcolW + 3, Poy + 3)
-        PrintWriter.DrawString(Pstring(3), Pfont16b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + 3, Poy + 3)
-        PrintWriter.DrawString(Pstring(4), Pfont16b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, Poy + 3)
+        PrintWriter.DrawString(Pstring(1), PfontBodyBold, Brushes.Black, Plx + 233, Poy + 3)
+        PrintWriter.DrawString(Pstring(2), PfontBodyBold, Brushes.Black, Plx + PcolX + PcolW + 3, Poy + 3)
+        PrintWriter.DrawString(Pstring(3), PfontBodyBold, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + 3, Poy + 3)
+        PrintWriter.DrawString(Pstring(4), PfontBodyBold, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, Poy + 3)
 
 
         '''''Loop Print bit''' 
         ToLine = 0
-
-        PrnqtyUp = 0
-        PriceUp = 0
-        VatUp = 0
-
 
         ' Poy is 235 from here on, 5 below the frame top. The header band ends at 255, and the
         ' first item row lands at 260.
@@ -278,25 +242,20 @@ Partial Public Class frmMain
                 ' These cells go through an implicit string-to-Double conversion. An empty or
                 ' non-numeric cell throws, and an empty cell value fails on ToString. Either way
                 ' the page stops part-drawn.
-                PrnqtyDw = dgvsale.Rows(i).Cells(6).Value.ToString
-                PriceDw = dgvsale.Rows(i).Cells(7).Value.ToString
-                VatDw = dgvsale.Rows(i).Cells(8).Value.ToString
+                UnitPriceDw = dgvsale.Rows(i).Cells(6).Value.ToString
+                DiscountDw = dgvsale.Rows(i).Cells(7).Value.ToString
+                AmountDw = dgvsale.Rows(i).Cells(8).Value.ToString
 
-                Dim D1b As SizeF = PrintWriter.MeasureString(dgvsale.Rows(i).Cells(4).Value.ToString, Pfont18b)
-                PrnqtyUp = CInt(D1b.Width)
-
-                Dim D2b As SizeF = PrintWriter.MeasureString(PrnqtyDw.ToString, Pfont18b)
-                PriceUp = CInt(D2b.Width)
-
-                Dim D3b As SizeF = PrintWriter.MeasureString(VatDw.ToString, Pfont18b)
-                VatUp = CInt(D3b.Width)
+                ' D1b is not used. The line stays because reading the quantity cell here throws
+                ' on an empty cell before any of this row is drawn.
+                Dim D1b As SizeF = PrintWriter.MeasureString(dgvsale.Rows(i).Cells(4).Value.ToString, PfontBody)
 
                 PrintWriter.DrawString(dgvsale.Rows(i).Cells(1).Value.ToString, Pfont8, Brushes.Black, Plx + 3, Poy + ToLine) 'Char
-                PrintWriter.DrawString(dgvsale.Rows(i).Cells(3).Value.ToString, Pfont18b, Brushes.Black, Plx + PcolX + 3, Poy + ToLine) 'Char
-                PrintWriter.DrawString(dgvsale.Rows(i).Cells(4).Value.ToString, Pfont18b, Brushes.Black, Plx + PcolX + PcolW + 10, Poy + ToLine) 'Char
+                PrintWriter.DrawString(dgvsale.Rows(i).Cells(3).Value.ToString, PfontBody, Brushes.Black, Plx + PcolX + 3, Poy + ToLine) 'Char
+                PrintWriter.DrawString(dgvsale.Rows(i).Cells(4).Value.ToString, PfontBody, Brushes.Black, Plx + PcolX + PcolW + 10, Poy + ToLine) 'Char
                 ' "#,##0.00" gives grouping and two decimals, e.g. 1234.5 prints as 1,234.50.
-                PrintWriter.DrawString(PrnqtyDw.ToString("#,##0.00"), Pfont18b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + 3, Poy + ToLine) 'หน่วยละ
-                PrintWriter.DrawString(VatDw.ToString("#,##0.00"), Pfont18b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, Poy + ToLine)
+                PrintWriter.DrawString(UnitPriceDw.ToString("#,##0.00"), PfontBody, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + 3, Poy + ToLine) 'หน่วยละ
+                PrintWriter.DrawString(AmountDw.ToString("#,##0.00"), PfontBody, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, Poy + ToLine)
 
             Next
         Else
@@ -307,24 +266,17 @@ Partial Public Class frmMain
                 ' signature area.
                 ToLine = ToLine + 25
 
-                PrnqtyDw = dgvsale2.Rows(blk).Cells(8).Value.ToString
-                PriceDw = dgvsale2.Rows(blk).Cells(9).Value.ToString
-                VatDw = dgvsale2.Rows(blk).Cells(10).Value.ToString
+                UnitPriceDw = dgvsale2.Rows(blk).Cells(8).Value.ToString
+                DiscountDw = dgvsale2.Rows(blk).Cells(9).Value.ToString
+                AmountDw = dgvsale2.Rows(blk).Cells(10).Value.ToString
 
-                Dim D1b As SizeF = PrintWriter.MeasureString(dgvsale2.Rows(blk).Cells(6).Value.ToString, Pfont18b)
-                PrnqtyUp = CInt(D1b.Width)
-
-                Dim D2b As SizeF = PrintWriter.MeasureString(PrnqtyDw.ToString, Pfont18b)
-                PriceUp = CInt(D2b.Width)
-
-                Dim D3b As SizeF = PrintWriter.MeasureString(VatDw.ToString, Pfont18b)
-                VatUp = CInt(D3b.Width)
+                Dim D1b As SizeF = PrintWriter.MeasureString(dgvsale2.Rows(blk).Cells(6).Value.ToString, PfontBody)
 
                 PrintWriter.DrawString(dgvsale2.Rows(blk).Cells(3).Value.ToString, Pfont8, Brushes.Black, Plx + 3, Poy + ToLine) 'Char
-                PrintWriter.DrawString(dgvsale2.Rows(blk).Cells(5).Value.ToString, Pfont18b, Brushes.Black, Plx + PcolX + 3, Poy + ToLine) 'Char
-                PrintWriter.DrawString(dgvsale2.Rows(blk).Cells(6).Value.ToString, Pfont18b, Brushes.Black, Plx + PcolX + PcolW + 10, Poy + ToLine) 'Char
-                PrintWriter.DrawString(PrnqtyDw.ToString("#,##0.00"), Pfont18b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + 3, Poy + ToLine) 'หน่วยละ
-                PrintWriter.DrawString(VatDw.ToString("#,##0.00"), Pfont18b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, Poy + ToLine)
+                PrintWriter.DrawString(dgvsale2.Rows(blk).Cells(5).Value.ToString, PfontBody, Brushes.Black, Plx + PcolX + 3, Poy + ToLine) 'Char
+                PrintWriter.DrawString(dgvsale2.Rows(blk).Cells(6).Value.ToString, PfontBody, Brushes.Black, Plx + PcolX + PcolW + 10, Poy + ToLine) 'Char
+                PrintWriter.DrawString(UnitPriceDw.ToString("#,##0.00"), PfontBody, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + 3, Poy + ToLine) 'หน่วยละ
+                PrintWriter.DrawString(AmountDw.ToString("#,##0.00"), PfontBody, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, Poy + ToLine)
 
             Next
 
@@ -332,23 +284,23 @@ Partial Public Class frmMain
 
 
         ' This row sits at 235 + 725 = 960, just under the total line at 955.
-        PrintWriter.DrawString("(ตัวอักษร)", Pfont10b, Brushes.Black, Plx, CInt(Poy + 3 + (PLineno * LineVh)))
+        PrintWriter.DrawString("(ตัวอักษร)", PfontSmall, Brushes.Black, Plx, CInt(Poy + 3 + (PLineno * LineVh)))
 
-        PrintWriter.DrawString(TThaiBaht.Text, Pfont16b, Brushes.Black, CInt(Plx + 60), CInt(Poy + (PLineno * LineVh)))
+        PrintWriter.DrawString(TThaiBaht.Text, PfontBodyBold, Brushes.Black, CInt(Plx + 60), CInt(Poy + (PLineno * LineVh)))
 
-        PrintWriter.DrawString("รวมสุทธิ", Pfont16b, Brushes.Black, CInt(Plx + PcolX + PcolW + PrnqtyX + 30), CInt(Poy + (PLineno * LineVh)))
-        PrintWriter.DrawString(Ttotal.Text, Pfont16b, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, CInt(Poy + (PLineno * LineVh))) 'จำนวนเงิน
+        PrintWriter.DrawString("รวมสุทธิ", PfontBodyBold, Brushes.Black, CInt(Plx + PcolX + PcolW + PrnqtyX + 30), CInt(Poy + (PLineno * LineVh)))
+        PrintWriter.DrawString(Ttotal.Text, PfontBodyBold, Brushes.Black, Plx + PcolX + PcolW + PrnqtyX + PriceX + 3, CInt(Poy + (PLineno * LineVh))) 'จำนวนเงิน
 
 
         ' Signatures use the rows at 235 + 29*27 = 1018, and the dates below them use 235 + 29*28
         ' = 1047.
-        PrintWriter.DrawString("ลงชื่อ...................................ผู้รับของ", Pfont18b, Brushes.Black, Plx, CInt(Poy + (LineVh * (PLineno + 2))))
-        PrintWriter.DrawString("ลงชื่อ...................................ผู้ส่งของ", Pfont18b, Brushes.Black, (Plx + 235), CInt(Poy + (LineVh * (PLineno + 2))))
-        PrintWriter.DrawString("ลงชื่อ...................................ผู้มีอำนาจลงนาม", Pfont18b, Brushes.Black, (Plx + 470), CInt(Poy + (LineVh * (PLineno + 2))))
+        PrintWriter.DrawString("ลงชื่อ...................................ผู้รับของ", PfontBody, Brushes.Black, Plx, CInt(Poy + (LineVh * (PLineno + 2))))
+        PrintWriter.DrawString("ลงชื่อ...................................ผู้ส่งของ", PfontBody, Brushes.Black, (Plx + 235), CInt(Poy + (LineVh * (PLineno + 2))))
+        PrintWriter.DrawString("ลงชื่อ...................................ผู้มีอำนาจลงนาม", PfontBody, Brushes.Black, (Plx + 470), CInt(Poy + (LineVh * (PLineno + 2))))
 
-        PrintWriter.DrawString("วันที่  ......./....................../...........", Pfont18b, Brushes.Black, Plx, CInt(Poy + (LineVh * (PLineno + 3))))
-        PrintWriter.DrawString("วันที่  ......./....................../...........", Pfont18b, Brushes.Black, (Plx + 235), CInt(Poy + (LineVh * (PLineno + 3))))
-        PrintWriter.DrawString("วันที่  ......./....................../...........", Pfont18b, Brushes.Black, (Plx + 470), CInt(Poy + (LineVh * (PLineno + 3))))
+        PrintWriter.DrawString("วันที่  ......./....................../...........", PfontBody, Brushes.Black, Plx, CInt(Poy + (LineVh * (PLineno + 3))))
+        PrintWriter.DrawString("วันที่  ......./....................../...........", PfontBody, Brushes.Black, (Plx + 235), CInt(Poy + (LineVh * (PLineno + 3))))
+        PrintWriter.DrawString("วันที่  ......./....................../...........", PfontBody, Brushes.Black, (Plx + 470), CInt(Poy + (LineVh * (PLineno + 3))))
 
         ' This only drops the local reference. The Graphics object belongs to the print event.
         PrintWriter = Nothing
@@ -358,10 +310,10 @@ Partial Public Class frmMain
     ''' Opens the preview maximised at 100% zoom.
     ''' </summary>
     Private Sub PrnPreview_full_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreview_full.Load
-        Dim myprn As New PrintPreviewDialog
-        myprn = PrnPreview_full
-        myprn.WindowState = FormWindowState.Maximized
-        myprn.PrintPreviewControl.Zoom = 1
+        With PrnPreview_full
+            .WindowState = FormWindowState.Maximized
+            .PrintPreviewControl.Zoom = 1
+        End With
     End Sub
 
 End Class

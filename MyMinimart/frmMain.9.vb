@@ -7,38 +7,30 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub PrnDoc_full_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc_full.PrintPage
         Try
-            Dim Hclm() As Integer = New Integer() {5, 25, 5, 10, 10} '(ร้อยละของความกว้างช่องหัวข้อตาราง)
             Dim head() As String = New String() {"รหัสสินค้า", "รายการสินค้า", "จำนวน", "หน่วยละ", "จำนวนเงิน"} 'หัวข้อตาราง
             Dim top_margin As Single = 30  'ขอบบน
             Dim left_margin As Single = 40 'ขอบซ้าย
             Dim x, x1, y1, y As Single 'ตำแหน่งจุด x,y เริ่มต้น
-            Dim row_total, row_space1, runid_width, date_width As Single
+            Dim tel_width, runid_width, date_width As Single
             Dim row_height As Integer
-            Dim fetch_col As Integer
+            Dim row_count As Integer
 
             x1 = 0
             x = 0
             y1 = 0
             y = 0
-            row_total = 0
-            ' The item frame is fetch_col rows of row_height each: 25 * 29 = 725 units tall, from
+            ' The item frame is row_count rows of row_height each: 25 * 29 = 725 units tall, from
             ' y 210 down to 935.
-            fetch_col = 25
+            row_count = 25
             row_height = 29
 
             ' In printer units of 1/100 inch, A4 gives 827.
             Dim page_width As Integer = PrnDoc_full.DefaultPageSettings.PaperSize.Width
             Dim f12 As System.Drawing.Font = New System.Drawing.Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
             Dim f13 As System.Drawing.Font = New System.Drawing.Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
-            Dim f13b As System.Drawing.Font = New System.Drawing.Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
             Dim f14 As System.Drawing.Font = New System.Drawing.Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
             Dim f14b As System.Drawing.Font = New System.Drawing.Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
-            Dim F16 As System.Drawing.Font = New System.Drawing.Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-            Dim F17 As System.Drawing.Font = New System.Drawing.Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-            Dim F17u As System.Drawing.Font = New System.Drawing.Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-            Dim F17b As System.Drawing.Font = New System.Drawing.Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
             Dim F14b13 As System.Drawing.Font = New System.Drawing.Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-            Dim F18 As System.Drawing.Font = New System.Drawing.Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
 
             With e.Graphics
 
@@ -120,9 +112,9 @@ Partial Public Class frmMain
                     ' The fax label and value are placed after the measured phone width, so a long
                     ' phone number pushes them right instead of overlapping. The label sits 20
                     ' units past the phone text and the value 50 units after the label.
-                    row_space1 = .MeasureString(Bsh_tel, f14).Width
-                    .DrawString("แฟกซ์", f14, Brushes.Black, x1 + logo_wide + 85 + row_space1, y1 + 65)
-                    .DrawString(Bsh_fax, f14, Brushes.Black, x1 + logo_wide + 135 + row_space1, y1 + 65)
+                    tel_width = .MeasureString(Bsh_tel, f14).Width
+                    .DrawString("แฟกซ์", f14, Brushes.Black, x1 + logo_wide + 85 + tel_width, y1 + 65)
+                    .DrawString(Bsh_fax, f14, Brushes.Black, x1 + logo_wide + 135 + tel_width, y1 + 65)
                     .DrawString("เลขประจำตัวผู้เสียภาษี", f14b, Brushes.Black, x1 + logo_wide, y1 + 88)
                     .DrawString(Bsh_vat_no, f14, Brushes.Black, x1 + logo_wide + 140, y1 + 88)
                 Else
@@ -130,9 +122,9 @@ Partial Public Class frmMain
                     .DrawString(Bsh_address, f14, Brushes.Black, x1, y1 + 40)
                     .DrawString("โทรศัพท์", f14, Brushes.Black, x1, y1 + 65)
                     .DrawString(Bsh_tel, f14, Brushes.Black, x1 + 65, y1 + 65)
-                    row_space1 = .MeasureString(Bsh_tel, f14).Width
-                    .DrawString("แฟกซ์", f14, Brushes.Black, x1 + 85 + row_space1, y1 + 65)
-                    .DrawString(Bsh_fax, f14, Brushes.Black, x1 + 135 + row_space1, y1 + 65)
+                    tel_width = .MeasureString(Bsh_tel, f14).Width
+                    .DrawString("แฟกซ์", f14, Brushes.Black, x1 + 85 + tel_width, y1 + 65)
+                    .DrawString(Bsh_fax, f14, Brushes.Black, x1 + 135 + tel_width, y1 + 65)
                     .DrawString("เลขประจำตัวผู้เสียภาษี", f14b, Brushes.Black, x1, y1 + 88)
                     .DrawString(Bsh_vat_no, f14, Brushes.Black, x1 + 140, y1 + 88)
                 End If
@@ -174,25 +166,17 @@ Partial Public Class frmMain
                 y1 = 210
 
                 ' Rectangle 1 แถวแรก
-                Dim rect1 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1, 740, row_height * fetch_col) 'กรอบทั้งหมด
                 Dim rect1_1 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1, 740, 25) 'หัวข้อ
                 ' Rectangle 1_2 แถวแรก
-                Dim rect1_2 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1, cl1, row_height * fetch_col)
-                Dim rect1_3 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1, y1, cl2, row_height * fetch_col)
-                Dim rect1_4 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2, y1, cl3, row_height * fetch_col)
+                Dim rect1_2 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1, cl1, row_height * row_count)
+                Dim rect1_3 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1, y1, cl2, row_height * row_count)
+                Dim rect1_4 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2, y1, cl3, row_height * row_count)
                 ' This column is one row taller than the others, so it also frames the total row
                 ' under the table.
-                Dim rect1_5 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3, y1, cl4, row_height * (fetch_col + 1))
-                Dim rect1_6 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3 + cl4, y1, cl5, row_height * fetch_col)
+                Dim rect1_5 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3, y1, cl4, row_height * (row_count + 1))
+                Dim rect1_6 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3 + cl4, y1, cl5, row_height * row_count)
                 ' Rectangle 2 แถวถัดไป
-                Dim rect2 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1 + row_height * fetch_col, 740, row_height * 1)
-                Dim rect3 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3, y1 + row_height * fetch_col, cl4 + cl5, row_height * 1)
-                Dim rect4 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3 + cl4, y1 + row_height * fetch_col, cl5, row_height * 1)
-                ' Rectangle 3 แถวล่าง
-                Dim rect5 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3, y1 + row_height * (fetch_col + 1), cl4 + cl5, row_height * 1)
-                Dim rect6 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3 + cl4, y1 + row_height * (fetch_col + 2), cl5, row_height * 1)
-                Dim rect7 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3, y1 + row_height * (fetch_col + 2), cl4 + cl5, row_height * 1)
-                Dim rect8 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + cl1 + cl2 + cl3 + cl4, y1 + row_height * (fetch_col + 2), cl5, row_height * 1)
+                Dim rect2 As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1 + row_height * row_count, 740, row_height * 1)
 
                 .FillRectangle(Brushes.WhiteSmoke, rect1_1)   'สี แถบหัวข้อ
 
@@ -207,7 +191,7 @@ Partial Public Class frmMain
                 .DrawLine(Pens.Black, left_margin, y1, left_margin + 740, y1) 'เส้น แถว1
                 .DrawLine(Pens.Black, left_margin, y1 + 25, left_margin + 740, y1 + 25) 'เส้น แถว2 
 
-                .DrawLine(Pens.Black, left_margin, y1 + row_height * (fetch_col), left_margin + 740, y1 + row_height * fetch_col) 'เส้น ล่างสุด
+                .DrawLine(Pens.Black, left_margin, y1 + row_height * (row_count), left_margin + 740, y1 + row_height * row_count) 'เส้น ล่างสุด
 
                 ' แสดงหัวข้อระหว่าง
 
@@ -220,12 +204,8 @@ Partial Public Class frmMain
                 .DrawString(head(4), f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + 3) 'จำนวนเงิน
 
                 Dim col2_span As Single = 0 'กำหนดความกว้าง column2
-                Dim col3_span As Single = 0 'กำหนดความกว้าง column3
-                Dim col1_span As Single = 0 'กำหนดความกว้าง column1
-                Dim col4_span As Single = 0 'กำหนดความกว้าง column4
-                Dim total_span As Single = 0 'กำหนดความกว้าง ยอดรวม
                 Dim row As Integer = 0 ' กำหนดตำแหน่งแถว
-                Dim row_total1, row_total2, row_total3 As Double
+                Dim unit_price, line_discount, line_amount As Double
 
                 ' ข้อมูลตาราง
                 y1 = 215 ' เริ่มจุดขอบบนของข้อมูลตาราง
@@ -239,13 +219,13 @@ Partial Public Class frmMain
 
                         ' The cell text is converted implicitly to Double. An empty, non-numeric
                         ' or Nothing cell throws, and drawing stops at that row.
-                        row_total1 = dgvsale.Rows(i).Cells(6).Value.ToString 'ดึงจำนวน
-                        row_total2 = dgvsale.Rows(i).Cells(7).Value.ToString 'ดึงหน่วยละ
-                        row_total3 = dgvsale.Rows(i).Cells(8).Value.ToString 'ดึงจำนวนเงิน       
+                        unit_price = dgvsale.Rows(i).Cells(6).Value.ToString 'ดึงหน่วยละ
+                        line_discount = dgvsale.Rows(i).Cells(7).Value.ToString 'ดึงส่วนลด
+                        line_amount = dgvsale.Rows(i).Cells(8).Value.ToString 'ดึงจำนวนเงิน       
 
+                        ' col2_span is not used. The line stays because reading the quantity cell
+                        ' here throws on an empty cell before any of this row is drawn.
                         col2_span = CInt(.MeasureString(dgvsale.Rows(i).Cells(4).Value.ToString, f14).Width)
-                        col3_span = CInt(.MeasureString(row_total1.ToString, f14).Width)
-                        col4_span = CInt(.MeasureString(row_total3.ToString, f14).Width)
 
                         .DrawString(dgvsale.Rows(i).Cells(1).Value.ToString, f12, Brushes.Black, left_margin + 3, y1 + row) 'เลขที่ยี่ห้อ()
                         .DrawString(dgvsale.Rows(i).Cells(3).Value.ToString, f14, Brushes.Black, left_margin + cl1 + 3, y1 + row) 'รายการ
@@ -254,42 +234,38 @@ Partial Public Class frmMain
                         .DrawString(dgvsale.Rows(i).Cells(4).Value.ToString, f14, Brushes.Black, left_margin + cl1 + cl2 + 10, y1 + row) 'จำนวน
                         ' "#,##0.00" uses the current culture. For example, 1234.5 prints as
                         ' "1,234.50".
-                        .DrawString(row_total1.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 3, y1 + row) 'หน่วยละ
-                        .DrawString(row_total3.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + row) 'จำนวนเงิน
+                        .DrawString(unit_price.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 3, y1 + row) 'หน่วยละ
+                        .DrawString(line_amount.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + row) 'จำนวนเงิน
                     Next
                 Else
 
                     For i = 0 To dgvsale2.RowCount - 1
                         row = row + 25
 
-                        row_total1 = dgvsale2.Rows(i).Cells(8).Value.ToString 'ดึงจำนวน
-                        row_total2 = dgvsale2.Rows(i).Cells(9).Value.ToString 'ดึงหน่วยละ
-                        row_total3 = dgvsale2.Rows(i).Cells(10).Value.ToString 'ดึงจำนวนเงิน       
+                        unit_price = dgvsale2.Rows(i).Cells(8).Value.ToString 'ดึงหน่วยละ
+                        line_discount = dgvsale2.Rows(i).Cells(9).Value.ToString 'ดึงส่วนลด
+                        line_amount = dgvsale2.Rows(i).Cells(10).Value.ToString 'ดึงจำนวนเงิน       
 
                         col2_span = CInt(.MeasureString(dgvsale2.Rows(i).Cells(6).Value.ToString, f14).Width)
-                        col3_span = CInt(.MeasureString(row_total1.ToString, f14).Width)
-                        col4_span = CInt(.MeasureString(row_total3.ToString, f14).Width)
 
                         ' Same layout as the dgvsale loop, using the shifted cell indexes.
                         .DrawString(dgvsale2.Rows(i).Cells(3).Value.ToString, f12, Brushes.Black, left_margin + 3, y1 + row) 'เลขที่ยี่ห้อ()
                         .DrawString(dgvsale2.Rows(i).Cells(5).Value.ToString, f14, Brushes.Black, left_margin + cl1 + 3, y1 + row) 'รายการ
                         .DrawString(dgvsale2.Rows(i).Cells(6).Value.ToString, f14, Brushes.Black, left_margin + cl1 + cl2 + 10, y1 + row) 'จำนวน
-                        .DrawString(row_total1.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 3, y1 + row) 'หน่วยละ
-                        .DrawString(row_total3.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + row) 'จำนวนเงิน
+                        .DrawString(unit_price.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 3, y1 + row) 'หน่วยละ
+                        .DrawString(line_amount.ToString("#,##0.00"), f14, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + row) 'จำนวนเงิน
                     Next
                 End If
 
                 ' The footer row starts at y1 + 29 * 25 = 940, just below the item frame.
-                .DrawString("(ตัวอักษร)", f13, Brushes.Black, left_margin, y1 + 3 + (row_height * (fetch_col))) 'ท้ายรายการบาท
-                .DrawString(TThaiBaht.Text, f14b, Brushes.Black, left_margin + 60, y1 + (row_height * (fetch_col))) 'ตัวอักษร
+                .DrawString("(ตัวอักษร)", f13, Brushes.Black, left_margin, y1 + 3 + (row_height * (row_count))) 'ท้ายรายการบาท
+                .DrawString(TThaiBaht.Text, f14b, Brushes.Black, left_margin + 60, y1 + (row_height * (row_count))) 'ตัวอักษร
 
-                .DrawString("รวมสุทธิ", f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 30, y1 + (row_height * (fetch_col))) 'ท้ายรายการราคารวม
-
-                total_span = .MeasureString(Ttotal.Text, f14b).Width
+                .DrawString("รวมสุทธิ", f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + 30, y1 + (row_height * (row_count))) 'ท้ายรายการราคารวม
 
                 ' The total is printed as Ttotal's text, not reformatted, so it appears exactly as
                 ' shown on screen.
-                .DrawString(Ttotal.Text, f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + (row_height * (fetch_col))) 'จำนวนเงินรวม
+                .DrawString(Ttotal.Text, f14b, Brushes.Black, left_margin + cl1 + cl2 + cl3 + cl4 + 3, y1 + (row_height * (row_count))) 'จำนวนเงินรวม
 
 
                 ' When serial_program equals this exact value, cash and transfer boxes plus a
@@ -299,14 +275,14 @@ Partial Public Class frmMain
 
                     ' Both boxes sit 40 units below the footer row. The second is 130 units to the
                     ' right.
-                    Dim RectChk_trans As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1 + 40 + (row_height * (fetch_col)), 30, 25) 'ช่องเลือก เงินสด/โอน
-                    Dim RectChk_cash As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + 130, y1 + 40 + (row_height * (fetch_col)), 30, 25) 'ช่องเลือก เงินสด/โอน
+                    Dim RectChk_trans As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin, y1 + 40 + (row_height * (row_count)), 30, 25) 'ช่องเลือก เงินสด/โอน
+                    Dim RectChk_cash As System.Drawing.Rectangle = New System.Drawing.Rectangle(left_margin + 130, y1 + 40 + (row_height * (row_count)), 30, 25) 'ช่องเลือก เงินสด/โอน
                     .DrawRectangle(Pens.Black, RectChk_trans)  'ช่องเลือก เงินสด/โอน
                     .DrawRectangle(Pens.Black, RectChk_cash)  'ช่องเลือก เงินสด/โอน
-                    .DrawString("เงินสด                   โอนเข้าธนาคาร.....................................  เช็คเลขที่..................................  วันที่.....................", f14, Brushes.Black, left_margin + 40, y1 + 50 + (row_height * (fetch_col))) 'หมายเหตุ
-                    .DrawString("ลงชื่อ.........................................ผู้รับเงิน", f14, Brushes.Black, left_margin + 460, y1 + 90 + (row_height * (fetch_col)))
+                    .DrawString("เงินสด                   โอนเข้าธนาคาร.....................................  เช็คเลขที่..................................  วันที่.....................", f14, Brushes.Black, left_margin + 40, y1 + 50 + (row_height * (row_count))) 'หมายเหตุ
+                    .DrawString("ลงชื่อ.........................................ผู้รับเงิน", f14, Brushes.Black, left_margin + 460, y1 + 90 + (row_height * (row_count)))
                 Else
-                    .DrawString("ลงชื่อ.........................................ลูกค้า                                ลงชื่อ.........................................ผู้รับเงิน", f14, Brushes.Black, left_margin, y1 + 50 + (row_height * (fetch_col))) 'หมายเหตุ
+                    .DrawString("ลงชื่อ.........................................ลูกค้า                                ลงชื่อ.........................................ผู้รับเงิน", f14, Brushes.Black, left_margin, y1 + 50 + (row_height * (row_count))) 'หมายเหตุ
                 End If
 
             End With

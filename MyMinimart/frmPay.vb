@@ -438,7 +438,6 @@ Public Class frmPay
     Sub update_cash()
         Try
             With Cmd
-                Dim sql As String
                 ' The row index is taken before the update so the same grid row is removed
                 ' afterwards.
                 Dim row As Integer = dgvreportsale.CurrentRow.Index
@@ -449,9 +448,8 @@ Public Class frmPay
                 Tr = Conn.BeginTransaction
                 .CommandType = CommandType.Text
                 ' Marks every sale row with this run_id as paid.
-                sql = "update sale set sale_pay = 'ชำระเงินแล้ว'" _
+                .CommandText = "update sale set sale_pay = 'ชำระเงินแล้ว'" _
                         + "where run_id = ?"
-                .CommandText = sql
                 .Connection = Conn
                 .Parameters.Clear()
                 .Parameters.AddWithValue("@run_id", dgvreportsale.CurrentRow.Cells(1).Value.ToString)
@@ -493,10 +491,7 @@ Public Class frmPay
     ''' </summary>
     Private Sub PrnPreviewINV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreviewINV.Load
 
-        Dim PrnPreview As New PrintPreviewDialog
-        PrnPreview = PrnPreviewINV
-
-        With PrnPreview
+        With PrnPreviewINV
             .WindowState = FormWindowState.Maximized
             .PrintPreviewControl.Zoom = 1
         End With
@@ -514,32 +509,21 @@ Public Class frmPay
             Dim header() As String = {"ลำดับ", "รายการใบส่งของ/เลขที่", "กำหนดชำระเงิน", "จำนวนเงิน"}
             Dim title_top As Single = 50
 
-            Dim page_high As Single = 40
+            Dim side_margin As Single = 40
             Dim logo_left As Single = 0
             Dim title_left As Single = 0
-            Dim side_left As Single = 0
             Dim logo_top As Single = 0
-            Dim side_width As Single = 0
-            Dim logo_high As Single = 0
 
             Dim max_row As Integer = 10
             Dim line_high As Integer = 29
             Dim page_width As Integer = PrnDocINV.DefaultPageSettings.PaperSize.Width
 
-            Dim strFontSmall As New System.Drawing.Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
             Dim strFontNomall As New System.Drawing.Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
-            Dim strFontNomallthai As New System.Drawing.Font("AngsanaUPC", 13, FontStyle.Regular, GraphicsUnit.Point)
 
-            Dim strFontBold As New System.Drawing.Font("Tahoma", 9, FontStyle.Bold, GraphicsUnit.Point)
             Dim strFontNomallTitle As New System.Drawing.Font("Tahoma", 10, FontStyle.Regular, GraphicsUnit.Point)
             Dim strFontBoldTitle As New System.Drawing.Font("Tahoma", 10, FontStyle.Bold, GraphicsUnit.Point)
 
-            Dim strFontDoc0 As New System.Drawing.Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-            Dim strFontDoc1 As New System.Drawing.Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-            Dim strFontDoc2 As New System.Drawing.Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
-            Dim strFontDoc3 As New System.Drawing.Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
             Dim strFontTitle As New System.Drawing.Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
-            Dim strFontTotal As New System.Drawing.Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
 
             With e.Graphics
 
@@ -598,20 +582,15 @@ Public Class frmPay
                 End Try
 
                 logo_top = title_top
-                logo_left = page_high
-                side_left = page_high + (page_width - (page_high * 2)) / 2 - 75
-                Dim rect As New Rectangle(side_left, logo_top - 6, 150, (line_high * 2))
+                logo_left = side_margin
 
-                ' page_high is the 40-unit side margin here, so this equals page_width / 2.
+                ' With the 40-unit side margin on both sides, this equals page_width / 2.
                 ' PaperSize.Width is in hundredths of an inch, so 850 gives 425.
-                Dim center = page_high + (page_width - (page_high * 2)) / 2
+                Dim center = side_margin + (page_width - (side_margin * 2)) / 2
                 Dim sflen = .MeasureString("ใบแจ้งหนี้", strFontTitle)
                 title_left = center - sflen.Width / 2
                 .DrawString("ใบแจ้งหนี้", strFontTitle, Brushes.Black, title_left, logo_top)
 
-                Dim center1 = page_high + (page_width - (page_high * 2)) / 2
-                Dim sflen1 = .MeasureString("INVOICE", strFontBoldTitle)
-                title_left = center1 - sflen1.Width / 2
                 logo_top = 90
                 ' With logo.JPG beside the executable, the shop text shifts right by logo_wide.
                 ' Otherwise it starts at the margin.
@@ -657,8 +636,8 @@ Public Class frmPay
                 Dim flendateinv = sflendateinv.Width
 
                 ' Right-aligned: x is the page width minus the text width minus the 40 margin.
-                .DrawString(dgvreportsale.CurrentRow.Cells(1).Value.ToString(), strFontNomallTitle, Brushes.Black, page_width - flenleninv - page_high, logo_top + 35)
-                .DrawString(Now.Date().ToString("dd/MM/yyyy", dtth), strFontNomallTitle, Brushes.Black, page_width - flendateinv - page_high, logo_top + 60)
+                .DrawString(dgvreportsale.CurrentRow.Cells(1).Value.ToString(), strFontNomallTitle, Brushes.Black, page_width - flenleninv - side_margin, logo_top + 35)
+                .DrawString(Now.Date().ToString("dd/MM/yyyy", dtth), strFontNomallTitle, Brushes.Black, page_width - flendateinv - side_margin, logo_top + 60)
 
                 .DrawString("ชื่อลูกค้า", strFontBoldTitle, Brushes.Black, logo_left, logo_top + 140)
                 .DrawString(dgvreportsale.CurrentRow.Cells(0).Value.ToString(), strFontNomallTitle, Brushes.Black, logo_left + 60, logo_top + 140)
@@ -676,56 +655,49 @@ Public Class frmPay
                 ' The body is max_row * line_high = 10 * 29 = 290 high, from y=300 to 590. The
                 ' total row sits at 590, and rect5sum is one row taller so the amount column
                 ' encloses the total.
-                Dim rectmain As New Rectangle(page_high, logo_top, 740, line_high * max_row)
-                Dim rect2 As New Rectangle(page_high, logo_top, 740, 25)
-                Dim rect3 As New Rectangle(page_high, logo_top, small_col_width, line_high * max_row)
-                Dim rect4 As New Rectangle(CSng(page_high + small_col_width), logo_top, large_col_width, line_high * max_row)
-                Dim rect5 As New Rectangle(CSng(page_high + small_col_width + large_col_width), logo_top, middle_col_width, line_high * max_row)
-                Dim rect5sum As New Rectangle(CSng(page_high + small_col_width + large_col_width + middle_col_width), logo_top, middle_col_width1, line_high * (max_row + 1))
-                Dim rectsum As New Rectangle(page_high, logo_top + line_high * max_row, 740, line_high * 1)
+                Dim rectmain As New Rectangle(side_margin, logo_top, 740, line_high * max_row)
+                Dim rect2 As New Rectangle(side_margin, logo_top, 740, 25)
+                Dim rect3 As New Rectangle(side_margin, logo_top, small_col_width, line_high * max_row)
+                Dim rect4 As New Rectangle(side_margin + small_col_width, logo_top, large_col_width, line_high * max_row)
+                Dim rect5 As New Rectangle(side_margin + small_col_width + large_col_width, logo_top, middle_col_width, line_high * max_row)
+                Dim rect5sum As New Rectangle(side_margin + small_col_width + large_col_width + middle_col_width, logo_top, middle_col_width1, line_high * (max_row + 1))
+                Dim rectsum As New Rectangle(side_margin, logo_top + line_high * max_row, 740, line_high * 1)
                 .FillRectangle(Brushes.WhiteSmoke, rect2)
                 .DrawRectangle(Pens.Black, rect3)
                 .DrawRectangle(Pens.Black, rect4)
                 .DrawRectangle(Pens.Black, rect5)
                 .DrawRectangle(Pens.Black, rect5sum)
                 .DrawRectangle(Pens.Black, rectsum)
-                .DrawLine(Pens.Black, page_high, logo_top, page_high + 740, logo_top)
-                .DrawLine(Pens.Black, page_high, logo_top + 25, page_high + 740, logo_top + 25)
-                .DrawLine(Pens.Black, page_high, logo_top + line_high * max_row, page_high + 740, logo_top + line_high * max_row)
+                .DrawLine(Pens.Black, side_margin, logo_top, side_margin + 740, logo_top)
+                .DrawLine(Pens.Black, side_margin, logo_top + 25, side_margin + 740, logo_top + 25)
+                .DrawLine(Pens.Black, side_margin, logo_top + line_high * max_row, side_margin + 740, logo_top + line_high * max_row)
 
 
-                .DrawString(header(0), strFontBoldTitle, Brushes.Black, page_high + 10, logo_top + 3)
-                .DrawString(header(1), strFontBoldTitle, Brushes.Black, page_high + 220, logo_top + 3)
-                .DrawString(header(2), strFontBoldTitle, Brushes.Black, page_high + small_col_width + large_col_width + 18, logo_top + 3)
-                .DrawString(header(3), strFontBoldTitle, Brushes.Black, page_high + small_col_width + large_col_width + middle_col_width + 15, logo_top + 3)
-
-                Dim Total As Single = 0
-                Dim sumtopupDiscount As Single = 0
-                Dim sumtopup As Single = 0
-                Dim NetTotal As Single = 0
-                Dim VatAmount As Single = 0
+                .DrawString(header(0), strFontBoldTitle, Brushes.Black, side_margin + 10, logo_top + 3)
+                .DrawString(header(1), strFontBoldTitle, Brushes.Black, side_margin + 220, logo_top + 3)
+                .DrawString(header(2), strFontBoldTitle, Brushes.Black, side_margin + small_col_width + large_col_width + 18, logo_top + 3)
+                .DrawString(header(3), strFontBoldTitle, Brushes.Black, side_margin + small_col_width + large_col_width + middle_col_width + 15, logo_top + 3)
 
                 ' Item text sits at 305 + 30 = 335, below the 25-high header band.
                 logo_top = 305
-                'vat
 
-                Dim VatG As Double = CDbl(dgvreportsale.CurrentRow.Cells(3).Value.ToString)
+                Dim amount As Double = CDbl(dgvreportsale.CurrentRow.Cells(3).Value.ToString)
                 ' The figure and the words both come from grid column 3, the amount shown in the
                 ' grid.
-                Dim dblAmount As String = ThaiBaht(CDbl(dgvreportsale.CurrentRow.Cells(3).Value.ToString))
-                .DrawString("1", strFontNomallTitle, Brushes.Black, page_high + 25, logo_top + 30)
-                .DrawString("เลขที่ใบส่งของ " + dgvreportsale.CurrentRow.Cells(1).Value.ToString + "  (วันที่ " + dgvreportsale.CurrentRow.Cells(2).Value.ToString + ")", strFontNomallTitle, Brushes.Black, page_high + small_col_width + 3, logo_top + 30)
+                Dim amount_text As String = ThaiBaht(CDbl(dgvreportsale.CurrentRow.Cells(3).Value.ToString))
+                .DrawString("1", strFontNomallTitle, Brushes.Black, side_margin + 25, logo_top + 30)
+                .DrawString("เลขที่ใบส่งของ " + dgvreportsale.CurrentRow.Cells(1).Value.ToString + "  (วันที่ " + dgvreportsale.CurrentRow.Cells(2).Value.ToString + ")", strFontNomallTitle, Brushes.Black, side_margin + small_col_width + 3, logo_top + 30)
 
-                .DrawString(dgvreportsale.CurrentRow.Cells(5).Value.ToString, strFontNomallTitle, Brushes.Black, page_high + small_col_width + large_col_width + 3, logo_top + 30)
-                .DrawString(VatG.ToString("#,##0.00"), strFontNomallTitle, Brushes.Black, page_high + small_col_width + large_col_width + middle_col_width + 3, logo_top + 30)
+                .DrawString(dgvreportsale.CurrentRow.Cells(5).Value.ToString, strFontNomallTitle, Brushes.Black, side_margin + small_col_width + large_col_width + 3, logo_top + 30)
+                .DrawString(amount.ToString("#,##0.00"), strFontNomallTitle, Brushes.Black, side_margin + small_col_width + large_col_width + middle_col_width + 3, logo_top + 30)
 
-                .DrawString("(ตัวอักษร)", strFontNomall, Brushes.Black, page_high, logo_top + 3 + (line_high * max_row))
-                .DrawString(dblAmount.ToString, strFontBoldTitle, Brushes.Black, page_high + 60, logo_top + (line_high * max_row))
-                .DrawString("รวมสุทธิ", strFontBoldTitle, Brushes.Black, page_high + small_col_width + large_col_width + 75, logo_top + (line_high * max_row))
-                .DrawString(VatG.ToString("#,##0.00"), strFontBoldTitle, Brushes.Black, page_high + small_col_width + large_col_width + middle_col_width + 9, logo_top + (line_high * max_row))
+                .DrawString("(ตัวอักษร)", strFontNomall, Brushes.Black, side_margin, logo_top + 3 + (line_high * max_row))
+                .DrawString(amount_text.ToString, strFontBoldTitle, Brushes.Black, side_margin + 60, logo_top + (line_high * max_row))
+                .DrawString("รวมสุทธิ", strFontBoldTitle, Brushes.Black, side_margin + small_col_width + large_col_width + 75, logo_top + (line_high * max_row))
+                .DrawString(amount.ToString("#,##0.00"), strFontBoldTitle, Brushes.Black, side_margin + small_col_width + large_col_width + middle_col_width + 9, logo_top + (line_high * max_row))
 
                 'บรรทัดสำหรับเงื่อนไขด้านล่างและลายเซ็น
-                .DrawString("ลงชื่อ ................................. ผู้รับวางบิล                                ลงชื่อ ................................. ผู้วางบิล", strFontNomallTitle, Brushes.Black, page_high + 50, logo_top + 60 + (line_high * max_row))
+                .DrawString("ลงชื่อ ................................. ผู้รับวางบิล                                ลงชื่อ ................................. ผู้วางบิล", strFontNomallTitle, Brushes.Black, side_margin + 50, logo_top + 60 + (line_high * max_row))
 
             End With
 
