@@ -194,12 +194,12 @@ Public Class frmColor
                     .CommandType = CommandType.Text
                     ' The default colours are fixed in the SQL; the same numbers are set in memory
                     ' after the commit and must be kept equal to these.
-                    Dim Sql3 = "update setting set rgb11='" & 255 & "',rgb12='" & 250 & "',rgb13='" & 215 & "',"
-                    Sql3 = Sql3 & "rgb21='" & 225 & "',rgb22='" & 255 & "',rgb23='" & 215 & "',"
-                    Sql3 = Sql3 & "rgb31='" & 215 & "',rgb32='" & 245 & "',rgb33='" & 255 & "',"
-                    Sql3 = Sql3 & "rgb41='" & 245 & "',rgb42='" & 225 & "',rgb43='" & 210 & "',"
-                    Sql3 = Sql3 & "rgb51='" & 255 & "',rgb52='" & 233 & "',rgb53='" & 233 & "'"
-                    .CommandText = Sql3
+                    Dim sql = "update setting set rgb11='" & 255 & "',rgb12='" & 250 & "',rgb13='" & 215 & "',"
+                    sql = sql & "rgb21='" & 225 & "',rgb22='" & 255 & "',rgb23='" & 215 & "',"
+                    sql = sql & "rgb31='" & 215 & "',rgb32='" & 245 & "',rgb33='" & 255 & "',"
+                    sql = sql & "rgb41='" & 245 & "',rgb42='" & 225 & "',rgb43='" & 210 & "',"
+                    sql = sql & "rgb51='" & 255 & "',rgb52='" & 233 & "',rgb53='" & 233 & "'"
+                    .CommandText = sql
                     .Connection = Conn
                     ' This statement has no placeholders, so the parameters left by a colour click
                     ' are removed.

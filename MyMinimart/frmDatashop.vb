@@ -163,10 +163,10 @@ Public Class frmDatashop
         Try
             ' The file is overwritten with one line in the form db_path,print_copy. Write errors are
             ' shown to the user; print_copy still changes in memory while the file keeps the old value.
-            Dim Ow As New StreamWriter(Application.StartupPath & "\Setting.txt")
-            Ow.Write(db_path & ",")
-            Ow.Write(print_copy)
-            Ow.Close()
+            Dim writer As New StreamWriter(Application.StartupPath & "\Setting.txt")
+            writer.Write(db_path & ",")
+            writer.Write(print_copy)
+            writer.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ข้อผิดพลาด")
         End Try

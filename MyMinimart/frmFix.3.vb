@@ -496,14 +496,14 @@ Partial Public Class frmFix
         Tdm_name.Enabled = False
     End Sub
 
-    Public Sub show_data_man(ByVal keywordgroup As String)
+    Public Sub show_data_man(ByVal keyword As String)
         Try
             With Cmd
                 .CommandType = CommandType.Text
                 .Parameters.Clear()
                 .Connection = Conn
                 .CommandText = "Select * From datamanager where dm_name Like ?"
-                .Parameters.AddWithValue("@keyword", "%" & keywordgroup & "%")
+                .Parameters.AddWithValue("@keyword", "%" & keyword & "%")
                 Dr = .ExecuteReader
                 If Dr.HasRows = True Then
                     Dim dt As New DataTable
@@ -591,7 +591,7 @@ Partial Public Class frmFix
     End Sub
 
 
-    Public Sub show_data_cus(ByVal keywordgroup As String)
+    Public Sub show_data_cus(ByVal keyword As String)
         Try
             With Cmd
                 .CommandType = CommandType.Text
@@ -602,9 +602,9 @@ Partial Public Class frmFix
                 ' The inner joins drop jobs whose group or brand id has no match. A customer with
                 ' several past jobs appears once per job.
                 .CommandText = "Select f.Tcus,f.Taddress,f.Ttel,g.grp_name,b.brand_name,f.Tmodel,f.Tcolor,f.Tsn,f.Tpro,f.Tbrand From fix f,groupcus g,brand b where f.Tpro=g.grp_id and f.TBrand=b.brand_id and (f.Tcus Like ? Or f.Ttel like ? Or f.Tsn like ?)"
-                .Parameters.AddWithValue("@keyword_cus", "%" & keywordgroup & "%")
-                .Parameters.AddWithValue("@keyword_tel", "%" & keywordgroup & "%")
-                .Parameters.AddWithValue("@keyword_sn", "%" & keywordgroup & "%")
+                .Parameters.AddWithValue("@keyword_cus", "%" & keyword & "%")
+                .Parameters.AddWithValue("@keyword_tel", "%" & keyword & "%")
+                .Parameters.AddWithValue("@keyword_sn", "%" & keyword & "%")
                 Dr = .ExecuteReader
                 If Dr.HasRows = True Then
                     Dim dt As New DataTable
@@ -689,7 +689,6 @@ Partial Public Class frmFix
         Tgrp_id.Clear()
         Tgrp_name.Focus()
 
-        Dim strSQL As String
         Dim obj As Object
         Dim NewGRP As Integer
         With Cmd
@@ -699,8 +698,7 @@ Partial Public Class frmFix
             ' The suggested code is MAX(grp_id) + 1, padded to three digits. If MAX is 7, the code
             ' is "008". An empty table returns DBNull and gives "001". Past 999 the code grows to
             ' four digits, for example "1000".
-            strSQL = "SELECT MAX(grp_id) FROM groupcus"
-            .CommandText = strSQL
+            .CommandText = "SELECT MAX(grp_id) FROM groupcus"
             obj = .ExecuteScalar()
             If IsDBNull(obj) Then
                 NewGRP = 1

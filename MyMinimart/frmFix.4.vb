@@ -184,14 +184,12 @@ Partial Public Class frmFix
             .CommandText = "SELECT MAX(dm_id) FROM datamanager"
             ' An empty table gives DBNull from MAX, so numbering starts at 001.
             If IsDBNull(.ExecuteScalar) Then
-                Dim aut As Integer = 1
-                Tdm_id.Text = aut.ToString("000")
+                Tdm_id.Text = "001"
             Else
                 ' Next id is the highest existing one plus one, zero-padded to three digits: a max
                 ' of 7 gives "008", and 999 gives "1000" because the format only sets a minimum
                 ' width.
-                Dim aut As Integer = CInt(.ExecuteScalar) + 1
-                Tdm_id.Text = aut.ToString("000")
+                Tdm_id.Text = (CInt(.ExecuteScalar) + 1).ToString("000")
             End If
         End With
 
@@ -348,7 +346,7 @@ Partial Public Class frmFix
         End Try
     End Sub
 
-    Sub show_brand(ByVal keywordgroup As String)
+    Sub show_brand(ByVal keyword As String)
         Try
             With Cmd
                 .CommandType = CommandType.Text
@@ -358,7 +356,7 @@ Partial Public Class frmFix
                 ' The keyword is wrapped in % on both sides, so an empty search box lists every
                 ' brand with a name, and any substring matches.
                 .CommandText = "Select * From brand where brand_name Like ?"
-                .Parameters.AddWithValue("@keyword", "%" & keywordgroup & "%")
+                .Parameters.AddWithValue("@keyword", "%" & keyword & "%")
                 Dr = .ExecuteReader()
                 If Dr.HasRows = True Then
                     Dim dt As New DataTable
@@ -446,11 +444,9 @@ Partial Public Class frmFix
             ' This is the same numbering rule as for data handling methods: an empty table gives
             ' "001", otherwise max + 1 padded to three digits.
             If IsDBNull(.ExecuteScalar) Then
-                Dim aut As Integer = 1
-                Tbrand_id2.Text = aut.ToString("000")
+                Tbrand_id2.Text = "001"
             Else
-                Dim aut As Integer = CInt(.ExecuteScalar) + 1
-                Tbrand_id2.Text = aut.ToString("000")
+                Tbrand_id2.Text = (CInt(.ExecuteScalar) + 1).ToString("000")
             End If
         End With
     End Sub

@@ -6,13 +6,12 @@ Partial Public Class frmFix
     Inherits System.Windows.Forms.Form
 
     Private Sub PrnDoc2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc2.PrintPage
-        Dim x, xsum, xsum0, xleft, Y, stpage As Single
+        Dim x, ytop, xtitle, xleft, Y As Single
         Dim FtDefault, FtDefaultU, FtDefaultT, Ftb, Ftuh, Ftu, Fth, Ftub, Ftt, Ftotal As Font
-        Dim weightFont As SizeF
-        Dim h_page As Integer
+        Dim textSize As SizeF
         Dim xpos_detail As Single
 
-        Xsum = 30 : xleft = 40 : x = 0 : xsum0 = 0 : Y = 0 : xpos_detail = 0 : stpage = 0 : h_page = 10
+        ytop = 30 : xleft = 40 : x = 0 : xtitle = 0 : Y = 0 : xpos_detail = 0
         ' PaperSize.Width is in hundredths of an inch, the same unit the page Graphics uses by
         ' default. All the fixed offsets below assume that scale.
         Dim Wpage As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
@@ -29,8 +28,8 @@ Partial Public Class frmFix
         With e.Graphics
             load_shop_remark()
             x = xleft ''ส่วนที่เท่ากันgroup คือ 1-4 ให้เริ่มที่ Y หลัก
-            Y = Xsum
-            Dim p As Integer = 0, Wbill2, wtel, wdate, wuser, bfm As Single
+            Y = ytop
+            Dim p As Integer = 0, Wbill2, wtel, wrun_id, wdatetime, wlogin As Single
 
             ' print_copy sets the number of copies. At 0 the loop runs once, no label is drawn, and Y
             ' keeps the value 30 from above. At 1 the first pass draws the first label at the top,
@@ -42,15 +41,15 @@ Partial Public Class frmFix
                 ElseIf p = 1 Then
                     Y = 550 + 30 : .DrawString("สำเนา", Ftb, Brushes.Black, 725 + 13, 550 + 25)
                 Else
-                    Y = Xsum : .DrawString("ต้นฉบับ", Ftb, Brushes.Black, 725, 25)
+                    Y = ytop : .DrawString("ต้นฉบับ", Ftb, Brushes.Black, 725, 25)
                 End If
                 ' Wbill2 is the centre of the printable width. With xleft 40 and a paper width of
                 ' 827, it is 40 + (827-80)/2 = 413.5. The title is then shifted left by half its
                 ' measured width.
                 Wbill2 = xleft + (Wpage - (xleft * 2)) / 2
-                weightFont = .MeasureString("ใบคืนสินค้า", Ftt)
-                xsum0 = Wbill2 - (weightFont.Width / 2)
-                .DrawString("ใบคืนสินค้า", Ftt, Brushes.Black, xsum0, Y)
+                textSize = .MeasureString("ใบคืนสินค้า", Ftt)
+                xtitle = Wbill2 - (textSize.Width / 2)
+                .DrawString("ใบคืนสินค้า", Ftt, Brushes.Black, xtitle, Y)
 
                 ' When logo.JPG exists beside the program, it is drawn 45 below Y and every header
                 ' line moves right by logo_wide. Otherwise the header starts at xleft.
@@ -62,7 +61,7 @@ Partial Public Class frmFix
                     .DrawString(Bsh_tel, FtDefaultT, Brushes.Black, x + logo_wide + 65, Y + 35 + 25 + 25)
                     ' The fax label follows the phone number at its measured width plus 85, so a
                     ' long phone number pushes the fax block right instead of overlapping it.
-                    weightFont = .MeasureString(Bsh_tel, FtDefaultT) : wtel = weightFont.Width
+                    textSize = .MeasureString(Bsh_tel, FtDefaultT) : wtel = textSize.Width
                     .DrawString("แฟกซ์", FtDefaultT, Brushes.Black, x + logo_wide + 85 + wtel, Y + 35 + 25 + 25)
                     .DrawString(Bsh_fax, FtDefaultT, Brushes.Black, x + logo_wide + 135 + wtel, Y + 35 + 25 + 25)
                 Else
@@ -70,7 +69,7 @@ Partial Public Class frmFix
                     .DrawString(Bsh_address, FtDefaultT, Brushes.Black, x, Y + 35 + 25)
                     .DrawString("โทรศัพท์", FtDefaultT, Brushes.Black, x, Y + 35 + 25 + 25)
                     .DrawString(Bsh_tel, FtDefaultT, Brushes.Black, x + 65, Y + 35 + 25 + 25)
-                    weightFont = .MeasureString(Bsh_tel, FtDefaultT) : wtel = weightFont.Width
+                    textSize = .MeasureString(Bsh_tel, FtDefaultT) : wtel = textSize.Width
                     .DrawString("แฟกซ์", FtDefaultT, Brushes.Black, x + 85 + wtel, Y + 35 + 25 + 25)
                     .DrawString(Bsh_fax, FtDefaultT, Brushes.Black, x + 135 + wtel, Y + 35 + 25 + 25)
 
@@ -79,14 +78,13 @@ Partial Public Class frmFix
                 .DrawString("เลขที่", Ftb, Brushes.Black, x + 580, Y + 35)
                 .DrawString("วันที่", Ftb, Brushes.Black, x + 586, Y + 35 + 25)
                 .DrawString("ผู้ทำรายการ", Ftb, Brushes.Black, x + 538, Y + 35 + 25 + 25)
-                weightFont = .MeasureString(Trun_id.Text, FtDefaultT) : wdate = weightFont.Width
-                weightFont = .MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, FtDefaultT) : wuser = weightFont.Width
-                weightFont = .MeasureString(login_name, FtDefaultT) : bfm = weightFont.Width
-                ' wdate holds the width of Trun_id and wuser the width of the timestamp. Each
-                ' value is placed so its right edge ends xleft from the paper's right edge.
-                .DrawString(Trun_id.Text, FtDefaultT, Brushes.Black, Wpage - wdate - xleft, Y + 35)
-                .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, FtDefaultT, Brushes.Black, Wpage - wuser - xleft, Y + 35 + 25)
-                .DrawString(login_name, FtDefaultT, Brushes.Black, Wpage - bfm - xleft, Y + 35 + 25 + 25)
+                textSize = .MeasureString(Trun_id.Text, FtDefaultT) : wrun_id = textSize.Width
+                textSize = .MeasureString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, FtDefaultT) : wdatetime = textSize.Width
+                textSize = .MeasureString(login_name, FtDefaultT) : wlogin = textSize.Width
+                ' Each value is right-aligned: its right edge ends xleft from the paper's right edge.
+                .DrawString(Trun_id.Text, FtDefaultT, Brushes.Black, Wpage - wrun_id - xleft, Y + 35)
+                .DrawString(Now.Date.ToString("dd/MM/yyyy", dtth) & "  " & Now.ToShortTimeString, FtDefaultT, Brushes.Black, Wpage - wdatetime - xleft, Y + 35 + 25)
+                .DrawString(login_name, FtDefaultT, Brushes.Black, Wpage - wlogin - xleft, Y + 35 + 25 + 25)
 
                 If p = 0 Then
                     .DrawLine(Pens.Black, CInt(xleft), CInt(Y + 115), xleft + 740, CInt(Y + 115))
@@ -137,68 +135,68 @@ Partial Public Class frmFix
                 ' checkbox's Text, so a renamed caption must be matched here too.
                 If Ccd.CheckState = CheckState.Checked Then
                     .DrawString(Ccd.Text, FtDefaultT, Brushes.Black, xleft + 160, Y + 265)
-                    weightFont = .MeasureString("แผ่น CD/DVD", FtDefaultT) : xpos_detail = weightFont.Width + xleft + 160
+                    textSize = .MeasureString("แผ่น CD/DVD", FtDefaultT) : xpos_detail = textSize.Width + xleft + 160
                 Else
                     ' When Ccd is unticked, the row starts from 192 instead of xleft+160 = 200.
                     ' The next ticked item is then drawn at 202 rather than just after the
                     ' measured CD text.
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + 192
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + 192
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Csp.CheckState = CheckState.Checked Then
                     .DrawString(Csp.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("ลำโพง", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("ลำโพง", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Cbag.CheckState = CheckState.Checked Then
                     .DrawString(Cbag.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("กระเป๋า", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("กระเป๋า", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Cac.CheckState = CheckState.Checked Then
                     .DrawString(Cac.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("สาย AC", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("สาย AC", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Cadap.CheckState = CheckState.Checked Then
                     .DrawString(Cadap.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("Adapter", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("Adapter", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Cmouse.CheckState = CheckState.Checked Then
                     .DrawString(Cmouse.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("Mouse", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("Mouse", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Cusb.CheckState = CheckState.Checked Then
                     .DrawString(Cusb.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("สาย USB", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("สาย USB", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Ckb.CheckState = CheckState.Checked Then
                     .DrawString(Ckb.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("Keyboard", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("Keyboard", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
                 If Cbox.CheckState = CheckState.Checked Then
                     .DrawString(Cbox.Text, FtDefaultT, Brushes.Black, xpos_detail + 10, Y + 265)
-                    weightFont = .MeasureString("กล่อง", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail + 10
+                    textSize = .MeasureString("กล่อง", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail + 10
                 Else
-                    weightFont = .MeasureString("", FtDefaultT) : xpos_detail = weightFont.Width + xpos_detail
+                    textSize = .MeasureString("", FtDefaultT) : xpos_detail = textSize.Width + xpos_detail
                     .DrawString("", FtDefaultT, Brushes.Black, xpos_detail + 30, Y + 265)
                 End If
 
@@ -319,16 +317,11 @@ Partial Public Class frmFix
     ''' shows a negative value.
     ''' </summary>
     Sub cal_money()
-        Dim sss As Double
-            sss = Val(Tcost_cus.Text) - Val(Tcost.Text)
-            Tmoney.Text = sss.ToString("#,##0.00")
+        Tmoney.Text = (Val(Tcost_cus.Text) - Val(Tcost.Text)).ToString("#,##0.00")
     End Sub
 
     Private Sub PrnPreviewBill_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrnPreviewBill.Load
-        ' prb is pointed at the form's PrnPreviewBill, so the window state and the 100% zoom apply
-        ' to that dialog rather than to the new instance.
-        Dim prb As New System.Windows.Forms.PrintPreviewDialog : prb = PrnPreviewBill
-        With prb
+        With PrnPreviewBill
             .WindowState = FormWindowState.Maximized : .PrintPreviewControl.Zoom = 1
         End With
     End Sub

@@ -87,7 +87,7 @@ Partial Public Class frmFix
 
     End Sub
 
-    ' cancle add,edit claim product
+    ' cancel add,edit claim product
     Private Sub BcancelCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BcancelCpro.Click
         Flag_claim_pro = False
         BaddCpro.Enabled = True
@@ -102,7 +102,6 @@ Partial Public Class frmFix
 
     ' add claim product
     Private Sub BaddCpro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BaddCpro.Click
-        Dim no_id As Integer
         BaddCpro.Enabled = False
         BdelCpro.Enabled = False
         BeditCpro.Enabled = False
@@ -117,11 +116,9 @@ Partial Public Class frmFix
             .Connection = conn
             .CommandText = "SELECT MAX(claim_pro_id) FROM claimpro"
             If IsDBNull(.ExecuteScalar) Then
-                no_id = 1
-                TaddCpro_id.Text = no_id.ToString("000")
+                TaddCpro_id.Text = "001"
             Else
-                no_id = CInt(.ExecuteScalar) + 1
-                TaddCpro_id.Text = no_id.ToString("000")
+                TaddCpro_id.Text = (CInt(.ExecuteScalar) + 1).ToString("000")
             End If
         End With
     End Sub
@@ -175,7 +172,7 @@ Partial Public Class frmFix
 
     End Sub
 
-    ' print claim product
+    ' put the double-clicked claim product into device slot 1 or 2 and close the picker
     Private Sub dgvCpro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCpro.CellDoubleClick
         If dgvCpro.RowCount > 0 Then
             ' BCdevice1_Click disables its own button, so a disabled BCdevice1 means the picker
@@ -212,7 +209,7 @@ Partial Public Class frmFix
 
     End Sub
 
-    'cancle print claim product
+    'close the claim product picker
     Private Sub TexitCpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TexitCpro.Click
         Pclaim_pro.Visible = False
         BCdevice1.Enabled = True
@@ -234,7 +231,7 @@ Partial Public Class frmFix
     End Sub
 
     ' show claim product
-    Sub show_claim_pro(ByVal keywordgroup As String)
+    Sub show_claim_pro(ByVal keyword As String)
         Dim dt As DataTable
         Try
             With cmd
@@ -242,7 +239,7 @@ Partial Public Class frmFix
                 .Parameters.Clear()
                 .Connection = conn
                 .CommandText = "Select * From claimpro where claim_pro_name Like ?"
-                .Parameters.AddWithValue("@keyword", "%" & keywordgroup & "%")
+                .Parameters.AddWithValue("@keyword", "%" & keyword & "%")
                 dr = .ExecuteReader
                 If dr.HasRows Then
                     dt = New DataTable
@@ -267,7 +264,7 @@ Partial Public Class frmFix
     End Sub
 
     ' show claim address
-    Sub show_claim_add(ByVal keywordgroup As String)
+    Sub show_claim_add(ByVal keyword As String)
         Dim dt As DataTable
         Try
             With cmd
@@ -277,7 +274,7 @@ Partial Public Class frmFix
                 .CommandText = "Select * From claimaddress where claim_add_name Like ?"
                 ' The keyword is wrapped in % on both sides, so an empty search text matches every
                 ' service centre.
-                .Parameters.AddWithValue("@keyword", "%" & keywordgroup & "%")
+                .Parameters.AddWithValue("@keyword", "%" & keyword & "%")
                 dr = .ExecuteReader
 
                 ' With no matches the grid is unbound rather than left showing the previous
@@ -312,7 +309,6 @@ Partial Public Class frmFix
 
     ' add claim address
     Private Sub BaddCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BaddCadd.Click
-        Dim no_id As Integer
         BaddCadd.Enabled = False
         BdelCadd.Enabled = False
         BeditCadd.Enabled = False
@@ -328,13 +324,11 @@ Partial Public Class frmFix
             .CommandText = "SELECT MAX(claim_add_id) FROM claimaddress"
             ' MAX over an empty table returns DBNull, so numbering starts at 1.
             If IsDBNull(.ExecuteScalar) Then
-                no_id = 1
-                TaddCadd_id.Text = no_id.ToString("000")
+                TaddCadd_id.Text = "001"
             Else
                 ' Example: MAX = "007" gives 8, shown as "008". The value is read by a second
                 ' ExecuteScalar call.
-                no_id = CInt(.ExecuteScalar) + 1
-                TaddCadd_id.Text = no_id.ToString("000")
+                TaddCadd_id.Text = (CInt(.ExecuteScalar) + 1).ToString("000")
             End If
         End With
 
@@ -468,7 +462,7 @@ Partial Public Class frmFix
 
     End Sub
 
-    ' cancle add,edit claim address
+    ' cancel add,edit claim address
     Private Sub BcancelCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BcancelCadd.Click
         Flag_claim_address = False
         BaddCadd.Enabled = True
@@ -481,7 +475,7 @@ Partial Public Class frmFix
 
     End Sub
 
-    ' cancle print claim address form
+    ' close the claim address picker
     Private Sub TexitCadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TexitCadd.Click
         Pclaim_add.Visible = False
         BCto1.Enabled = True
@@ -493,7 +487,7 @@ Partial Public Class frmFix
         Call show_claim_add(TsearchCadd.Text)
     End Sub
 
-    ' print claim address from datagrid
+    ' put the double-clicked claim address into destination slot 1 or 2 and close the picker
     Private Sub dgvCadd_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCadd.CellDoubleClick
         If dgvCadd.RowCount > 0 Then
             ' Same rule for service centres: a disabled BCto1 means destination slot 1 opened the
@@ -712,7 +706,6 @@ Partial Public Class frmFix
 
     'Auto receive id data
     Sub Auto_runID()
-        Dim no_id As Integer
         With cmd
             .CommandType = CommandType.Text
             .Parameters.Clear()
@@ -721,13 +714,11 @@ Partial Public Class frmFix
             ' characters, enforced in Trun_id_LostFocus) never move the automatic sequence.
             .CommandText = "select max(Trun_id) from fix where len(Trun_id) < 6"
             If IsDBNull(.ExecuteScalar) Then
-                no_id = 1
-                Trun_id.Text = no_id.ToString("00000")
+                Trun_id.Text = "00001"
             Else
                 ' Example: the largest short ID is "00041", so this gives 42, shown as "00042". An
                 ' empty table makes MAX return DBNull, which the branch above turns into "00001".
-                no_id = CInt(.ExecuteScalar) + 1
-                Trun_id.Text = no_id.ToString("00000")
+                Trun_id.Text = (CInt(.ExecuteScalar) + 1).ToString("00000")
             End If
         End With
     End Sub
@@ -841,12 +832,12 @@ Partial Public Class frmFix
     ' print bill
     Private Sub Bfix_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bfix_print.Click
         Try
-            Dim dt As New dsquasato
+            Dim dsfix As New dsquasato
             ' An empty grid prints nothing.
             If dgvfix.RowCount < 1 Then Exit Sub
             ' The dataset is new here, so the table starts empty. The clear only matters if
             ' dsquasato adds rows on creation.
-            If dt.dtfix.Rows.Count > 0 Then dt.dtfix.Clear()
+            If dsfix.dtfix.Rows.Count > 0 Then dsfix.dtfix.Clear()
             For i As Integer = 0 To dgvfix.RowCount - 1
                 With dgvfix.Rows(i)
                     ' The cells are taken by position (0, 1, 3, 5, 6, 7, 8, 10) and must follow
@@ -854,19 +845,19 @@ Partial Public Class frmFix
                     ' stopped by the Catch. The date is written as dd/MM/yyyy using dtth. Every
                     ' row carries the total row count, the login name and the shop details from
                     ' frmMenu.
-                    dt.dtfix.Rows.Add(.Cells(0).Value.ToString, CDate(.Cells(1).Value).ToString("dd/MM/yyyy", dtth), _
+                    dsfix.dtfix.Rows.Add(.Cells(0).Value.ToString, CDate(.Cells(1).Value).ToString("dd/MM/yyyy", dtth), _
                                       .Cells(3).Value.ToString, .Cells(5).Value.ToString, .Cells(6).Value.ToString, _
                                       .Cells(7).Value.ToString, .Cells(8).Value.ToString, .Cells(10).Value.ToString, _
                                       dgvfix.RowCount.ToString, login_name, frmMenu.Lshop_name.Text, _
                                       frmMenu.Lshop_address.Text, frmMenu.Lshop_tel.Text)
                 End With
             Next
-            Dim ds1 As New rptFix
+            Dim rpt As New rptFix
             ' The report reads from the filled dataset, so the loop above must finish before the
             ' source is set.
-            ds1.SetDataSource(dt)
+            rpt.SetDataSource(dsfix)
             Dim frm As New frmrptFix
-            frm.crvFix.ReportSource = ds1
+            frm.crvFix.ReportSource = rpt
             frm.Show()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
