@@ -22,8 +22,7 @@ namespace ManageDB
             try
             {
                 string db_path;
-                int print_copy;
-                ReadSetting(out db_path, out print_copy);
+                ReadSetting(out db_path, out _);
                 Tdb_path.Text = db_path;
             }
             catch (Exception ex)
@@ -92,9 +91,8 @@ namespace ManageDB
             try
             {
                 // print_copy is read again now, so a print-copy change made in MyMinimart meanwhile is kept.
-                string old_path;
                 int print_copy;
-                ReadSetting(out old_path, out print_copy);
+                ReadSetting(out _, out print_copy);
                 File.WriteAllText(SettingFile, db_path + "," + print_copy);
                 Tdb_path.Text = db_path;
                 MessageBox.Show("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", "แจ้งผลการทำงาน", MessageBoxButtons.OK, MessageBoxIcon.Information);

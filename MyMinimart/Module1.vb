@@ -43,9 +43,9 @@ Module Module1
     Public Product_Inuse, Dataman_Inuse, Brand_Inuse, ClaimPro_Inuse, ClaimAdd_Inuse As Boolean
     Public Member_Inuse, Product_inStock_Inuse As Boolean
 
-    Public Function CheckDigitOnly(ByVal index As Integer) As Boolean
+    Public Function CheckDigitOnly(ByVal key_ascii As Integer) As Boolean
         ' True means the key is rejected. Only digits and 8, 13 and 46 pass through.
-        If (index < 48 OrElse index > 57) AndAlso index <> 8 AndAlso index <> 13 AndAlso index <> 46 Then
+        If (key_ascii < 48 OrElse key_ascii > 57) AndAlso key_ascii <> 8 AndAlso key_ascii <> 13 AndAlso key_ascii <> 46 Then
             Return True
         End If
         Return False

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb 'for Acess
+Imports System.Data.OleDb 'for Access
 Imports System.Globalization
 Partial Public Class frmQuotation
     Inherits System.Windows.Forms.Form
@@ -27,31 +27,20 @@ Partial Public Class frmQuotation
         Dim pagesize As Integer = PrnDoc.DefaultPageSettings.PaperSize.Width
 
         'สีฟ้อนต์
-        Dim Head_20 As New Font("AngsanaUPC", 20, FontStyle.Bold, GraphicsUnit.Point)
         Dim Head_18_B As New Font("AngsanaUPC", 18, FontStyle.Bold, GraphicsUnit.Point)
         Dim Head_16 As New Font("AngsanaUPC", 16, FontStyle.Regular, GraphicsUnit.Point)
-        Dim Head_16_U As New Font("AngsanaUPC", 16, FontStyle.Underline, GraphicsUnit.Point)
         Dim Head_16_B As New Font("AngsanaUPC", 16, FontStyle.Bold, GraphicsUnit.Point)
         Dim Font_14_B As New Font("AngsanaUPC", 14, FontStyle.Bold, GraphicsUnit.Point)
         Dim Font_14_N As New Font("AngsanaUPC", 14, FontStyle.Regular, GraphicsUnit.Point)
-        Dim Head_15 As New Font("AngsanaUPC", 15, FontStyle.Regular, GraphicsUnit.Point)
-        Dim Font_12_B As New Font("AngsanaUPC", 12, FontStyle.Bold, GraphicsUnit.Point)
 
         Dim G As Graphics = e.Graphics  'สร้าง object ขึ้นมาทำงานด้วย ง่ายๆ คือ ให้ G เท่ากับ แป้นพิมพ์ 
         Dim X, y As Single
         Dim X_startH As Single = 40
         Dim y_startH As Single = 30
 
-        Dim y_print As Integer = 15  'ค่าฟิต
+        Dim table_lines As Integer = 15  'ค่าฟิต
 
         '======================== Start Print ==========
-        Dim printList(4) As Integer
-        printList(0) = 5
-        printList(1) = 25
-        printList(2) = 5
-        printList(3) = 10
-        printList(4) = 10
-
         Dim Hlist(5) As String
         Hlist(0) = "ลำดับที่"
         Hlist(1) = "รายการสินค้า"
@@ -62,9 +51,7 @@ Partial Public Class frmQuotation
 
         Dim indexRecord As Integer
 
-        Dim spaceY As Single = 0
         Dim x_center As Single = 0
-        Dim X_size As Single = 0
         X = 0 : y = 0
 
         y = y_startH
@@ -88,22 +75,6 @@ Partial Public Class frmQuotation
             G.DrawString(Tadd2.Text, Font_14_N, Brushes.Black, X, y + 80) 'ที่อยู่ 2
             G.DrawString(Tadd3.Text, Font_14_N, Brushes.Black, X, y + 105) 'ที่อยู่ 3
         End If
-        Dim address_width As Single
-        Dim address1_width As Single = CInt(G.MeasureString(Tadd1.Text, Head_16_B).Width)
-        Dim address2_width As Single = CInt(G.MeasureString(Tadd2.Text, Font_14_N).Width)
-        Dim address3_width As Single = CInt(G.MeasureString(Tadd3.Text, Font_14_N).Width)
-        ' Strict ">" means a tie for the widest line (e.g. 200, 200, 150) falls through to the
-        ' fixed width of 300.
-        If address1_width > address2_width And address1_width > address3_width Then
-            address_width = address1_width
-        ElseIf address2_width > address1_width And address2_width > address3_width Then
-            address_width = address2_width
-        ElseIf address3_width > address1_width And address3_width > address2_width Then
-            address_width = address3_width
-        Else
-            address_width = 300
-        End If
-        Dim rectFoot As New Rectangle(X_startH, y + 50, address_width + 20, G.MeasureString("ก", Font_14_N).Height * 3)
 
         'เลขที่ วันที่
         Dim Tnowidth As Single = CInt(G.MeasureString(Tno.Text, Font_14_N).Width)
@@ -150,28 +121,27 @@ Partial Public Class frmQuotation
 
         'ตารางเปล่า
         y = 320
-        ' The empty table body is y_print (15) lines of Font_14_N tall. The header band shares its
-        ' top edge.
-        Dim rectTable As New Rectangle(X_startH, y, 740, G.MeasureString("ก", Font_14_N).Height * y_print)
+        ' The empty table body is table_lines (15) lines of Font_14_N tall. The header band shares
+        ' its top edge.
         Dim rectHead As New Rectangle(X_startH, y, 740, G.MeasureString("ก", Font_14_N).Height * 1)
-        Dim rectList As New Rectangle(X_startH, y, cw_list, G.MeasureString("ก", Font_14_N).Height * y_print)
-        Dim rectProduct As New Rectangle(X_startH + cw_list, y, cw_product, G.MeasureString("ก", Font_14_N).Height * y_print)
-        Dim rectPcs As New Rectangle(X_startH + cw_list + cw_product, y, cw_pcs, G.MeasureString("ก", Font_14_N).Height * y_print)
-        Dim rectUnit As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, y, cw_unit, G.MeasureString("ก", Font_14_N).Height * y_print)
-        Dim rectPrice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit, y, cw_price, G.MeasureString("ก", Font_14_N).Height * y_print)
-        Dim rectTotal As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, y, cw_total, G.MeasureString("ก", Font_14_N).Height * y_print)
+        Dim rectList As New Rectangle(X_startH, y, cw_list, G.MeasureString("ก", Font_14_N).Height * table_lines)
+        Dim rectProduct As New Rectangle(X_startH + cw_list, y, cw_product, G.MeasureString("ก", Font_14_N).Height * table_lines)
+        Dim rectPcs As New Rectangle(X_startH + cw_list + cw_product, y, cw_pcs, G.MeasureString("ก", Font_14_N).Height * table_lines)
+        Dim rectUnit As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, y, cw_unit, G.MeasureString("ก", Font_14_N).Height * table_lines)
+        Dim rectPrice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit, y, cw_price, G.MeasureString("ก", Font_14_N).Height * table_lines)
+        Dim rectTotal As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, y, cw_total, G.MeasureString("ก", Font_14_N).Height * table_lines)
         ' The summary block is three text lines tall and starts right under the table body.
-        Dim rectSummary As New Rectangle(X_startH, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print)), 740, G.MeasureString("ก", Font_14_N).Height * 3)
+        Dim rectSummary As New Rectangle(X_startH, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines)), 740, G.MeasureString("ก", Font_14_N).Height * 3)
 
         '=========================== TextาคากับVAT =========================
-        Dim rectTextTotal As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
-        Dim rectTotal_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectTextTotal As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectTotal_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
 
-        Dim rectText_vat As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 1)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
-        Dim rectvat_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectText_vat As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines + 1)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectvat_price As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
 
-        Dim rectText_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
-        Dim rectGrand_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (y_print + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectText_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines + 2)), cw_unit + cw_price, G.MeasureString("ก", Font_14_N).Height * 1)
+        Dim rectGrand_totalprice As New Rectangle(X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price, CInt(y + G.MeasureString("ก", Font_14_N).Height * (table_lines + 2)), cw_total, G.MeasureString("ก", Font_14_N).Height * 1)
         'วาดรูปสี่เหลี่ยม
         G.DrawRectangle(Pens.Black, rectHead)
         G.FillRectangle(Brushes.WhiteSmoke, rectHead)
@@ -197,7 +167,7 @@ Partial Public Class frmQuotation
         G.DrawLine(Pens.Black, X_startH, y, X_startH + 740, y)
         G.DrawLine(Pens.Black, X_startH, CInt(y + G.MeasureString("ก", Font_14_N).Height * 1), X_startH + 740, y + CInt(G.MeasureString("ก", Font_14_N).Height * 1))
 
-        G.DrawLine(Pens.Black, X_startH, CInt(y + G.MeasureString("ก", Font_14_N).Height * y_print), X_startH + 740, y + CInt(G.MeasureString("ก", Font_14_N).Height * y_print))
+        G.DrawLine(Pens.Black, X_startH, CInt(y + G.MeasureString("ก", Font_14_N).Height * table_lines), X_startH + 740, y + CInt(G.MeasureString("ก", Font_14_N).Height * table_lines))
 
         ' Header x offsets are fixed numbers, not derived from the cw_ widths, so they must be
         ' moved by hand if a column width changes.
@@ -210,9 +180,6 @@ Partial Public Class frmQuotation
 
         'ลูปรายการ
         y = 330
-        Dim spaceX As Single = 0
-        Dim spaceXprice As Single = 0
-        Dim spaceXtotal As Single = 0
         Dim i As Integer
         indexRecord = 0
         For I = 0 To dgvquotation.RowCount - 1
@@ -227,15 +194,14 @@ Partial Public Class frmQuotation
             sumPrice = CDbl(dgvquotation.Rows(I).Cells(4).Value.ToString) 'ราคา
             sumTotal = CDbl(dgvquotation.Rows(I).Cells(5).Value.ToString) 'รวม
 
-            spaceX = CInt(G.MeasureString(dgvquotation.Rows(I).Cells(2).Value.ToString, Font_14_N).Width)
-
-            spaceXprice = CInt(G.MeasureString(sumPrice.ToString, Font_14_N).Width)
-            spaceXtotal = CInt(G.MeasureString(sumTotal.ToString, Font_14_N).Width)
+            ' The quantity is read before any cell of the row is drawn, so a row whose quantity
+            ' cell is Nothing fails before anything of it is printed.
+            Dim qty_text As String = dgvquotation.Rows(I).Cells(2).Value.ToString
 
             G.DrawString(dgvquotation.Rows(I).Cells(0).Value.ToString, Font_14_N, Brushes.Black, X_startH + 10, y + indexRecord)
             G.DrawString(dgvquotation.Rows(I).Cells(1).Value.ToString, Font_14_N, Brushes.Black, X_startH + 48, y + indexRecord)
             'นำไปหาจุดกึ่งกลาง
-            G.DrawString(dgvquotation.Rows(I).Cells(2).Value.ToString, Font_14_N, Brushes.Black, X_startH + cw_list + cw_product + 5, y + indexRecord)
+            G.DrawString(qty_text, Font_14_N, Brushes.Black, X_startH + cw_list + cw_product + 5, y + indexRecord)
             G.DrawString(dgvquotation.Rows(I).Cells(3).Value.ToString, Font_14_N, Brushes.Black, X_startH + 490, y + indexRecord)
             ' "#,##0.00" prints 1234.5 as "1,234.50". The text is left-aligned 5 units inside its
             ' column.
@@ -245,27 +211,20 @@ Partial Public Class frmQuotation
 
         '==========================   End  ตาราง summary   ==========================
         y = 320
-        Dim total_sum_w As Single = 0
-        Dim total_vat_w As Single = 0
-        Dim total_w As Single = 0
 
-        total_sum_w = CInt(G.MeasureString(Tsum_sale.Text, Head_16).Width)
-        total_vat_w = CInt(G.MeasureString(TsumVat.Text, Head_16).Width)
-        total_w = CInt(G.MeasureString(TsumTotal.Text, Head_16_B).Width)
+        G.DrawString(TextBox23.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * table_lines)) 'รวมเงิน
+        G.DrawString(Tsum_sale.Text, Head_16, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * table_lines)) 'price
 
-        G.DrawString(TextBox23.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * y_print)) 'รวมเงิน
-        G.DrawString(Tsum_sale.Text, Head_16, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * y_print)) 'price
+        G.DrawString(TextBox31.Text & "             " & Tvat_Value.Text & " " & TextBox33.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (table_lines + 1))) 'ภาษีมูลค่าเพิ่ม
+        G.DrawString(TsumVat.Text, Head_16, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (table_lines + 1)))
 
-        G.DrawString(TextBox31.Text & "             " & Tvat_Value.Text & " " & TextBox33.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (y_print + 1))) 'ภาษีมูลค่าเพิ่ม
-        G.DrawString(TsumVat.Text, Head_16, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (y_print + 1)))
-
-        G.DrawString(TextBox35.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (y_print + 2))) 'รวมเงิน
-        G.DrawString(TsumTotal.Text, Head_16_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (y_print + 2)))
+        G.DrawString(TextBox35.Text, Font_14_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (table_lines + 2))) 'รวมเงิน
+        G.DrawString(TsumTotal.Text, Head_16_B, Brushes.Black, X_startH + cw_list + cw_product + cw_pcs + cw_unit + cw_price + 2, y + 3 + CInt(G.MeasureString("ก", Font_14_N).Height * (table_lines + 2)))
 
         '============= After print table ==============================
         X = X_startH + X_startH + (cw_list + cw_product + cw_pcs - X_startH * 2) / 2
         x_center = X - (G.MeasureString(LThaiBaht.Text, Head_16).Width) / 2
-        G.DrawString(LThaiBaht.Text, Font_14_N, Brushes.Black, x_center, y + CInt(G.MeasureString("ก", Font_14_N).Height * (y_print + 2)))
+        G.DrawString(LThaiBaht.Text, Font_14_N, Brushes.Black, x_center, y + CInt(G.MeasureString("ก", Font_14_N).Height * (table_lines + 2)))
 
         ' The closing paragraphs use fixed offsets from the table top, so they do not move with
         ' the number of item rows.
@@ -298,8 +257,6 @@ Partial Public Class frmQuotation
         X = X_startH + X_startH + (cw_list + cw_product + cw_pcs + (cw_unit + cw_price + cw_total) * 2.7 - X_startH * 2) / 2
         x_center = X - G.MeasureString(Tpos.Text, Font_14_N).Width / 2
         G.DrawString(Tpos.Text, Font_14_N, Brushes.Black, x_center, y + 740)
-        ' The Graphics belongs to the print event arguments; this only clears the local reference.
-        G = Nothing '•หมดลำคัญ ให้เคลียร์ buffer ทุก ครั้ง
     End Sub
     Private Sub BnodataOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Pquot_src.Visible = False
@@ -310,14 +267,11 @@ Partial Public Class frmQuotation
         sslbltime1.Text = Now.ToLongTimeString
     End Sub
     ''' <summary>
-    ''' PrintPreViewFrm ends up pointing at PrnPreview itself, so the maximised window and 100% zoom
-    ''' apply to that dialog.
+    ''' Opens PrnPreview maximised, at 100% zoom.
     ''' </summary>
     Private Sub PrnPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreview.Load
-        Dim PrintPreViewFrm As New PrintPreviewDialog
-        PrintPreViewFrm = PrnPreview
-        PrintPreViewFrm.WindowState = FormWindowState.Maximized
-        PrintPreViewFrm.PrintPreviewControl.Zoom = 1
+        PrnPreview.WindowState = FormWindowState.Maximized
+        PrnPreview.PrintPreviewControl.Zoom = 1
     End Sub
 #End Region
 

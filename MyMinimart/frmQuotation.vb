@@ -527,7 +527,7 @@ Partial Public Class frmQuotation
                 Dim sum As Double = 0
                 Dim vat As Double = 0
                 Dim total As Double = 0
-                Dim totala As Double = 0
+                Dim net_total As Double = 0
 
                 ' Only the current row's line total is recalculated. Val turns an empty or
                 ' non-numeric cell into 0, so such a row adds nothing.
@@ -550,10 +550,10 @@ Partial Public Class frmQuotation
                     ' Tvat_Value.Text is converted to a number implicitly, so a non-numeric rate
                     ' throws here.
                     vat = sum * Tvat_Value.Text / (100 + CDbl(Tvat_Value.Text))
-                    totala = sum - vat  '(ราคาไม่รวม vat)
+                    net_total = sum - vat  '(ราคาไม่รวม vat)
                     ' In the VAT-inclusive branch Tsum_sale is overwritten with the net amount, so
                     ' it no longer shows the raw line sum.
-                    Tsum_sale.Text = totala.ToString("#,##0.00")
+                    Tsum_sale.Text = net_total.ToString("#,##0.00")
                     TsumVat.Text = vat.ToString("#,##0.00")
                     total = sum
                     TsumTotal.Text = total.ToString("#,##0.00")

@@ -147,7 +147,7 @@ Partial Public Class frmallproduct
         With Cmd.Parameters
             ' The date is bound as text made by CStr, so it uses the current culture's date format
             ' rather than a Date value.
-            .AddWithValue("@pro_date", CStr(Date.Today.Date))
+            .AddWithValue("@pro_date", CStr(Date.Today))
             If forinsert Then
                 .AddWithValue("@pro_code", Tcode.Text.Trim)
             End If
@@ -431,7 +431,6 @@ Partial Public Class frmallproduct
         grp_del.Enabled = True
         grp_edit.Enabled = True
 
-        Dim Flagdgv As Boolean = False
         ' Exceptions are swallowed here; CurrentRow can be Nothing while the grid is being
         ' rebound.
         Try
@@ -471,16 +470,11 @@ Partial Public Class frmallproduct
 
 
     Private Sub dgvgrppro_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvgrppro.CellDoubleClick
-        Dim strgrop_id As String
-        Dim strgrop_name As String
         If dgvgrppro.RowCount > 0 Then
             ' Cells(0) and Cells(1) are grp_id and grp_name, matching the column order used in
             ' showgroupproduct.
-            strgrop_id = dgvgrppro.CurrentRow.Cells(0).Value.ToString
-            strgrop_name = dgvgrppro.CurrentRow.Cells(1).Value.ToString
-
-            Tgrp_id_pro.Text = strgrop_id
-            Tgrp_name_pro.Text = strgrop_name
+            Tgrp_id_pro.Text = dgvgrppro.CurrentRow.Cells(0).Value.ToString
+            Tgrp_name_pro.Text = dgvgrppro.CurrentRow.Cells(1).Value.ToString
             Pshowgroup.Visible = False
         End If
     End Sub
@@ -542,10 +536,7 @@ Partial Public Class frmallproduct
     End Sub
 
     Private Sub CMS_manage_del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_manage_del.Click
-        Dim Row_pro As Integer = 0
-
         If dgvallproduct.Rows.Count > 0 AndAlso dgvallproduct.CurrentRow IsNot Nothing Then
-            Row_pro = dgvallproduct.CurrentRow.Index
             If MsgBox("คุณต้องการลบสินค้ารหัส # " & dgvallproduct.CurrentRow.Cells(1).Value.ToString & " : " & dgvallproduct.CurrentRow.Cells(3).Value.ToString & " ใช่หรือไม่?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "โปรดยืนยันการลบข้อมูล") = MsgBoxResult.Yes Then
                 Try
                     With Cmd

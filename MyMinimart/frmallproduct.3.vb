@@ -247,9 +247,9 @@ Partial Public Class frmallproduct
                                 Tr.Commit()
                                 bttn_save_pro.Enabled = False
                                 bttn_add_pro.Enabled = True
-                                lbladd_ago1.Text = "" & dgvallproduct.CurrentRow.Cells("grp_name").Value.ToString() & ""
-                                lbladd_ago2.Text = "" & dgvallproduct.CurrentRow.Cells("pro_name").Value.ToString() & ""
-                                lbladd_ago3.Text = "" & tempPromptQTY & ""
+                                lbladd_ago1.Text = dgvallproduct.CurrentRow.Cells("grp_name").Value.ToString()
+                                lbladd_ago2.Text = dgvallproduct.CurrentRow.Cells("pro_name").Value.ToString()
+                                lbladd_ago3.Text = tempPromptQTY
                                 allproduct()
                                 Tcode1.Clear()
                                 Tcode1.Focus()
@@ -516,15 +516,15 @@ Partial Public Class frmallproduct
         End With
     End Sub
 
-    Function CheckNumberChar(ByVal index As Integer) As Boolean
-        If (index >= 48 AndAlso index <= 57) OrElse (index >= 65 AndAlso index <= 90) OrElse (index >= 97 AndAlso index <= 122) OrElse index = 8 Then
+    Function CheckNumberChar(ByVal key_ascii As Integer) As Boolean
+        If (key_ascii >= 48 AndAlso key_ascii <= 57) OrElse (key_ascii >= 65 AndAlso key_ascii <= 90) OrElse (key_ascii >= 97 AndAlso key_ascii <= 122) OrElse key_ascii = 8 Then
             Return False
         End If
         Return True
     End Function
 
-    Function CheckDigitOnly2(ByVal index As Integer) As Boolean
-        If (index >= 48 AndAlso index <= 57) OrElse index = 8 OrElse index = 13 Then
+    Function CheckDigitOnly2(ByVal key_ascii As Integer) As Boolean
+        If (key_ascii >= 48 AndAlso key_ascii <= 57) OrElse key_ascii = 8 OrElse key_ascii = 13 Then
             Return False
         End If
         Return True

@@ -158,7 +158,7 @@ Public Class frmmember
         ' txt_clear also empties Tid, so the new code must be written after this call.
         txt_clear()
         Tidcode.Focus()
-        Dim Rnu As Integer
+        Dim next_no As Integer
         With Cmd
             .CommandType = CommandType.Text
             .Parameters.Clear()
@@ -166,13 +166,13 @@ Public Class frmmember
             .CommandText = "SELECT MAX(member_id) FROM member"
             ' An empty member table returns DBNull from MAX, so numbering starts at 00001.
             If IsDBNull(.ExecuteScalar) = True Then
-                Rnu = 1
-                Tid.Text = Rnu.ToString("00000")
+                next_no = 1
+                Tid.Text = next_no.ToString("00000")
             Else
                 ' The next code is the highest existing code plus one, padded to at least five
                 ' digits. A highest code of 00041 gives 00042, and 100000 would show in full.
-                Rnu = CInt(.ExecuteScalar) + 1
-                Tid.Text = Rnu.ToString("00000")
+                next_no = CInt(.ExecuteScalar) + 1
+                Tid.Text = next_no.ToString("00000")
                 Tid.Enabled = False
             End If
         End With
