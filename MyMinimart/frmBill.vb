@@ -53,8 +53,9 @@ Public Class frmBill
             Return "ศูนย์บาทถ้วน"
         Else
             ' 1234.5 formats as "1234.50". The last two characters, "50", are the satang, and
-            ' everything before the point, "1234", is the baht part.
-            AmountStr = Format(pAmount, "####.00")
+            ' everything before the point, "1234", is the baht part. 0.5 keeps its "0" before
+            ' the point.
+            AmountStr = Format(pAmount, "###0.00")
             FractionStr = Mid(AmountStr, Len(AmountStr) - 1, 2)
             AmountStr = Mid(AmountStr, 1, Len(AmountStr) - 3)
             IntegerStr = NumberToText(AmountStr)

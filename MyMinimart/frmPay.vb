@@ -49,7 +49,7 @@ Public Class frmPay
             ' Rounds to two decimals with no group separators. The next two lines cut by position:
             ' the last two characters are satang and everything before the separator is baht.
             ' 1234.5 gives "1234.50", satang "50" and baht "1234".
-            lSrcAmount = Format(pAmount, "####.00")
+            lSrcAmount = Format(pAmount, "###0.00")
             lSatang = Mid(lSrcAmount, Len(lSrcAmount) - 1, 2)
             lSrcAmount = Mid(lSrcAmount, 1, Len(lSrcAmount) - 3)
 
@@ -563,7 +563,7 @@ Public Class frmPay
                         .Connection = Conn
                         .CommandText = "Select member_address From member where member_id=?"
                         ' Hidden grid column 6 holds member_id. With no matching row,
-                        ' member_address keeps its earlier value.
+                        ' member_address is left blank.
                         .Parameters.AddWithValue("@member_id", dgvreportsale.CurrentRow.Cells(6).Value.ToString)
                         Dr = .ExecuteReader
                         If Dr.HasRows Then
@@ -575,6 +575,7 @@ Public Class frmPay
                             member_address = dtmember.Rows(0)("member_address").ToString
                         Else
                             Dr.Close()
+                            member_address = ""
                         End If
                     End With
                 Catch ex As Exception

@@ -86,6 +86,8 @@ Public Class FixPrintTests
                    b.CMSbill_del.PerformClick()
                    Assert.Equal(1, b.dgvBill.RowCount)
                    Assert.Equal("300.00", b.Ttotal.Text)
+                   b.dgvBill.Rows(0).Cells(3).Value = "0.5"
+                   Assert.Equal("0.50", b.Ttotal.Text)
                    Ui.Drawn(b.PrnDocBill)
                    Assert.DoesNotContain("การทำรายการผิดพลาด โปรดตรวจสอบข้อมูล !!!", Ui.Messages)
                    b.Close()

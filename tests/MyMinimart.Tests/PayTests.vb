@@ -111,6 +111,11 @@ Public Class PayTests
                    Assert.Equal("ร้านของฉัน", Bsh_name)
                    ' The signature row is the last thing drawn, below the total.
                    Assert.True(Ui.Ink(page, 0, 650, 800, 680))
+                   ' A bill under one baht.
+                   Sale("000005", "00002", "2024-03-25", 0.5, False)
+                   f.Bprocess_report_all.PerformClick()
+                   f.dgvreportsale.CurrentCell = f.dgvreportsale.Rows(Array.IndexOf(Listed(f), "000005")).Cells(0)
+                   Assert.True(Ui.Ink(Ui.Drawn(f.PrnDocINV), 0, 650, 800, 680))
                    f.Close()
                End Sub)
     End Sub
