@@ -133,7 +133,7 @@ Partial Public Class frmMain
     Sub add_to_sale()
         ' A product already in the list only gains one unit. The code match is trimmed and
         ' case-insensitive.
-        If dgvsearchproduct.Rows(0).Cells(4).Value.ToString > 0 Then
+        If dgvsearchproduct.CurrentRow.Cells(4).Value.ToString > 0 Then
             For i = 0 To dgvsale.RowCount - 1
                 If dgvsearchproduct.CurrentRow.Cells(1).Value.ToString.ToLower.Trim = dgvsale.Rows(i).Cells(1).Value.ToString.ToLower.Trim Then
                     dgvsale.Item(4, i).Value = Val(dgvsale.Item(4, i).Value) + 1
