@@ -67,15 +67,14 @@ Partial Public Class frmMain
                 .CommandText = "Select member_address From member where member_id=?"
                 .Parameters.AddWithValue("@member_id", Tcusid.Text)
                 Dr = .ExecuteReader
-                ' When no member matches, member_address keeps the value it already held and is
-                ' printed as is.
+                ' When no member matches, member_address is left blank.
                 If Dr.HasRows Then
                     Dim D_Br_shop As New DataTable
                     D_Br_shop.Clear()
                     D_Br_shop.Load(Dr)
                     Dr.Close()
                     member_address = D_Br_shop.Rows(0)("member_address").ToString
-                Else : Dr.Close()
+                Else : Dr.Close() : member_address = ""
                 End If
             End With
 
@@ -196,7 +195,7 @@ Partial Public Class frmMain
                     count_row += 25 'นับบรรทัด
                     ' Strings are converted to Double implicitly, using the current culture. A
                     ' blank or non-numeric cell throws here, which ends the page partway through
-                    ' the item table.
+                    ' the item table with a message.
                     unit_price = dgvsale.Rows(row).Cells(6).Value.ToString()
                     line_discount = dgvsale.Rows(row).Cells(7).Value.ToString()
                     line_amount = dgvsale.Rows(row).Cells(8).Value.ToString()
@@ -272,7 +271,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            MsgBox("การทำรายการผิดพลาด โปรดตรวจสอบข้อมูล !!!", MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
 
     End Sub

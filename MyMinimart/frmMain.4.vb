@@ -237,11 +237,10 @@ Partial Public Class frmMain
                         DT5.Clear()
                         DT5.Load(Dr)
                         Dr.Close()
-                        ' If no member matches Tcusid, member_address is not cleared and keeps the
-                        ' value left from an earlier print.
                         member_address = DT5.Rows(0).Item("member_address").ToString
                     Else
                         Dr.Close()
+                        member_address = ""
                     End If
                 End With
             Catch ex As Exception

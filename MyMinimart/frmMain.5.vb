@@ -69,8 +69,8 @@ Partial Public Class frmMain
                     ' name has no effect, and the order of AddWithValue calls is what counts.
                     .Parameters.AddWithValue("@member_id", Tcusid.Text)
                     Dr = .ExecuteReader
-                    ' If no member matches, for example the walk-in id "00000" set by sale_ready,
-                    ' member_address keeps its value from an earlier print.
+                    ' If no member matches, the address is left blank, so none from an earlier
+                    ' print is drawn.
                     If Dr.HasRows Then
                         Dim Dt As New DataTable
                         Dt.Clear()
@@ -79,6 +79,7 @@ Partial Public Class frmMain
                         member_address = Dt.Rows(0)("member_address").ToString
                     Else
                         Dr.Close()
+                        member_address = ""
                     End If
                 End With
 
@@ -222,9 +223,9 @@ Partial Public Class frmMain
                 If Flagdgvsale = False Then
                     For Row As Integer = 0 To dgvsale.RowCount - 1
                         Score_Y = Score_Y + 25
-                        ' CDbl throws on an empty or non-numeric cell. The empty Catch at the end
-                        ' then ends the page there, so later rows, the totals and the signature
-                        ' boxes are not drawn.
+                        ' CDbl throws on an empty or non-numeric cell. The Catch at the end then
+                        ' ends the page there with a message, so later rows, the totals and the
+                        ' signature boxes are not drawn.
                         unit_price = CDbl(dgvsale.Rows(Row).Cells(6).Value.ToString)
                         line_discount = CDbl(dgvsale.Rows(Row).Cells(7).Value.ToString)
                         Total = CDbl(dgvsale.Rows(Row).Cells(8).Value.ToString)
@@ -281,6 +282,7 @@ Partial Public Class frmMain
             End With
 
         Catch ex As Exception
+            MsgBox("การทำรายการผิดพลาด โปรดตรวจสอบข้อมูล !!!", MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
 
     End Sub

@@ -95,11 +95,10 @@ Partial Public Class frmMain
                     dt4.Load(Dr)
                     Dr.Close()
 
-                    ' When no member matches Tcusid, member_address is not assigned here and keeps
-                    ' whatever it held before.
                     member_address = dt4.Rows(0)("member_address").ToString
                 Else
                     Dr.Close()
+                    member_address = ""
                 End If
 
             End With

@@ -100,11 +100,10 @@ Partial Public Class frmMain
                     dt.Clear()
                     dt.Load(Dr)
                     Dr.Close()
-                    ' This is assigned only when a member matches Tcusid. Otherwise the address of
-                    ' an earlier print stays in member_address.
                     member_address = dt.Rows(0)("member_address").ToString()
                 Else
                     Dr.Close()
+                    member_address = ""
                 End If
             End With
         Catch ex As Exception

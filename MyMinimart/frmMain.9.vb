@@ -67,7 +67,7 @@ Partial Public Class frmMain
                         .Parameters.Clear()
                         .Connection = Conn
                         ' OleDb binds "?" by position, so the parameter name does not matter. If
-                        ' no member matches, member_address keeps its previous value.
+                        ' no member matches, member_address is left blank.
                         .CommandText = "Select member_address From member where member_id=?"
                         .Parameters.AddWithValue("@member_id", Tcusid.Text)
                         Dr = .ExecuteReader
@@ -79,6 +79,7 @@ Partial Public Class frmMain
                             member_address = Dt.Rows(0).Item("member_address").ToString
                         Else
                             Dr.Close()
+                            member_address = ""
                         End If
                     End With
                 Catch ex As Exception
@@ -289,7 +290,7 @@ Partial Public Class frmMain
 
 
         Catch ex As Exception
-
+            MsgBox("การทำรายการผิดพลาด โปรดตรวจสอบข้อมูล !!!", MsgBoxStyle.Critical, "แจ้งข้อผิดพลาด")
         End Try
     End Sub
 

@@ -157,6 +157,34 @@ Public Class SaleDocumentTests
     End Sub
 
     <Fact>
+    Public Sub Each_document_leaves_the_address_blank_for_a_customer_not_in_the_member_table()
+        Ui.Run(Sub()
+                   Dim m = SavedSale()
+                   For Each doc In {m.PrnDoc, m.PrnDoc2, m.PrnDoc3, m.PrnDoc3_1, m.PrnDoc_full, m.PrnDoc_Vat_And_Bill}
+                       m.Tcusid.Text = "00001"
+                       Ui.Drawn(doc)
+                       Assert.Equal("12 ถนนพหลโยธิน", member_address)
+                       m.Tcusid.Text = "00009"
+                       Ui.Drawn(doc)
+                       Assert.Equal("", member_address)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_blank_discount_cell_stops_the_page_with_a_message()
+        Ui.Run(Sub()
+                   Dim m = SavedSale()
+                   m.dgvsale.Rows(0).Cells(7).Value = ""
+                   Ui.Messages.Clear()
+                   For Each doc In {m.PrnDoc2, m.PrnDoc_full, m.PrnDoc_Vat_And_Bill}
+                       Ui.Drawn(doc)
+                   Next
+                   Assert.Equal(Enumerable.Repeat("การทำรายการผิดพลาด โปรดตรวจสอบข้อมูล !!!", 3), Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Each_page_is_laid_out_on_its_own_paper_width()
         Ui.Run(Sub()
                    Dim m = SavedSale()
